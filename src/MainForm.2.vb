@@ -1,0 +1,121 @@
+Imports System.Management
+
+Partial Friend Class MainForm
+
+    Inherits System.Windows.Forms.Form
+
+    Private _session As New ColorPalette
+    Private FirstTimer As New System.Windows.Forms.Timer
+    Private SecondTimer As New System.Windows.Forms.Timer
+    Private ThirdTimer As New System.Windows.Forms.Timer
+    Private ActiveSession As New PreviewNotifier
+    Private settingsStore As New ScanOptions2
+    ''' <summary>
+    ''' Declared with upper bound 0, so the array starts with exactly one slot, index 0.
+    ''' </summary>
+    Private _elements(0) As ImageEntry
+    ''' <summary>
+    ''' Field initializers run before the constructor body, so this counter is created before
+    ''' InitializeComponent builds the controls.
+    ''' </summary>
+    Private _memoryCounter As New PerformanceCounter(ResourceLoader.qy(220554), ResourceLoader.qy(220573), ResourceLoader.qy(220606))
+    Private _isInspectorVisible As Boolean = True
+    ''' <summary>
+    ''' Declared with upper bound 44, so the array holds 45 buttons, indices 0 to 44.
+    ''' </summary>
+    Private _figureButtons(44) As System.Windows.Forms.Button
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' The End statement after the Try block runs on every call, whether disposing is True or
+    ''' False, so disposing this form always terminates the whole process and no code after it runs.
+    ''' </summary>
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing Then
+                ' The components container is Nothing when the designer created no components that
+                ' need disposal.
+                If Not (_components Is Nothing) Then
+                    _components.Dispose()
+                End If
+            End If
+        Finally
+            ' This sits in Finally so the base form is still disposed even if disposing the
+            ' components throws.
+            MyBase.Dispose(disposing)
+        End Try
+        '@If contract ran and lots of data imported, just exit app - otherwise memory is not freed?
+        '@This suddenly happend when using clear() on datagridview
+        End
+    End Sub
+    ''' <summary>
+    ''' Handles clauses follow the WithEvents field, so assigning a different control to one of
+    ''' these fields moves its event handlers to the new control.
+    ''' </summary>
+    Friend WithEvents ActionButton01 As System.Windows.Forms.Button
+    Friend WithEvents InputTextBox01 As System.Windows.Forms.TextBox
+    Friend WithEvents InputTextBox02 As System.Windows.Forms.TextBox
+    Friend WithEvents SelectionComboBox01 As System.Windows.Forms.ComboBox
+    Friend WithEvents ActionButton02 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton03 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton04 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton05 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton06 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton07 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton08 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton09 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView01 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView02 As System.Windows.Forms.DataGridView
+    Friend WithEvents ActionButton10 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton11 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton12 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton13 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton14 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton15 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton16 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton17 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton18 As System.Windows.Forms.Button
+    Friend WithEvents ScrollPanel01 As System.Windows.Forms.Panel
+    Friend WithEvents ActionButton19 As System.Windows.Forms.Button
+    Friend WithEvents SelectionComboBox02 As System.Windows.Forms.ComboBox
+    Friend WithEvents DataGridView03 As System.Windows.Forms.DataGridView
+    Friend WithEvents ActionButton20 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton21 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton22 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton23 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton24 As System.Windows.Forms.Button
+    Friend WithEvents StatusLabel01 As System.Windows.Forms.Label
+    Friend WithEvents ActionButton25 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton26 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton27 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton28 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton29 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton30 As System.Windows.Forms.Button
+    Friend WithEvents SelectionComboBox03 As System.Windows.Forms.ComboBox
+    Friend WithEvents ActionButton31 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton32 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton33 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton34 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton35 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton36 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton37 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton38 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton39 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton40 As System.Windows.Forms.Button
+    Friend WithEvents ToolTipComponent01 As System.Windows.Forms.ToolTip
+    Friend WithEvents ActionButton41 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton42 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton43 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton44 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton45 As System.Windows.Forms.Button
+    Friend WithEvents StatusLabel02 As System.Windows.Forms.Label
+    Friend WithEvents StatusLabel03 As System.Windows.Forms.Label
+    Friend WithEvents StatusLabel04 As System.Windows.Forms.Label
+    Friend WithEvents StatusLabel05 As System.Windows.Forms.Label
+    Friend WithEvents MousePanel01 As System.Windows.Forms.Panel
+
+End Class

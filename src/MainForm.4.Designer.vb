@@ -1,0 +1,50 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Cell01 As System.Windows.Forms.Button
+    Friend WithEvents Cell02 As System.Windows.Forms.Button
+    Friend WithEvents Cell03 As System.Windows.Forms.Button
+    Friend WithEvents Cell04 As System.Windows.Forms.Button
+    Friend WithEvents Cell05 As System.Windows.Forms.Button
+    Friend WithEvents Cell06 As System.Windows.Forms.Button
+    Friend WithEvents Cell07 As System.Windows.Forms.Button
+    Friend WithEvents Cell08 As System.Windows.Forms.Button
+    Friend WithEvents Cell09 As System.Windows.Forms.Button
+    Friend WithEvents Cell10 As System.Windows.Forms.Button
+    Friend WithEvents Cell11 As System.Windows.Forms.Button
+    Friend WithEvents Cell12 As System.Windows.Forms.Button
+    Friend WithEvents Cell13 As System.Windows.Forms.Button
+    Friend WithEvents Cell14 As System.Windows.Forms.Button
+    Friend WithEvents Cell15 As System.Windows.Forms.Button
+    Friend WithEvents Cell16 As System.Windows.Forms.Button
+    Friend WithEvents Cell17 As System.Windows.Forms.Button
+    Friend WithEvents Cell18 As System.Windows.Forms.Button
+    Friend WithEvents Cell19 As System.Windows.Forms.Button
+    Friend WithEvents Cell20 As System.Windows.Forms.Button
+    Friend WithEvents Cell21 As System.Windows.Forms.Button
+    Friend WithEvents Cell22 As System.Windows.Forms.Button
+    Friend WithEvents Cell23 As System.Windows.Forms.Button
+    Friend WithEvents Cell24 As System.Windows.Forms.Button
+    Friend WithEvents Cell25 As System.Windows.Forms.Button
+    Friend WithEvents Cell26 As System.Windows.Forms.Button
+    Friend WithEvents Cell27 As System.Windows.Forms.Button
+    Friend WithEvents Cell28 As System.Windows.Forms.Button
+    Friend WithEvents Cell29 As System.Windows.Forms.Button
+    Friend WithEvents Cell30 As System.Windows.Forms.Button
+    Friend WithEvents Cell31 As System.Windows.Forms.Button
+    Friend WithEvents Cell32 As System.Windows.Forms.Button
+    Friend WithEvents Cell33 As System.Windows.Forms.Button
+    Friend WithEvents Cell34 As System.Windows.Forms.Button
+    Friend WithEvents Cell35 As System.Windows.Forms.Button
+    Friend WithEvents Cell36 As System.Windows.Forms.Button
+    Friend WithEvents Cell37 As System.Windows.Forms.Button
+    Friend WithEvents Cell38 As System.Windows.Forms.Button
+    Friend WithEvents Cell39 As System.Windows.Forms.Button
+    Friend WithEvents Cell40 As System.Windows.Forms.Button
+    Friend WithEvents Cell41 As System.Windows.Forms.Button
+    Friend WithEvents Cell42 As System.Windows.Forms.Button
+    Friend WithEvents Cell43 As System.Windows.Forms.Button
+    Friend WithEvents Cell44 As System.Windows.Forms.Button
+    Friend WithEvents StatusLabel2 As System.Windows.Forms.Label
+    Friend WithEvents Cell45 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,28 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PreviousNamesForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents OkButton As Button
+    Friend WithEvents ResultsGrid As DataGridView
+    Friend WithEvents NameLabel As Label
+    Friend WithEvents HeaderLabel As Label
+    Friend WithEvents OriginalNameColumn As DataGridViewTextBoxColumn
+    Friend WithEvents NewNameColumn As DataGridViewTextBoxColumn
+    Friend WithEvents ActionButton As Button
+    Friend WithEvents PreviousNamesTextBox As TextBox
+End Class

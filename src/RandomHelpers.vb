@@ -1,0 +1,9 @@
+Module RandomHelpers
+    ReadOnly Property Generator As Random
+        Get
+            ' The Static local keeps one Random for every call, and it is created on first access.
+            Static r As New Random
+            Return r
+        End Get
+    End Property
+End Module

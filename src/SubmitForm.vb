@@ -1,0 +1,25 @@
+Partial Class SubmitForm
+    ''' <summary>
+    ''' The Load handler is attached only after InitializeComponent, so SubmitForm_Load runs once
+    ''' the controls exist.
+    ''' </summary>
+    Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+        AddHandler Me.Load, AddressOf SubmitForm_Load
+    End Sub
+
+    Dim idontouse0 As Boolean
+    Dim UpdateCheckSkipped As Boolean
+    Dim startedBefore As Boolean
+    Dim validationPassed As Boolean
+    Dim Name_Err As Boolean, Email_Err As Boolean, Message_Err As Boolean
+    Dim submissionPending As Boolean
+    Private WithEvents submissionTimer As System.Windows.Forms.Timer
+    Dim submissionResults As SearchSettings
+    Dim submissionThread As System.Threading.Thread
+
+End Class

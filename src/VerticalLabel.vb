@@ -1,0 +1,11 @@
+Friend Class VerticalLabel
+    Inherits Label
+
+    Protected Overrides Sub OnPaint(e As PaintEventArgs)
+        ' Prepend makes the rotation apply first and then the shift to Height - 2, so the text
+        ' reads bottom to top.
+        e.Graphics.TranslateTransform(0, Height - 2, System.Drawing.Drawing2D.MatrixOrder.Prepend)
+        e.Graphics.RotateTransform(270, System.Drawing.Drawing2D.MatrixOrder.Prepend)
+        e.Graphics.DrawString(Text, Font, New SolidBrush(ForeColor), 0, 0)
+    End Sub
+End Class
