@@ -93,9 +93,4 @@ Partial Class MainForm
 
     Protected Event ChangeRequested As ActionHandler
 
-    Protected WithEvents FirstTimer As System.Windows.Forms.Timer
-    Protected WithEvents SecondTimer As System.Windows.Forms.Timer
-    Protected WithEvents ThirdTimer As System.Windows.Forms.Timer
-    Protected WithEvents ActiveSession As PreviewNotifier
-
 End Class

@@ -5,6 +5,563 @@ Partial Friend Class MainForm
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.DsetView = New System.Windows.Forms.DataGridView()
+        Me.btnLoadDataset = New System.Windows.Forms.Button()
+        Me.RsetView = New System.Windows.Forms.DataGridView()
+        Me.btnLoadRegions = New System.Windows.Forms.Button()
+        Me.btnDescribeRegions = New System.Windows.Forms.Button()
+        Me.gsetView = New System.Windows.Forms.DataGridView()
+        Me.btnImportGeneset = New System.Windows.Forms.Button()
+        Me.btnTransformDataset = New System.Windows.Forms.Button()
+        Me.btnTransforRegionset = New System.Windows.Forms.Button()
+        Me.btnAnnotate = New System.Windows.Forms.Button()
+        Me.btnPair = New System.Windows.Forms.Button()
+        Me.btnSortPositions = New System.Windows.Forms.Button()
+        Me.btnScorePositions = New System.Windows.Forms.Button()
+        Me.btnGeneOverlap = New System.Windows.Forms.Button()
+        Me.Button36 = New System.Windows.Forms.Button()
+        Me.btnPattern = New System.Windows.Forms.Button()
+        Me.btnGlobalCorr = New System.Windows.Forms.Button()
+        Me.btnCluster = New System.Windows.Forms.Button()
+        Me.btnClusterParameters = New System.Windows.Forms.Button()
+        Me.btnMasterSettings = New System.Windows.Forms.Button()
+        Me.btnAbout = New System.Windows.Forms.Button()
+        Me.btnFeedback = New System.Windows.Forms.Button()
+        Me.Button37 = New System.Windows.Forms.Button()
+        Me.Button38 = New System.Windows.Forms.Button()
+        Me.btnPeakFind = New System.Windows.Forms.Button()
+        Me.btnGatePositions = New System.Windows.Forms.Button()
+        Me.btnQuantify = New System.Windows.Forms.Button()
+        Me.btnNormalize = New System.Windows.Forms.Button()
+        Me.btnMatchedControls = New System.Windows.Forms.Button()
+        Me.btnCalculatePositions = New System.Windows.Forms.Button()
+        Me.btnRandomize = New System.Windows.Forms.Button()
+        Me.btnExtractRegionsFromAnnotation = New System.Windows.Forms.Button()
+        Me.Button39 = New System.Windows.Forms.Button()
+        Me.btnExportDataset = New System.Windows.Forms.Button()
+        Me.btnCooccurence = New System.Windows.Forms.Button()
+        Me.btnWizard = New System.Windows.Forms.Button()
+        Me.Button40 = New System.Windows.Forms.Button()
+        Me.Button41 = New System.Windows.Forms.Button()
+        Me.Button34 = New System.Windows.Forms.Button()
+        Me.Button35 = New System.Windows.Forms.Button()
+        Me.btnProjector = New System.Windows.Forms.Button()
+        Me.btnSnapshot = New System.Windows.Forms.Button()
+        Me.LabDesk = New System.Windows.Forms.Panel()
+        Me.lblStatus = New System.Windows.Forms.Label()
+        Me.messagePanel = New System.Windows.Forms.Panel()
+        Me.rtbSqueaks = New System.Windows.Forms.RichTextBox()
+        Me.txtWriteSqueak = New System.Windows.Forms.TextBox()
+        Me.btnSendSqueak = New System.Windows.Forms.Button()
+        Me.messagePanel.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'DsetView
+        '
+        Me.DsetView.AllowUserToAddRows = False
+        Me.DsetView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DsetView.Columns.Add("DsetViewName", "Datasets")
+        Me.DsetView.Columns(0).AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.DsetView.ReadOnly = True
+        Me.DsetView.RowHeadersVisible = False
+        Me.DsetView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DsetView.Location = New System.Drawing.Point(12, 12)
+        Me.DsetView.Name = "DsetView"
+        Me.DsetView.Size = New System.Drawing.Size(240, 150)
+        Me.DsetView.TabIndex = 0
+        '
+        'btnLoadDataset
+        '
+        Me.btnLoadDataset.Location = New System.Drawing.Point(12, 166)
+        Me.btnLoadDataset.Name = "btnLoadDataset"
+        Me.btnLoadDataset.Size = New System.Drawing.Size(240, 25)
+        Me.btnLoadDataset.TabIndex = 1
+        Me.btnLoadDataset.Text = "Load dataset"
+        Me.btnLoadDataset.UseVisualStyleBackColor = True
+        '
+        'RsetView
+        '
+        Me.RsetView.AllowUserToAddRows = False
+        Me.RsetView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.RsetView.Columns.Add("RsetViewName", "Region sets")
+        Me.RsetView.Columns(0).AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.RsetView.ReadOnly = True
+        Me.RsetView.RowHeadersVisible = False
+        Me.RsetView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.RsetView.Location = New System.Drawing.Point(12, 200)
+        Me.RsetView.Name = "RsetView"
+        Me.RsetView.Size = New System.Drawing.Size(240, 150)
+        Me.RsetView.TabIndex = 2
+        '
+        'btnLoadRegions
+        '
+        Me.btnLoadRegions.Location = New System.Drawing.Point(12, 354)
+        Me.btnLoadRegions.Name = "btnLoadRegions"
+        Me.btnLoadRegions.Size = New System.Drawing.Size(240, 25)
+        Me.btnLoadRegions.TabIndex = 3
+        Me.btnLoadRegions.Text = "Load regions"
+        Me.btnLoadRegions.UseVisualStyleBackColor = True
+        '
+        'btnDescribeRegions
+        '
+        Me.btnDescribeRegions.Location = New System.Drawing.Point(12, 383)
+        Me.btnDescribeRegions.Name = "btnDescribeRegions"
+        Me.btnDescribeRegions.Size = New System.Drawing.Size(240, 25)
+        Me.btnDescribeRegions.TabIndex = 4
+        Me.btnDescribeRegions.Text = "Describe region set"
+        Me.btnDescribeRegions.UseVisualStyleBackColor = True
+        '
+        'gsetView
+        '
+        Me.gsetView.AllowUserToAddRows = False
+        Me.gsetView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.gsetView.Columns.Add("gsetViewName", "Gene sets")
+        Me.gsetView.Columns(0).AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.gsetView.ReadOnly = True
+        Me.gsetView.RowHeadersVisible = False
+        Me.gsetView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.gsetView.Location = New System.Drawing.Point(12, 420)
+        Me.gsetView.Name = "gsetView"
+        Me.gsetView.Size = New System.Drawing.Size(240, 120)
+        Me.gsetView.TabIndex = 5
+        '
+        'btnImportGeneset
+        '
+        Me.btnImportGeneset.Location = New System.Drawing.Point(12, 544)
+        Me.btnImportGeneset.Name = "btnImportGeneset"
+        Me.btnImportGeneset.Size = New System.Drawing.Size(240, 25)
+        Me.btnImportGeneset.TabIndex = 6
+        Me.btnImportGeneset.Text = "Import gene set"
+        Me.btnImportGeneset.UseVisualStyleBackColor = True
+        '
+        'btnTransformDataset
+        '
+        Me.btnTransformDataset.Location = New System.Drawing.Point(270, 12)
+        Me.btnTransformDataset.Name = "btnTransformDataset"
+        Me.btnTransformDataset.Size = New System.Drawing.Size(170, 25)
+        Me.btnTransformDataset.TabIndex = 7
+        Me.btnTransformDataset.Text = "Transform dataset"
+        Me.btnTransformDataset.UseVisualStyleBackColor = True
+        '
+        'btnTransforRegionset
+        '
+        Me.btnTransforRegionset.Location = New System.Drawing.Point(445, 12)
+        Me.btnTransforRegionset.Name = "btnTransforRegionset"
+        Me.btnTransforRegionset.Size = New System.Drawing.Size(170, 25)
+        Me.btnTransforRegionset.TabIndex = 8
+        Me.btnTransforRegionset.Text = "Transform region set"
+        Me.btnTransforRegionset.UseVisualStyleBackColor = True
+        '
+        'btnAnnotate
+        '
+        Me.btnAnnotate.Location = New System.Drawing.Point(620, 12)
+        Me.btnAnnotate.Name = "btnAnnotate"
+        Me.btnAnnotate.Size = New System.Drawing.Size(170, 25)
+        Me.btnAnnotate.TabIndex = 9
+        Me.btnAnnotate.Text = "Annotate"
+        Me.btnAnnotate.UseVisualStyleBackColor = True
+        '
+        'btnPair
+        '
+        Me.btnPair.Location = New System.Drawing.Point(795, 12)
+        Me.btnPair.Name = "btnPair"
+        Me.btnPair.Size = New System.Drawing.Size(170, 25)
+        Me.btnPair.TabIndex = 10
+        Me.btnPair.Text = "Pair region sets"
+        Me.btnPair.UseVisualStyleBackColor = True
+        '
+        'btnSortPositions
+        '
+        Me.btnSortPositions.Location = New System.Drawing.Point(270, 42)
+        Me.btnSortPositions.Name = "btnSortPositions"
+        Me.btnSortPositions.Size = New System.Drawing.Size(170, 25)
+        Me.btnSortPositions.TabIndex = 11
+        Me.btnSortPositions.Text = "Sort positions"
+        Me.btnSortPositions.UseVisualStyleBackColor = True
+        '
+        'btnScorePositions
+        '
+        Me.btnScorePositions.Location = New System.Drawing.Point(445, 42)
+        Me.btnScorePositions.Name = "btnScorePositions"
+        Me.btnScorePositions.Size = New System.Drawing.Size(170, 25)
+        Me.btnScorePositions.TabIndex = 12
+        Me.btnScorePositions.Text = "Score positions"
+        Me.btnScorePositions.UseVisualStyleBackColor = True
+        '
+        'btnGeneOverlap
+        '
+        Me.btnGeneOverlap.Location = New System.Drawing.Point(620, 42)
+        Me.btnGeneOverlap.Name = "btnGeneOverlap"
+        Me.btnGeneOverlap.Size = New System.Drawing.Size(170, 25)
+        Me.btnGeneOverlap.TabIndex = 13
+        Me.btnGeneOverlap.Text = "Gene overlap"
+        Me.btnGeneOverlap.UseVisualStyleBackColor = True
+        '
+        'Button36
+        '
+        Me.Button36.Location = New System.Drawing.Point(795, 42)
+        Me.Button36.Name = "Button36"
+        Me.Button36.Size = New System.Drawing.Size(170, 25)
+        Me.Button36.TabIndex = 14
+        Me.Button36.Text = "Previous gene names"
+        Me.Button36.UseVisualStyleBackColor = True
+        '
+        'btnPattern
+        '
+        Me.btnPattern.Location = New System.Drawing.Point(270, 72)
+        Me.btnPattern.Name = "btnPattern"
+        Me.btnPattern.Size = New System.Drawing.Size(170, 25)
+        Me.btnPattern.TabIndex = 15
+        Me.btnPattern.Text = "Pattern search"
+        Me.btnPattern.UseVisualStyleBackColor = True
+        '
+        'btnGlobalCorr
+        '
+        Me.btnGlobalCorr.Location = New System.Drawing.Point(445, 72)
+        Me.btnGlobalCorr.Name = "btnGlobalCorr"
+        Me.btnGlobalCorr.Size = New System.Drawing.Size(170, 25)
+        Me.btnGlobalCorr.TabIndex = 16
+        Me.btnGlobalCorr.Text = "Global correlation"
+        Me.btnGlobalCorr.UseVisualStyleBackColor = True
+        '
+        'btnCluster
+        '
+        Me.btnCluster.Location = New System.Drawing.Point(620, 72)
+        Me.btnCluster.Name = "btnCluster"
+        Me.btnCluster.Size = New System.Drawing.Size(170, 25)
+        Me.btnCluster.TabIndex = 17
+        Me.btnCluster.Text = "Cluster"
+        Me.btnCluster.UseVisualStyleBackColor = True
+        '
+        'btnClusterParameters
+        '
+        Me.btnClusterParameters.Location = New System.Drawing.Point(795, 72)
+        Me.btnClusterParameters.Name = "btnClusterParameters"
+        Me.btnClusterParameters.Size = New System.Drawing.Size(170, 25)
+        Me.btnClusterParameters.TabIndex = 18
+        Me.btnClusterParameters.Text = "Cluster parameters"
+        Me.btnClusterParameters.UseVisualStyleBackColor = True
+        '
+        'btnMasterSettings
+        '
+        Me.btnMasterSettings.Location = New System.Drawing.Point(270, 102)
+        Me.btnMasterSettings.Name = "btnMasterSettings"
+        Me.btnMasterSettings.Size = New System.Drawing.Size(170, 25)
+        Me.btnMasterSettings.TabIndex = 19
+        Me.btnMasterSettings.Text = "Settings"
+        Me.btnMasterSettings.UseVisualStyleBackColor = True
+        '
+        'btnAbout
+        '
+        Me.btnAbout.Location = New System.Drawing.Point(445, 102)
+        Me.btnAbout.Name = "btnAbout"
+        Me.btnAbout.Size = New System.Drawing.Size(170, 25)
+        Me.btnAbout.TabIndex = 20
+        Me.btnAbout.Text = "About"
+        Me.btnAbout.UseVisualStyleBackColor = True
+        '
+        'btnFeedback
+        '
+        Me.btnFeedback.Location = New System.Drawing.Point(620, 102)
+        Me.btnFeedback.Name = "btnFeedback"
+        Me.btnFeedback.Size = New System.Drawing.Size(170, 25)
+        Me.btnFeedback.TabIndex = 21
+        Me.btnFeedback.Text = "Feedback"
+        Me.btnFeedback.UseVisualStyleBackColor = True
+        '
+        'Button37
+        '
+        Me.Button37.Location = New System.Drawing.Point(795, 102)
+        Me.Button37.Name = "Button37"
+        Me.Button37.Size = New System.Drawing.Size(170, 25)
+        Me.Button37.TabIndex = 22
+        Me.Button37.Text = "Register"
+        Me.Button37.UseVisualStyleBackColor = True
+        '
+        'Button38
+        '
+        Me.Button38.Location = New System.Drawing.Point(270, 132)
+        Me.Button38.Name = "Button38"
+        Me.Button38.Size = New System.Drawing.Size(170, 25)
+        Me.Button38.TabIndex = 23
+        Me.Button38.Text = "Browse datasets"
+        Me.Button38.UseVisualStyleBackColor = True
+        '
+        'btnPeakFind
+        '
+        Me.btnPeakFind.Location = New System.Drawing.Point(445, 132)
+        Me.btnPeakFind.Name = "btnPeakFind"
+        Me.btnPeakFind.Size = New System.Drawing.Size(170, 25)
+        Me.btnPeakFind.TabIndex = 24
+        Me.btnPeakFind.Text = "Find peaks"
+        Me.btnPeakFind.UseVisualStyleBackColor = True
+        '
+        'btnGatePositions
+        '
+        Me.btnGatePositions.Location = New System.Drawing.Point(620, 132)
+        Me.btnGatePositions.Name = "btnGatePositions"
+        Me.btnGatePositions.Size = New System.Drawing.Size(170, 25)
+        Me.btnGatePositions.TabIndex = 25
+        Me.btnGatePositions.Text = "Gate positions"
+        Me.btnGatePositions.UseVisualStyleBackColor = True
+        '
+        'btnQuantify
+        '
+        Me.btnQuantify.Location = New System.Drawing.Point(795, 132)
+        Me.btnQuantify.Name = "btnQuantify"
+        Me.btnQuantify.Size = New System.Drawing.Size(170, 25)
+        Me.btnQuantify.TabIndex = 26
+        Me.btnQuantify.Text = "Quantify"
+        Me.btnQuantify.UseVisualStyleBackColor = True
+        '
+        'btnNormalize
+        '
+        Me.btnNormalize.Location = New System.Drawing.Point(270, 162)
+        Me.btnNormalize.Name = "btnNormalize"
+        Me.btnNormalize.Size = New System.Drawing.Size(170, 25)
+        Me.btnNormalize.TabIndex = 27
+        Me.btnNormalize.Text = "Normalize"
+        Me.btnNormalize.UseVisualStyleBackColor = True
+        '
+        'btnMatchedControls
+        '
+        Me.btnMatchedControls.Location = New System.Drawing.Point(445, 162)
+        Me.btnMatchedControls.Name = "btnMatchedControls"
+        Me.btnMatchedControls.Size = New System.Drawing.Size(170, 25)
+        Me.btnMatchedControls.TabIndex = 28
+        Me.btnMatchedControls.Text = "Matched controls"
+        Me.btnMatchedControls.UseVisualStyleBackColor = True
+        '
+        'btnCalculatePositions
+        '
+        Me.btnCalculatePositions.Location = New System.Drawing.Point(620, 162)
+        Me.btnCalculatePositions.Name = "btnCalculatePositions"
+        Me.btnCalculatePositions.Size = New System.Drawing.Size(170, 25)
+        Me.btnCalculatePositions.TabIndex = 29
+        Me.btnCalculatePositions.Text = "Calculate positions"
+        Me.btnCalculatePositions.UseVisualStyleBackColor = True
+        '
+        'btnRandomize
+        '
+        Me.btnRandomize.Location = New System.Drawing.Point(795, 162)
+        Me.btnRandomize.Name = "btnRandomize"
+        Me.btnRandomize.Size = New System.Drawing.Size(170, 25)
+        Me.btnRandomize.TabIndex = 30
+        Me.btnRandomize.Text = "Randomize"
+        Me.btnRandomize.UseVisualStyleBackColor = True
+        '
+        'btnExtractRegionsFromAnnotation
+        '
+        Me.btnExtractRegionsFromAnnotation.Location = New System.Drawing.Point(270, 192)
+        Me.btnExtractRegionsFromAnnotation.Name = "btnExtractRegionsFromAnnotation"
+        Me.btnExtractRegionsFromAnnotation.Size = New System.Drawing.Size(170, 25)
+        Me.btnExtractRegionsFromAnnotation.TabIndex = 31
+        Me.btnExtractRegionsFromAnnotation.Text = "Regions from annotation"
+        Me.btnExtractRegionsFromAnnotation.UseVisualStyleBackColor = True
+        '
+        'Button39
+        '
+        Me.Button39.Location = New System.Drawing.Point(445, 192)
+        Me.Button39.Name = "Button39"
+        Me.Button39.Size = New System.Drawing.Size(170, 25)
+        Me.Button39.TabIndex = 32
+        Me.Button39.Text = "Find and replace"
+        Me.Button39.UseVisualStyleBackColor = True
+        '
+        'btnExportDataset
+        '
+        Me.btnExportDataset.Location = New System.Drawing.Point(620, 192)
+        Me.btnExportDataset.Name = "btnExportDataset"
+        Me.btnExportDataset.Size = New System.Drawing.Size(170, 25)
+        Me.btnExportDataset.TabIndex = 33
+        Me.btnExportDataset.Text = "Export dataset"
+        Me.btnExportDataset.UseVisualStyleBackColor = True
+        '
+        'btnCooccurence
+        '
+        Me.btnCooccurence.Location = New System.Drawing.Point(795, 192)
+        Me.btnCooccurence.Name = "btnCooccurence"
+        Me.btnCooccurence.Size = New System.Drawing.Size(170, 25)
+        Me.btnCooccurence.TabIndex = 34
+        Me.btnCooccurence.Text = "Co-occurrence"
+        Me.btnCooccurence.UseVisualStyleBackColor = True
+        '
+        'btnWizard
+        '
+        Me.btnWizard.Location = New System.Drawing.Point(270, 222)
+        Me.btnWizard.Name = "btnWizard"
+        Me.btnWizard.Size = New System.Drawing.Size(170, 25)
+        Me.btnWizard.TabIndex = 35
+        Me.btnWizard.Text = "Wizard"
+        Me.btnWizard.UseVisualStyleBackColor = True
+        '
+        'Button40
+        '
+        Me.Button40.Location = New System.Drawing.Point(445, 222)
+        Me.Button40.Name = "Button40"
+        Me.Button40.Size = New System.Drawing.Size(170, 25)
+        Me.Button40.TabIndex = 36
+        Me.Button40.Text = "Password"
+        Me.Button40.UseVisualStyleBackColor = True
+        '
+        'Button41
+        '
+        Me.Button41.Location = New System.Drawing.Point(620, 222)
+        Me.Button41.Name = "Button41"
+        Me.Button41.Size = New System.Drawing.Size(170, 25)
+        Me.Button41.TabIndex = 37
+        Me.Button41.Text = "Run on genome"
+        Me.Button41.UseVisualStyleBackColor = True
+        '
+        'Button34
+        '
+        Me.Button34.Location = New System.Drawing.Point(620, 252)
+        Me.Button34.Name = "Button34"
+        Me.Button34.Size = New System.Drawing.Size(345, 25)
+        Me.Button34.TabIndex = 38
+        Me.Button34.Text = "Reduce parameter dimension"
+        Me.Button34.UseVisualStyleBackColor = True
+        '
+        'Button35
+        '
+        Me.Button35.Location = New System.Drawing.Point(270, 252)
+        Me.Button35.Name = "Button35"
+        Me.Button35.Size = New System.Drawing.Size(170, 25)
+        Me.Button35.TabIndex = 39
+        Me.Button35.Text = "Organize datasets"
+        Me.Button35.UseVisualStyleBackColor = True
+        '
+        'btnProjector
+        '
+        Me.btnProjector.Location = New System.Drawing.Point(445, 252)
+        Me.btnProjector.Name = "btnProjector"
+        Me.btnProjector.Size = New System.Drawing.Size(170, 25)
+        Me.btnProjector.TabIndex = 40
+        Me.btnProjector.Text = "Projector"
+        Me.btnProjector.UseVisualStyleBackColor = True
+        '
+        'btnSnapshot
+        '
+        Me.btnSnapshot.Location = New System.Drawing.Point(795, 222)
+        Me.btnSnapshot.Name = "btnSnapshot"
+        Me.btnSnapshot.Size = New System.Drawing.Size(170, 25)
+        Me.btnSnapshot.TabIndex = 41
+        Me.btnSnapshot.Text = "Snapshot"
+        Me.btnSnapshot.UseVisualStyleBackColor = True
+        '
+        'LabDesk
+        '
+        Me.LabDesk.BackColor = System.Drawing.Color.White
+        Me.LabDesk.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.LabDesk.Location = New System.Drawing.Point(270, 292)
+        Me.LabDesk.Name = "LabDesk"
+        Me.LabDesk.Size = New System.Drawing.Size(695, 250)
+        Me.LabDesk.TabIndex = 42
+        '
+        'lblStatus
+        '
+        Me.lblStatus.AutoSize = True
+        Me.lblStatus.Location = New System.Drawing.Point(12, 590)
+        Me.lblStatus.Name = "lblStatus"
+        Me.lblStatus.Size = New System.Drawing.Size(600, 13)
+        Me.lblStatus.TabIndex = 43
+        Me.lblStatus.Text = "Ready"
+        '
+        'messagePanel
+        '
+        Me.messagePanel.Location = New System.Drawing.Point(980, 12)
+        Me.messagePanel.Name = "messagePanel"
+        Me.messagePanel.Size = New System.Drawing.Size(250, 465)
+        Me.messagePanel.TabIndex = 44
+        Me.messagePanel.Controls.Add(Me.rtbSqueaks)
+        Me.messagePanel.Controls.Add(Me.txtWriteSqueak)
+        Me.messagePanel.Controls.Add(Me.btnSendSqueak)
+        '
+        'rtbSqueaks
+        '
+        Me.rtbSqueaks.Location = New System.Drawing.Point(5, 5)
+        Me.rtbSqueaks.Name = "rtbSqueaks"
+        Me.rtbSqueaks.Size = New System.Drawing.Size(240, 400)
+        Me.rtbSqueaks.TabIndex = 0
+        '
+        'txtWriteSqueak
+        '
+        Me.txtWriteSqueak.Location = New System.Drawing.Point(5, 410)
+        Me.txtWriteSqueak.Name = "txtWriteSqueak"
+        Me.txtWriteSqueak.Size = New System.Drawing.Size(240, 20)
+        Me.txtWriteSqueak.TabIndex = 1
+        '
+        'btnSendSqueak
+        '
+        Me.btnSendSqueak.Location = New System.Drawing.Point(5, 435)
+        Me.btnSendSqueak.Name = "btnSendSqueak"
+        Me.btnSendSqueak.Size = New System.Drawing.Size(240, 25)
+        Me.btnSendSqueak.TabIndex = 2
+        Me.btnSendSqueak.Text = "Send message"
+        Me.btnSendSqueak.UseVisualStyleBackColor = True
+        '
+        'MainForm
+        '
+        Me.ClientSize = New System.Drawing.Size(1240, 610)
+        Me.Controls.Add(Me.DsetView)
+        Me.Controls.Add(Me.btnLoadDataset)
+        Me.Controls.Add(Me.RsetView)
+        Me.Controls.Add(Me.btnLoadRegions)
+        Me.Controls.Add(Me.btnDescribeRegions)
+        Me.Controls.Add(Me.gsetView)
+        Me.Controls.Add(Me.btnImportGeneset)
+        Me.Controls.Add(Me.btnTransformDataset)
+        Me.Controls.Add(Me.btnTransforRegionset)
+        Me.Controls.Add(Me.btnAnnotate)
+        Me.Controls.Add(Me.btnPair)
+        Me.Controls.Add(Me.btnSortPositions)
+        Me.Controls.Add(Me.btnScorePositions)
+        Me.Controls.Add(Me.btnGeneOverlap)
+        Me.Controls.Add(Me.Button36)
+        Me.Controls.Add(Me.btnPattern)
+        Me.Controls.Add(Me.btnGlobalCorr)
+        Me.Controls.Add(Me.btnCluster)
+        Me.Controls.Add(Me.btnClusterParameters)
+        Me.Controls.Add(Me.btnMasterSettings)
+        Me.Controls.Add(Me.btnAbout)
+        Me.Controls.Add(Me.btnFeedback)
+        Me.Controls.Add(Me.Button37)
+        Me.Controls.Add(Me.Button38)
+        Me.Controls.Add(Me.btnPeakFind)
+        Me.Controls.Add(Me.btnGatePositions)
+        Me.Controls.Add(Me.btnQuantify)
+        Me.Controls.Add(Me.btnNormalize)
+        Me.Controls.Add(Me.btnMatchedControls)
+        Me.Controls.Add(Me.btnCalculatePositions)
+        Me.Controls.Add(Me.btnRandomize)
+        Me.Controls.Add(Me.btnExtractRegionsFromAnnotation)
+        Me.Controls.Add(Me.Button39)
+        Me.Controls.Add(Me.btnExportDataset)
+        Me.Controls.Add(Me.btnCooccurence)
+        Me.Controls.Add(Me.btnWizard)
+        Me.Controls.Add(Me.Button40)
+        Me.Controls.Add(Me.Button41)
+        Me.Controls.Add(Me.Button34)
+        Me.Controls.Add(Me.Button35)
+        Me.Controls.Add(Me.btnProjector)
+        Me.Controls.Add(Me.btnSnapshot)
+        Me.Controls.Add(Me.LabDesk)
+        Me.Controls.Add(Me.lblStatus)
+        Me.Controls.Add(Me.messagePanel)
+        Me.Name = "MainForm"
+        Me.Text = "Sequencing data workbench"
+        Me.messagePanel.ResumeLayout(False)
+        Me.messagePanel.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     ''' <summary>
     ''' WithEvents fields compile to properties. Assigning a new control unhooks every Handles
     ''' clause from the old object and hooks it to the new one. Renaming a field here breaks the

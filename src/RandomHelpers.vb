@@ -6,4 +6,9 @@ Module RandomHelpers
             Return r
         End Get
     End Property
+
+    Function led() As String
+        ' A new unique id on each call, safe on any thread.
+        Return Guid.NewGuid().ToString()
+    End Function
 End Module
