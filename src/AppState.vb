@@ -7,4 +7,11 @@ Module AppState
     Friend RegionSets() As WorkerState2
     Friend RegionSetCount As Integer
     Friend GeneSets As New List(Of WorkerState)
+
+    Friend Sub AddDataset(ByVal dataset As DatasetInfo)
+        ReDim Preserve vspecs(nrVseries)
+        dataset.Index = nrVseries
+        vspecs(nrVseries) = dataset
+        nrVseries += 1
+    End Sub
 End Module

@@ -11,4 +11,5 @@ Friend Class DatasetInfo
     Friend IsHidden As Boolean
     Friend LastModified As DateTime
     Friend IsValid As Boolean
+    Friend Reads As ProgressReporter
 End Class

@@ -52,6 +52,65 @@ Partial Friend Class MainForm
         '@This suddenly happend when using clear() on datagridview
         End
     End Sub
+
+    ''' <summary>
+    ''' Lists the datasets, region sets and gene sets of AppState by name.
+    ''' </summary>
+    Friend Sub RefreshLists()
+        DsetView.Rows.Clear()
+        For i As Integer = 0 To AppState.nrVseries - 1
+            If Not AppState.vspecs(i).IsHidden Then DsetView.Rows.Add(AppState.vspecs(i).Name)
+        Next
+        RsetView.Rows.Clear()
+        For i As Integer = 0 To AppState.RegionSetCount - 1
+            RsetView.Rows.Add(AppState.RegionSets(i)._outputPath)
+        Next
+        gsetView.Rows.Clear()
+        For Each geneSet As WorkerState In AppState.GeneSets
+            gsetView.Rows.Add(geneSet.Title)
+        Next
+    End Sub
+
+    Private Sub btnLoadDataset_Click(sender As Object, e As EventArgs) Handles btnLoadDataset.Click
+        Dim fileName As String
+        Using dialog As New OpenFileDialog With {.Filter = "BAM files (*.bam)|*.bam"}
+            If dialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            fileName = dialog.FileName
+        End Using
+        Dim checkedName As String = fileName
+        Dim check As New FileTransformWorker(checkedName, FileTransformWorker.ModeAdjust)
+        If checkedName = "" Then
+            MsgBox(fileName & " is not a BAM file.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        Using options As New EaSeq.BamImport
+            options.ShowDialog(Me)
+            If options.Accepted Then ImportDataset(fileName, options.UniqueOnly, options.DnaLength, options.SafeMode)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Imports a BAM file as a new dataset; a file that cannot be read is reported and adds nothing.
+    ''' </summary>
+    Friend Function ImportDataset(ByVal fileName As String, ByVal uniqueOnly As Boolean, ByVal dnaLength As Long, ByVal safeMode As Boolean) As Boolean
+        Dim reads As New ProgressReporter
+        AddHandler reads.ProgressChanged, AddressOf ShowImportProgress
+        Try
+            reads.Import(fileName, uniqueOnly, dnaLength, safeMode)
+        Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is InvalidDataException
+            MsgBox(fileName & ": " & ex.Message, MsgBoxStyle.Exclamation)
+            Return False
+        End Try
+        AppState.AddDataset(New DatasetInfo With {.Name = Path.GetFileName(fileName), .Reads = reads, .IsInstalled = True, .IsValid = True})
+        RefreshLists()
+        lblStatus.Text = Path.GetFileName(fileName) & ": " & reads.ReadsTotal & " reads"
+        Return True
+    End Function
+
+    Private Sub ShowImportProgress(ByVal ChrID As Integer, ByVal strand As Integer, ByVal status As String, ByVal nReads As Integer)
+        lblStatus.Text = status & ": " & nReads & " reads"
+        lblStatus.Refresh()
+    End Sub
     ''' <summary>
     ''' Handles clauses follow the WithEvents field, so assigning a different control to one of
     ''' these fields moves its event handlers to the new control.

@@ -27,4 +27,55 @@ Friend Module Desk
             Return App.ApplicationHost.MainForm
         End Get
     End Property
+
+    ''' <summary>
+    ''' Runs click and answers the windows it opens, in order: each answer gets the next new
+    ''' window. A window left over is closed and fails the test, so no test waits on a modal box.
+    ''' </summary>
+    Friend Sub Answer(ByVal click As Action, ByVal ParamArray answers() As Action(Of Form))
+        Dim pending As New Queue(Of Action(Of Form))(answers)
+        Assert.NotNull(Main)
+        Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim unexpected As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If f.Visible AndAlso seen.Add(f) Then
+                                           If pending.Count > 0 Then
+                                               pending.Dequeue()(f)
+                                           Else
+                                               unexpected = f.GetType.Name
+                                               f.Close()
+                                           End If
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            click()
+        Finally
+            timer.Dispose()
+        End Try
+        Assert.Null(unexpected)
+        Assert.Empty(pending)
+    End Sub
+
+    ''' <summary>
+    ''' Answers a file dialog with a path.
+    ''' </summary>
+    Friend Function PickFile(ByVal path As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of ComboBox).First(Function(c) c.Text = "").Text = path
+                   f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+               End Sub
+    End Function
+
+    Friend ReadOnly Dismiss As Action(Of Form) = Sub(f) f.Close()
+
+    ''' <summary>
+    ''' A file of tests/data, copied beside the test assembly.
+    ''' </summary>
+    Friend Function DataFile(ByVal name As String) As String
+        Return Path.Combine(Path.GetDirectoryName(GetType(Desk).Assembly.Location), "data", name)
+    End Function
 End Module
