@@ -7,6 +7,20 @@ Module AppState
     Friend RegionSets() As WorkerState2
     Friend RegionSetCount As Integer
     Friend GeneSets As New List(Of WorkerState)
+    ''' <summary>
+    ''' The descriptions DescribeRset last stored, offered for the next region set.
+    ''' </summary>
+    Friend proteinName As String, originator As String, referenceGenome As String, cellType As String, tissueName As String, treatment As String
+    Friend description_saved As Boolean
+
+    ''' <summary>
+    ''' DescribeRset's name for RegionSets.
+    ''' </summary>
+    ReadOnly Property allRegionSets As WorkerState2()
+        Get
+            Return RegionSets
+        End Get
+    End Property
 
     Friend Sub AddDataset(ByVal dataset As DatasetInfo)
         ReDim Preserve vspecs(nrVseries)

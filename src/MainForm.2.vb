@@ -62,9 +62,9 @@ Partial Friend Class MainForm
             If Not AppState.vspecs(i).IsHidden Then DsetView.Rows.Add(AppState.vspecs(i).Name)
         Next
         RsetView.Rows.Clear()
-        For i As Integer = 0 To AppState.RegionSetCount - 1
-            RsetView.Rows.Add(AppState.RegionSets(i)._outputPath)
-        Next
+        Do While RandomHelpers.MapIndex(RsetView.Rows.Count) > -1
+            RsetView.Rows.Add(AppState.RegionSets(RandomHelpers.MapIndex(RsetView.Rows.Count))._outputPath)
+        Loop
         gsetView.Rows.Clear()
         For Each geneSet As WorkerState In AppState.GeneSets
             gsetView.Rows.Add(geneSet.Title)
@@ -110,6 +110,77 @@ Partial Friend Class MainForm
     Private Sub ShowImportProgress(ByVal ChrID As Integer, ByVal strand As Integer, ByVal status As String, ByVal nReads As Integer)
         lblStatus.Text = status & ": " & nReads & " reads"
         lblStatus.Refresh()
+    End Sub
+
+    Private Sub btnLoadRegions_Click(sender As Object, e As EventArgs) Handles btnLoadRegions.Click
+        Using dialog As New OpenFileDialog With {.Filter = "Region sets (*.txt;*.tsv;*.bed)|*.txt;*.tsv;*.bed|All files (*.*)|*.*"}
+            If dialog.ShowDialog(Me) = DialogResult.OK Then LoadRegionSet(dialog.FileName)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Reads a tab-separated region file: titles on the first line, then one region a line with
+    ''' chromosome, start, end and further parameters. A faulty line is reported and loads nothing.
+    ''' </summary>
+    Private Sub LoadRegionSet(ByVal fileName As String)
+        Dim lines() As String = File.ReadAllLines(fileName).Where(Function(l) l.Trim <> "").ToArray
+        Dim titles() As String = If(lines.Length > 0, lines(0).Split(ControlChars.Tab), New String() {})
+        If titles.Length < 3 Then
+            MsgBox(fileName & ", line 1: the titles of chromosome, start and end are missing.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        For n As Integer = 1 To lines.Length - 1
+            Dim cells() As String = lines(n).Split(ControlChars.Tab)
+            If cells.Length < titles.Length OrElse Not IsNumeric(cells(1)) OrElse Not IsNumeric(cells(2)) Then
+                MsgBox(fileName & ", line " & n + 1 & ": " & If(cells.Length < titles.Length, "too few columns.", "start and end must be numbers."), MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+        Next
+        Dim index As Integer = RandomHelpers.CreateRegionSet()
+        Dim regions As WorkerState2 = AppState.RegionSets(index)
+        regions._outputPath = Path.GetFileName(fileName)
+        regions._rowIndex = titles.Length
+        regions._pageCount = lines.Length - 1
+        ReDim regions._records(titles.Length - 1)
+        For i As Integer = 0 To titles.Length - 1
+            regions._records(i) = New ParameterRecord(regions._pageCount) With {._title = titles(i)}
+            For n As Integer = 1 To lines.Length - 1
+                regions._records(i)._items(n - 1) = lines(n).Split(ControlChars.Tab)(i)
+            Next
+        Next
+        RefreshLists()
+    End Sub
+
+    Private Sub btnImportGeneset_Click(sender As Object, e As EventArgs) Handles btnImportGeneset.Click
+        Using dialog As New OpenFileDialog With {.Filter = "Gene sets (*.txt)|*.txt|All files (*.*)|*.*"}
+            If dialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            Dim genes As New WorkerState(False)
+            genes.Title = Path.GetFileName(dialog.FileName)
+            genes.genesInGroup = File.ReadAllLines(dialog.FileName).Select(Function(l) l.Trim).Where(Function(l) l <> "").ToArray
+            AppState.GeneSets.Add(genes)
+        End Using
+        RefreshLists()
+    End Sub
+
+    Private Sub btnDescribeRegions_Click(sender As Object, e As EventArgs) Handles btnDescribeRegions.Click
+        If RsetView.CurrentCell Is Nothing Then Exit Sub
+        Using describe As New EaSeq.DescribeRset With {._regionSetIndex = RandomHelpers.MapIndex(RsetView.CurrentCellAddress.Y)}
+            describe.ShowDialog(Me)
+        End Using
+        RefreshLists()
+    End Sub
+
+    Private Sub Button34_Click(sender As Object, e As EventArgs) Handles Button34.Click
+        Using condense As New EaSeq.CondenseRegions
+            condense.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Lists a region set once its computation is done.
+    ''' </summary>
+    Private Sub MainTimer_Tick(sender As Object, e As EventArgs) Handles MainTimer.Tick
+        If RandomHelpers.MapIndex(RsetView.Rows.Count) > -1 Then RefreshLists()
     End Sub
     ''' <summary>
     ''' Handles clauses follow the WithEvents field, so assigning a different control to one of

@@ -55,6 +55,7 @@ Partial Friend Class MainForm
         Me.LabDesk = New System.Windows.Forms.Panel()
         Me.lblStatus = New System.Windows.Forms.Label()
         Me.messagePanel = New System.Windows.Forms.Panel()
+        Me.MainTimer = New System.Windows.Forms.Timer()
         Me.rtbSqueaks = New System.Windows.Forms.RichTextBox()
         Me.txtWriteSqueak = New System.Windows.Forms.TextBox()
         Me.btnSendSqueak = New System.Windows.Forms.Button()
@@ -504,6 +505,11 @@ Partial Friend Class MainForm
         Me.btnSendSqueak.TabIndex = 2
         Me.btnSendSqueak.Text = "Send message"
         Me.btnSendSqueak.UseVisualStyleBackColor = True
+        '
+        'MainTimer
+        '
+        Me.MainTimer.Enabled = True
+        Me.MainTimer.Interval = 500
         '
         'MainForm
         '

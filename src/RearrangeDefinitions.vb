@@ -53,6 +53,21 @@ Friend Class WorkerState2
     Friend _worker As System.Threading.Thread
     Friend _startedAt As Date
 
+    ''' <summary>
+    ''' What DescribeRset shows and stores; the set's name is _outputPath.
+    ''' </summary>
+    Friend rsetType As String, rsProteinName As String, rsTargetSpecies As String, rsCellName As String
+    Friend rsCellDesc As String, rsTreatment As String, rsOriginator As String, rsDescription As String, rsNotes As String
+
+    Friend Property rsetName As String
+        Get
+            Return _outputPath
+        End Get
+        Set(ByVal value As String)
+            _outputPath = value
+        End Set
+    End Property
+
     Friend Sub New(ByVal started As Boolean)
         _tempPath = RandomHelpers.led()
         If started Then _isStarted = True

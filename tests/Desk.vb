@@ -78,4 +78,15 @@ Friend Module Desk
     Friend Function DataFile(ByVal name As String) As String
         Return Path.Combine(Path.GetDirectoryName(GetType(Desk).Assembly.Location), "data", name)
     End Function
+    ''' <summary>
+    ''' Lets the main window's timers run until condition holds, ten seconds at most.
+    ''' </summary>
+    Friend Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(10)
+        Do Until condition() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(condition())
+    End Sub
 End Module

@@ -15,8 +15,8 @@ Public Class CondenseRegions
     Private Sub CondenseRegions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             _selectedRegionIndex = 0
-            If Not IsNothing(ApplicationHost.MainForm.ParameterPanel.ParameterGrid.CurrentCell) Then
-                _selectedRegionIndex = CLng(RandomHelpers.MapIndex(ApplicationHost.MainForm.ParameterPanel.ParameterGrid.CurrentCellAddress.Y))
+            If Not IsNothing(ApplicationHost.MainForm.RsetView.CurrentCell) Then
+                _selectedRegionIndex = CLng(RandomHelpers.MapIndex(ApplicationHost.MainForm.RsetView.CurrentCellAddress.Y))
             End If
             For i As Long = 0 To AppState.RegionSetCount - 1
                 If Not IsNothing(AppState.RegionSets(RandomHelpers.MapIndex(i))._outputPath) Then RegionsComboBox.Items.Add(AppState.RegionSets(RandomHelpers.MapIndex(i))._outputPath)
@@ -25,7 +25,7 @@ Public Class CondenseRegions
             ' Keeps the preselected index within the existing region sets.
             If _selectedRegionIndex >= AppState.RegionSetCount Then _selectedRegionIndex = AppState.RegionSetCount - 1
 
-            If Not IsNothing(ApplicationHost.MainForm.ParameterPanel.ParameterGrid.CurrentCell) Then RegionsComboBox.SelectedIndex = ApplicationHost.MainForm.ParameterPanel.ParameterGrid.CurrentCellAddress.Y
+            If Not IsNothing(ApplicationHost.MainForm.RsetView.CurrentCell) Then RegionsComboBox.SelectedIndex = ApplicationHost.MainForm.RsetView.CurrentCellAddress.Y
 
         Catch
             ' After a load error the user can keep the dialog open or close it.
@@ -142,6 +142,7 @@ Public Class CondenseRegions
     End Sub
 
     Private Sub ShowHintButton_Click(sender As Object, e As EventArgs) Handles ShowHintButton.Click
+        RandomHelpers.hint(17, True)
     End Sub
 End Class
 End Namespace
