@@ -1,9 +1,14 @@
 Module AppState
     ''' <summary>
-    ''' The program's data. Each array holds its count of items from index 0; the counts say how many.
+    ''' The program's data. The dataset, sample and replicate counts leave out what is hidden or
+    ''' removed; RandomHelpers.SeriesIdAt and its kin give the index of a shown item.
     ''' </summary>
     Friend vspecs() As DatasetInfo
     Friend nrVseries As Integer
+    Friend vsamps() As SequenceInput
+    Friend nrVsamples As Integer
+    Friend vreps() As WeightedSequence
+    Friend nrVreplicates As Integer
     Friend RegionSets() As WorkerState2
     Friend RegionSetCount As Integer
     Friend GeneSets As New List(Of WorkerState)
@@ -23,9 +28,9 @@ Module AppState
     End Property
 
     Friend Sub AddDataset(ByVal dataset As DatasetInfo)
-        ReDim Preserve vspecs(nrVseries)
-        dataset.Index = nrVseries
-        vspecs(nrVseries) = dataset
+        dataset.Index = If(vspecs Is Nothing, 0, vspecs.Length)
+        ReDim Preserve vspecs(dataset.Index)
+        vspecs(dataset.Index) = dataset
         nrVseries += 1
     End Sub
 End Module

@@ -129,6 +129,14 @@ Friend Class SequenceBase
     ''' </summary>
     Friend Source As String = RandomHelpers.led()
     Friend Note As String
+
+    ''' <summary>
+    ''' Appends a member's key to Names.
+    ''' </summary>
+    Friend Overridable Sub Add(ByVal key As String)
+        ReDim Preserve Names(Names.Length)
+        Names(Names.Length - 1) = key
+    End Sub
 End Class
 
 ''' <summary>
@@ -144,4 +152,13 @@ Friend Class WeightedSequence : Inherits SequenceBase
     ''' </summary>
     Friend Weights As Double() = New Double(-1) {}
     Friend Label As String = ""
+
+    ''' <summary>
+    ''' Appends the member with a weight of 1.
+    ''' </summary>
+    Friend Overrides Sub Add(ByVal key As String)
+        MyBase.Add(key)
+        ReDim Preserve Weights(Weights.Length)
+        Weights(Weights.Length - 1) = 1
+    End Sub
 End Class

@@ -12,4 +12,8 @@ Friend Class DatasetInfo
     Friend LastModified As DateTime
     Friend IsValid As Boolean
     Friend Reads As ProgressReporter
+    ''' <summary>
+    ''' The key samples and replicates keep for this dataset.
+    ''' </summary>
+    Friend itemID As String = RandomHelpers.led()
 End Class

@@ -59,7 +59,7 @@ Partial Friend Class MainForm
     Friend Sub RefreshLists()
         DsetView.Rows.Clear()
         For i As Integer = 0 To AppState.nrVseries - 1
-            If Not AppState.vspecs(i).IsHidden Then DsetView.Rows.Add(AppState.vspecs(i).Name)
+            DsetView.Rows.Add(AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(i))).Name)
         Next
         RsetView.Rows.Clear()
         Do While RandomHelpers.MapIndex(RsetView.Rows.Count) > -1
@@ -166,6 +166,13 @@ Partial Friend Class MainForm
         If RsetView.CurrentCell Is Nothing Then Exit Sub
         Using describe As New EaSeq.DescribeRset With {._regionSetIndex = RandomHelpers.MapIndex(RsetView.CurrentCellAddress.Y)}
             describe.ShowDialog(Me)
+        End Using
+        RefreshLists()
+    End Sub
+
+    Private Sub Button35_Click(sender As Object, e As EventArgs) Handles Button35.Click
+        Using organizer As New EaSeq.DatasetOrganizer
+            organizer.ShowDialog(Me)
         End Using
         RefreshLists()
     End Sub

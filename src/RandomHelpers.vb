@@ -50,4 +50,104 @@ Module RandomHelpers
         AppState.RegionSetCount += 1
         Return AppState.RegionSetCount - 1
     End Function
+    ''' <summary>
+    ''' The index of the position-th shown item (not Nothing, not hidden); -1 past the end.
+    ''' </summary>
+    Private Function IdAt(ByVal items() As Object, ByVal position As Long) As Long
+        For i As Integer = 0 To If(items Is Nothing, 0, items.Length) - 1
+            If items(i) IsNot Nothing AndAlso Not (TypeOf items(i) Is DatasetInfo AndAlso DirectCast(items(i), DatasetInfo).IsHidden) Then
+                If position = 0 Then Return i
+                position -= 1
+            End If
+        Next
+        Return -1
+    End Function
+
+    Function SeriesIdAt(ByVal position As Long) As Long
+        Return IdAt(AppState.vspecs, position)
+    End Function
+
+    Function SampleIdAt(ByVal position As Long) As Long
+        Return IdAt(AppState.vsamps, position)
+    End Function
+
+    Function ReplicateIdAt(ByVal position As Long) As Long
+        Return IdAt(AppState.vreps, position)
+    End Function
+
+    ''' <summary>
+    ''' The index of the dataset with this key, or -1.
+    ''' </summary>
+    Function FindSeriesIndex(ByVal key As String) As Long
+        If AppState.vspecs Is Nothing Then Return -1
+        Return Array.FindIndex(AppState.vspecs, Function(d) d IsNot Nothing AndAlso d.itemID = key)
+    End Function
+
+    ''' <summary>
+    ''' The index of the sample with this key (its Source), or -1.
+    ''' </summary>
+    Function FindSampleIndex(ByVal key As String) As Long
+        If AppState.vsamps Is Nothing Then Return -1
+        Return Array.FindIndex(AppState.vsamps, Function(s) s IsNot Nothing AndAlso s.Source = key)
+    End Function
+
+    ''' <summary>
+    ''' Shows or hides a dataset and counts it in or out.
+    ''' </summary>
+    Sub SetSeriesState(ByVal id As Long, ByVal shown As Boolean)
+        If AppState.vspecs(CInt(id)).IsHidden = shown Then
+            AppState.vspecs(CInt(id)).IsHidden = Not shown
+            AppState.nrVseries += If(shown, 1, -1)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Removes a sample (shown = False); its slot stays, empty.
+    ''' </summary>
+    Sub SetSampleState(ByVal id As Long, ByVal shown As Boolean)
+        If Not shown AndAlso AppState.vsamps(CInt(id)) IsNot Nothing Then
+            AppState.vsamps(CInt(id)) = Nothing
+            AppState.nrVsamples -= 1
+        End If
+    End Sub
+
+    Sub SetReplicateState(ByVal id As Long, ByVal shown As Boolean)
+        If Not shown AndAlso AppState.vreps(CInt(id)) IsNot Nothing Then
+            AppState.vreps(CInt(id)) = Nothing
+            AppState.nrVreplicates -= 1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds an empty sample, counts it and returns its index.
+    ''' </summary>
+    Function AddSample() As Long
+        Dim index As Integer = If(AppState.vsamps Is Nothing, 0, AppState.vsamps.Length)
+        ReDim Preserve AppState.vsamps(index)
+        AppState.vsamps(index) = New SequenceInput With {.Index = index}
+        AppState.nrVsamples += 1
+        Return index
+    End Function
+
+    Function AddReplicate() As Long
+        Dim index As Integer = If(AppState.vreps Is Nothing, 0, AppState.vreps.Length)
+        ReDim Preserve AppState.vreps(index)
+        AppState.vreps(index) = New WeightedSequence With {.Index = index}
+        AppState.nrVreplicates += 1
+        Return index
+    End Function
+
+    ''' <summary>
+    ''' The text typed, "" on cancel; x and y of -1 centre the box.
+    ''' </summary>
+    Function ShowInputBox(ByVal prompt As String, ByVal title As String, ByVal defaultText As String, ByVal x As Integer, ByVal y As Integer) As String
+        Return InputBox(prompt, title, defaultText, x, y)
+    End Function
+
+    ''' <summary>
+    ''' Cuts a label to length characters; Nothing gives "".
+    ''' </summary>
+    Function ShortenText(ByVal text As String, ByVal length As Integer) As String
+        Return Left(text & "", length)
+    End Function
 End Module

@@ -1,5 +1,5 @@
 Public Class BamImportTests
-    Private Shared Function Accept(ByVal uniqueOnly As Boolean) As Action(Of Form)
+    Friend Shared Function Accept(ByVal uniqueOnly As Boolean) As Action(Of Form)
         Return Sub(f)
                    Dim options = DirectCast(f, EaSeq.BamImport)
                    options.UniqueCheckBox.Checked = uniqueOnly
@@ -8,7 +8,7 @@ Public Class BamImportTests
                End Sub
     End Function
 
-    Private Shared Function Load(ByVal path As String, ByVal ParamArray answers() As Action(Of Form)) As Integer
+    Friend Shared Function Load(ByVal path As String, ByVal ParamArray answers() As Action(Of Form)) As Integer
         Dim before = App.AppState.nrVseries
         Desk.Answer(Sub() Desk.Main.btnLoadDataset.PerformClick(), {Desk.PickFile(path)}.Concat(answers).ToArray)
         Return App.AppState.nrVseries - before
@@ -17,9 +17,9 @@ Public Class BamImportTests
     <Fact>
     Public Sub LoadDatasetImportsTheReadsWithAndWithoutMultimappers()
         Assert.Equal(1, Load(Desk.DataFile("reads.bam"), Accept(True)))
-        Dim unique = App.AppState.vspecs(App.AppState.nrVseries - 1)
+        Dim unique = App.AppState.vspecs.Last
         Assert.Equal(1, Load(Desk.DataFile("reads.bam"), Accept(False)))
-        Dim all = App.AppState.vspecs(App.AppState.nrVseries - 1).Reads
+        Dim all = App.AppState.vspecs.Last.Reads
 
         Assert.Equal("reads.bam", unique.Name)
         Assert.Equal("reads.bam", Desk.Main.DsetView.Rows(App.AppState.nrVseries - 1).Cells(0).Value)

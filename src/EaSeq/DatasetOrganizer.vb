@@ -113,7 +113,7 @@ Public Class DatasetOrganizer
                 Dim vID As Long = RandomHelpers.SeriesIdAt(i)
 
                 If Not IsNothing(AppState.vspecs(vID)) Then
-                    If Not AppState.vspecs(vID).hidden Then
+                    If Not AppState.vspecs(vID).IsHidden Then
 
                         ' The grid fills down before across: svCols is used as the row count, and
                         ' the index wraps into the next column. With 23 series, i = 7 lands in row
@@ -124,7 +124,7 @@ Public Class DatasetOrganizer
                         If IsNothing(vspecies(i)) Or rebuildElements Then vspecies(i) = New ItemBox(stx * 130 + 25, sty * 25 + 33, 100, 18, vID, 0)
 
                         'Draw box here
-                        drawMarifier(RandomHelpers.ShortenText(AppState.vspecs(vID).speciesName, 13), vspecies(i).rect, Color.FromArgb(41, 161, 244), Color.Black, Color.White, Color.FromArgb(41, 161, 244), g, vspecies(i).vtype)
+                        drawMarifier(RandomHelpers.ShortenText(AppState.vspecs(vID).Name, 13), vspecies(i).rect, Color.FromArgb(41, 161, 244), Color.Black, Color.White, Color.FromArgb(41, 161, 244), g, vspecies(i).vtype)
 
                         ' The outline starts 12 px left of the box so it also covers the side tab
                         ' drawn by drawMarifier.
@@ -230,7 +230,7 @@ Public Class DatasetOrganizer
             If Not vOffs Is Nothing Then
 
                 For eei = 0 To UBound(vOffs)
-                    Dim fcmpStr As String = Format(vOffs(eei), "0,0.0")
+                    Dim fcmpStr As String = Format(vOffs(eei), New String("0"c, 75) & "." & New String("0"c, 75))
 
                     Dim zzz = 0
                     Do
@@ -271,7 +271,7 @@ Public Class DatasetOrganizer
                         drawMarifier(RandomHelpers.ShortenText(AppState.vsamps(tID).Title, 13), vitems(arLength).rect, Color.FromArgb(20, 80, 122), Color.Black, Color.White, Color.FromArgb(20, 80, 122), g, vitems(arLength).vtype)
                     Else
                         vitems(arLength) = New ItemBox(selCont.rect.X + 120, selCont.rect.Y + 17 + v2 * 25, 100, 18, tID, 0)
-                        drawMarifier(RandomHelpers.ShortenText(AppState.vspecs(tID).speciesName, 13), vitems(arLength).rect, Color.FromArgb(41, 161, 244), Color.Black, Color.White, Color.FromArgb(41, 161, 244), g, vitems(arLength).vtype)
+                        drawMarifier(RandomHelpers.ShortenText(AppState.vspecs(tID).Name, 13), vitems(arLength).rect, Color.FromArgb(41, 161, 244), Color.Black, Color.White, Color.FromArgb(41, 161, 244), g, vitems(arLength).vtype)
                     End If
 
 
@@ -387,7 +387,7 @@ Public Class DatasetOrganizer
                         ' half-transparent copy (alpha 127) is painted at the cursor minus the
                         ' grab offset.
                         drawCanvas(False)
-                        drawMarifier(RandomHelpers.ShortenText(AppState.vspecs(vspecies(i).rrectID).speciesName, 13), New Rectangle(e.X - dragOffX, e.Y - dragOffY, vspecies(i).rect.Width, vspecies(i).rect.Height), Color.FromArgb(41, 161, 244), Color.Black, Color.White, Color.FromArgb(41, 161, 244), g, vspecies(i).vtype, 127)
+                        drawMarifier(RandomHelpers.ShortenText(AppState.vspecs(vspecies(i).rrectID).Name, 13), New Rectangle(e.X - dragOffX, e.Y - dragOffY, vspecies(i).rect.Width, vspecies(i).rect.Height), Color.FromArgb(41, 161, 244), Color.Black, Color.White, Color.FromArgb(41, 161, 244), g, vspecies(i).vtype, 127)
                         PreviewBox.Refresh()
                     End If
                 Next
@@ -735,7 +735,7 @@ Public Class DatasetOrganizer
                     If Not IsNothing(AppState.vreps(rID)) Then
                         ' The member must resolve to a series. Otherwise the lookup fails, the
                         ' catch swallows it and the weight keeps its old value.
-                        Dim itemName As String = AppState.vspecs(CInt(RandomHelpers.FindSeriesIndex(AppState.vreps(rID).Names(weightIdx)))).speciesName
+                        Dim itemName As String = AppState.vspecs(CInt(RandomHelpers.FindSeriesIndex(AppState.vreps(rID).Names(weightIdx)))).Name
                         ' Input that CDbl cannot read throws. The catch then leaves the weight
                         ' unchanged and skips the redraw.
                         AppState.vreps(rID).Weights(weightIdx) = CDbl(RandomHelpers.ShowInputBox("Scaling factor for " + itemName + " in " + AppState.vreps(rID).Title + ":", "Scaling factor", CStr(AppState.vreps(rID).Weights(weightIdx)), -1, -1))
@@ -756,7 +756,7 @@ Public Class DatasetOrganizer
             If selec.vtype = 0 Then
                 If Not IsNothing(AppState.vspecs) Then
                     If Not IsNothing(AppState.vspecs(rID)) Then
-                        AppState.vspecs(rID).speciesName = CStr(RandomHelpers.ShowInputBox("Rename virtual species:", "Rename virtual species", AppState.vspecs(rID).speciesName, -1, -1))
+                        AppState.vspecs(rID).Name = CStr(RandomHelpers.ShowInputBox("Rename virtual species:", "Rename virtual species", AppState.vspecs(rID).Name, -1, -1))
                     End If
                 End If
             ElseIf selec.vtype = 1 Then
@@ -788,7 +788,7 @@ Public Class DatasetOrganizer
                     If Not IsNothing(AppState.vspecs(rID)) Then
                         ' Removal only clears the item's state flag through the helper. The canvas
                         ' rebuild below then lays out the remaining boxes again.
-                        If MsgBox("Are you sure you want to remove """ + AppState.vspecs(rID).speciesName + """?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                        If MsgBox("Are you sure you want to remove """ + AppState.vspecs(rID).Name + """?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                             RandomHelpers.SetSeriesState(rID, False)
                         End If
                     End If
