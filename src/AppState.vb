@@ -13,6 +13,10 @@ Module AppState
     Friend RegionSetCount As Integer
     Friend GeneSets As New List(Of WorkerState)
     ''' <summary>
+    ''' The open projector window, Nothing when none is open.
+    ''' </summary>
+    Friend frmOutput As EaSeq.SecondaryOutput
+    ''' <summary>
     ''' The descriptions DescribeRset last stored, offered for the next region set.
     ''' </summary>
     Friend proteinName As String, originator As String, referenceGenome As String, cellType As String, tissueName As String, treatment As String

@@ -177,6 +177,27 @@ Partial Friend Class MainForm
         RefreshLists()
     End Sub
 
+    Private Sub btnProjector_Click(sender As Object, e As EventArgs) Handles btnProjector.Click
+        If AppState.frmOutput Is Nothing OrElse AppState.frmOutput.IsDisposed Then AppState.frmOutput = New EaSeq.SecondaryOutput
+        AppState.frmOutput.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the main window as a PDF and, beside it, a PNG, both drawn through DoubleGraphics.
+    ''' </summary>
+    Private Sub btnSnapshot_Click(sender As Object, e As EventArgs) Handles btnSnapshot.Click
+        Using dialog As New SaveFileDialog With {.Filter = "PDF (*.pdf)|*.pdf"}
+            If dialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            Using window As New Bitmap(Width, Height)
+                RandomHelpers.DrawControl(Me, window, 0, 0)
+                Dim snapshot As New EaSeq.DoubleGraphics(Width, Height, 1)
+                snapshot.DrawBitmapAt(window, 0, 0)
+                snapshot.Document.Save(dialog.FileName)
+                snapshot.RasterImage.Save(Path.ChangeExtension(dialog.FileName, ".png"), Imaging.ImageFormat.Png)
+            End Using
+        End Using
+    End Sub
+
     Private Sub Button34_Click(sender As Object, e As EventArgs) Handles Button34.Click
         Using condense As New EaSeq.CondenseRegions
             condense.ShowDialog(Me)

@@ -150,4 +150,15 @@ Module RandomHelpers
     Function ShortenText(ByVal text As String, ByVal length As Integer) As String
         Return Left(text & "", length)
     End Function
+    ''' <summary>
+    ''' Draws a control with DrawToBitmap at x, y of target, then its child controls, which Mono's
+    ''' DrawToBitmap leaves out.
+    ''' </summary>
+    Sub DrawControl(ByVal control As Control, ByVal target As Bitmap, ByVal x As Integer, ByVal y As Integer)
+        control.DrawToBitmap(target, New Rectangle(x, y, control.Width, control.Height))
+        For i As Integer = control.Controls.Count - 1 To 0 Step -1
+            Dim child As Control = control.Controls(i)
+            If child.Visible Then DrawControl(child, target, x + child.Left, y + child.Top)
+        Next
+    End Sub
 End Module

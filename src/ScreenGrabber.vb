@@ -33,6 +33,37 @@ Partial Friend Class ScreenGrabber
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' Stops capturing.
+    ''' </summary>
+    Friend Sub takeSnapShot()
+        IsActive = False
+        ScreenCaptureTimer.Stop()
+    End Sub
+
+    ''' <summary>
+    ''' Starts capturing, or asks for a fresh frame, of the given area's size.
+    ''' </summary>
+    Friend Sub takeSnapShot(ByVal area As Rectangle)
+        IsActive = True
+        CaptureArea = area
+        LastUpdate = Now
+        ScreenCaptureTimer.Interval = 40
+        ScreenCaptureTimer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Once the last frame is shown (HasFrame), draws the main window into a bitmap of the capture
+    ''' area's size and hands it on; DrawToBitmap stands in for BitBlt, which Mono lacks.
+    ''' </summary>
+    Private Sub ScreenCaptureTimer_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        If Not IsActive OrElse Not HasFrame OrElse CaptureArea.Width < 1 OrElse CaptureArea.Height < 1 Then Exit Sub
+        HasFrame = False
+        Dim frame As New Bitmap(CaptureArea.Width, CaptureArea.Height)
+        RandomHelpers.DrawControl(ApplicationHost.workArea, frame, 0, 0)
+        RaiseEvent FrameReady(frame)
+    End Sub
+
     Private Declare Function BitBlt Lib "gdi32.dll" (hdcDest As IntPtr, xDest As Integer, yDest As Integer, wDest As Integer, hDest As Integer, hdcSrc As IntPtr, xSrc As Integer, ySrc As Integer,
                                                      rasterOp As CopyPixelOperation) As Boolean
 

@@ -80,7 +80,7 @@ Public Class DoubleGraphics
     Friend Sub FillRect(ByVal brush As SolidBrush, ByVal X As Single, ByVal Y As Single, ByVal width As Single, ByVal height As Single)
 
         PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
-        PdfGraphics.DrawRectangle(brush, X * 0.1, Y * 0.1, width * 0.1, height * 0.1)
+        PdfGraphics.DrawRectangle(New PdfSharp.Drawing.XSolidBrush(PdfSharp.Drawing.XColor.FromArgb(brush.Color.ToArgb())), X * 0.1, Y * 0.1, width * 0.1, height * 0.1)
         RasterGraphics.FillRectangle(brush, X, Y, width, height)
 
     End Sub
@@ -90,7 +90,7 @@ Public Class DoubleGraphics
         PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
         ' Pen width scales with the coordinates, so a 5 px raster stroke becomes 0.5 units in the
         ' PDF.
-        Dim thisPen As New Pen(brush.Brush, brush.Width * 0.1)
+        Dim thisPen As New PdfSharp.Drawing.XPen(PdfSharp.Drawing.XColor.FromArgb(brush.Color.ToArgb()), brush.Width * 0.1)
         PdfGraphics.DrawRectangle(thisPen, X * 0.1, Y * 0.1, width * 0.1, height * 0.1)
         RasterGraphics.DrawRectangle(brush, X, Y, width, height)
 
@@ -99,7 +99,7 @@ Public Class DoubleGraphics
     Friend Sub FillEllipse(ByVal brush As SolidBrush, ByVal X As Single, ByVal Y As Single, ByVal width As Single, ByVal height As Single)
 
         PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
-        PdfGraphics.DrawEllipse(brush, X * 0.1, Y * 0.1, width * 0.1, height * 0.1)
+        PdfGraphics.DrawEllipse(New PdfSharp.Drawing.XSolidBrush(PdfSharp.Drawing.XColor.FromArgb(brush.Color.ToArgb())), X * 0.1, Y * 0.1, width * 0.1, height * 0.1)
         RasterGraphics.FillEllipse(brush, X, Y, width, height)
 
     End Sub
@@ -107,7 +107,7 @@ Public Class DoubleGraphics
     Friend Sub DrawEllipseOutline(ByVal brush As Pen, ByVal X As Single, ByVal Y As Single, ByVal width As Single, ByVal height As Single)
 
         PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
-        Dim thisPen As New Pen(brush.Brush, brush.Width * 0.1)
+        Dim thisPen As New PdfSharp.Drawing.XPen(PdfSharp.Drawing.XColor.FromArgb(brush.Color.ToArgb()), brush.Width * 0.1)
         PdfGraphics.DrawEllipse(thisPen, X * 0.1, Y * 0.1, width * 0.1, height * 0.1)
         RasterGraphics.DrawEllipse(brush, X, Y, width, height)
 
@@ -116,7 +116,7 @@ Public Class DoubleGraphics
     Friend Sub DrawLineSegment(ByVal brush As Pen, ByVal x1 As Single, ByVal y1 As Single, ByVal x2 As Single, ByVal y2 As Single)
 
         PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
-        Dim thisPen As New Pen(brush.Brush, brush.Width * 0.1)
+        Dim thisPen As New PdfSharp.Drawing.XPen(PdfSharp.Drawing.XColor.FromArgb(brush.Color.ToArgb()), brush.Width * 0.1)
         PdfGraphics.DrawLine(thisPen, x1 * 0.1, y1 * 0.1, x2 * 0.1, y2 * 0.1)
         RasterGraphics.DrawLine(brush, x1, y1, x2, y2)
 
@@ -154,10 +154,9 @@ Public Class DoubleGraphics
             RasterGraphics.DrawString(rText, rFont, rBrush, x, y)
         Else
             Dim Xformat As New PdfSharp.Drawing.XStringFormat
-            ' These casts rely on StringAlignment, StringFormatFlags and their PdfSharp
-            ' counterparts sharing numeric values.
+            ' These casts rely on StringAlignment and its PdfSharp counterparts sharing
+            ' numeric values.
             Xformat.Alignment = CType(format.Alignment, PdfSharp.Drawing.XStringAlignment)
-            Xformat.FormatFlags = CType(format.FormatFlags, PdfSharp.Drawing.XStringFormatFlags)
             Xformat.LineAlignment = CType(format.LineAlignment, PdfSharp.Drawing.XLineAlignment)
             PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
             Dim xBrush As New PdfSharp.Drawing.XSolidBrush(PdfSharp.Drawing.XColor.FromArgb(255, rBrush.Color.R, rBrush.Color.G, rBrush.Color.B))
@@ -194,16 +193,15 @@ Public Class DoubleGraphics
             ' CInt rounds each scaled value to a whole unit, so the PDF box can be off by up to
             ' half a unit (5 bitmap pixels). Halves round to even, so X 15 and X 25 both give 2.
             Dim tRec As New Rectangle(CInt(Rectangle.X * 0.1), CInt(Rectangle.Y * 0.1), CInt(Rectangle.Width * 0.1), CInt(Rectangle.Height * 0.1))
-            PdfGraphics.DrawString(rText, rXFont, rBrush, CType(tRec, RectangleF), Xformat)
+            PdfGraphics.DrawString(rText, rXFont, rSolidBrush, New PdfSharp.Drawing.XRect(tRec.X, tRec.Y, tRec.Width, tRec.Height), Xformat)
             RasterGraphics.DrawString(rText, rFont, rBrush, Rectangle, format)
         Else
             Dim Xformat As New PdfSharp.Drawing.XStringFormat
             Xformat.Alignment = CType(format.Alignment, PdfSharp.Drawing.XStringAlignment)
-            Xformat.FormatFlags = CType(format.FormatFlags, PdfSharp.Drawing.XStringFormatFlags)
             Xformat.LineAlignment = CType(format.LineAlignment, PdfSharp.Drawing.XLineAlignment)
             PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
             Dim tRec As New Rectangle(CInt(Rectangle.X * 0.1), CInt(Rectangle.Y * 0.1), CInt(Rectangle.Width * 0.1), CInt(Rectangle.Height * 0.1))
-            PdfGraphics.DrawString(rText, rXFont, rSolidBrush, CType(tRec, RectangleF), Xformat)
+            PdfGraphics.DrawString(rText, rXFont, rSolidBrush, New PdfSharp.Drawing.XRect(tRec.X, tRec.Y, tRec.Width, tRec.Height), Xformat)
             RasterGraphics.DrawString(rText, rFont, rBrush, Rectangle, format)
         End If
 
@@ -212,7 +210,7 @@ Public Class DoubleGraphics
     Friend Sub DrawBitmapAt(ByVal image As Bitmap, ByVal x As Single, ByVal y As Single, Optional ByVal width As Single = -1, Optional ByVal height As Single = -1)
 
         PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
-        Dim tImg As PdfSharp.Drawing.XImage = image
+        Dim tImg As PdfSharp.Drawing.XImage = PdfSharp.Drawing.XImage.FromStream(PngStream(image))
         ' A width of -1 means natural size. Height is read only when a width is given, so both
         ' must be supplied together.
         If width = -1 Then
@@ -328,7 +326,7 @@ Public Class DoubleGraphics
         'draw color bmp to document
         PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
 
-        Dim tImg As PdfSharp.Drawing.XImage = tBmp32
+        Dim tImg As PdfSharp.Drawing.XImage = PdfSharp.Drawing.XImage.FromStream(PngStream(tBmp32))
         PdfGraphics.DrawImage(tImg, tX * 0.1, tY * 0.1, tWidth * 0.1, tHeigth * 0.1)
         RasterGraphics.DrawImage(tBmp32, tX, tY, tWidth, tHeigth)
 
@@ -339,7 +337,7 @@ Public Class DoubleGraphics
 
         PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
         ' Angles pass unchanged and only the bounding box is scaled.
-        PdfGraphics.DrawPie(brush, x * 0.1, y * 0.1, width * 0.1, height * 0.1, startAngle, sweepAngle)
+        PdfGraphics.DrawPie(New PdfSharp.Drawing.XSolidBrush(PdfSharp.Drawing.XColor.FromArgb(brush.Color.ToArgb())), x * 0.1, y * 0.1, width * 0.1, height * 0.1, startAngle, sweepAngle)
         RasterGraphics.FillPie(brush, x, y, width, height, startAngle, sweepAngle)
 
     End Sub
@@ -347,7 +345,7 @@ Public Class DoubleGraphics
     Friend Sub DrawArcOutline(ByVal brush As Pen, ByVal x As Single, ByVal y As Single, ByVal width As Single, ByVal height As Single, ByVal startAngle As Single, ByVal sweepAngle As Single)
 
         PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
-        Dim thisPen As New Pen(brush.Brush, brush.Width * 0.1)
+        Dim thisPen As New PdfSharp.Drawing.XPen(PdfSharp.Drawing.XColor.FromArgb(brush.Color.ToArgb()), brush.Width * 0.1)
         PdfGraphics.DrawArc(thisPen, x * 0.1, y * 0.1, width * 0.1, height * 0.1, startAngle, sweepAngle)
         RasterGraphics.DrawArc(brush, x, y, width, height, startAngle, sweepAngle)
 
@@ -406,13 +404,21 @@ Public Class DoubleGraphics
         PdfGraphics.DrawRectangle(PdfSharp.Drawing.XBrushes.White, 0, 0, 0.1, 0.1) 'quick fix to make sure transparency is transmitted
         RasterGraphics.DrawImage(tempbmp, xpos, ypos)
         Dim tImg As PdfSharp.Drawing.XImage
-        tImg = tempbmp
+        tImg = PdfSharp.Drawing.XImage.FromStream(PngStream(tempbmp))
         ' The PDF receives the pre-rendered bitmap, so rotated labels appear as images in the PDF,
         ' sized by 0.1 like other images.
         PdfGraphics.DrawImage(tImg, xpos * 0.1, ypos * 0.1, tempbmp.Width * 0.1, tempbmp.Height * 0.1)
 
     End Sub
 
+    ''' <summary>
+    ''' PDFsharp reads a bitmap as PNG from a stream.
+    ''' </summary>
+    Private Shared Function PngStream(ByVal image As Image) As MemoryStream
+        Dim stream As New MemoryStream
+        image.Save(stream, Imaging.ImageFormat.Png)
+        Return stream
+    End Function
 
 End Class
 End Namespace

@@ -39,7 +39,7 @@ Partial Public Class SecondaryOutput
     End Sub
     Private Sub curserTimer_Tick() Handles CaptureTimer.Tick
         If Not IsNothing(GrabbingTask) Then
-            If ApplicationHost.workArea.pnlMap.ContainsFocus Then
+            If ApplicationHost.workArea.LabDesk.ContainsFocus Then
                 GrabbingTask.IsFocused = True
             Else
                 GrabbingTask.IsFocused = False
@@ -149,6 +149,14 @@ Partial Public Class SecondaryOutput
         AutoSizeButton.PerformClick()
         ShowButton.PerformClick()
 
+    End Sub
+
+    ''' <summary>
+    ''' The window's inside and the picture both take width x height.
+    ''' </summary>
+    Friend Sub SetSize(ByVal width As Integer, ByVal height As Integer)
+        Me.ClientSize = New Size(width, height)
+        OutputBox.Size = Me.ClientSize
     End Sub
 End Class
 End Namespace

@@ -12,6 +12,7 @@ Namespace My
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+            Global.PdfSharp.Fonts.GlobalFontSettings.FontResolver = New Global.App.FontResolver
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
