@@ -198,6 +198,19 @@ Partial Friend Class MainForm
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The buttons whose dialog keeps its choices in its own fields.
+    ''' </summary>
+    Private Sub OpenDialog_Click(sender As Object, e As EventArgs) Handles btnTransforRegionset.Click, btnAnnotate.Click, btnPair.Click, btnSortPositions.Click, btnScorePositions.Click, btnPattern.Click
+        Dim dialogs As New Dictionary(Of Object, Func(Of Form)) From {
+            {btnTransforRegionset, Function() New OverlapRegionsForm}, {btnAnnotate, Function() New RegionSetForm},
+            {btnPair, Function() New RegionMappingForm}, {btnSortPositions, Function() New LevelSettingsForm},
+            {btnScorePositions, Function() New LevelSetupForm}, {btnPattern, Function() New PositionSearchForm}}
+        Using dialog As Form = dialogs(sender)()
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
     Private Sub Button34_Click(sender As Object, e As EventArgs) Handles Button34.Click
         Using condense As New EaSeq.CondenseRegions
             condense.ShowDialog(Me)

@@ -46,6 +46,70 @@ Friend Class PositionSearchForm
         AddHandler UpperLimitCheckBox.CheckedChanged, AddressOf UpperLimitCheckBox_CheckedChanged
         AddHandler ShowHintButton.Click, AddressOf ShowHintButton_Click
     End Sub
+    ''' <summary>
+    ''' The value boxes and options fill: _counter1 and _counter2 part A min and max, _counter3 and
+    ''' _counter4 the gap, _counter5 and _counter6 part B, _counter7 and _counter8 the search
+    ''' window, _counter9 the minimum distance, _counter10 the positions to find, _counter11 the
+    ''' upper limit; _flag1 the composed pattern, _flag2 logarithmic values, _flag3 both
+    ''' directions, _flag4 the upper limit in use and _flag5 that OK was pressed.
+    ''' </summary>
+    Private Sub PositionSearchForm_Load(sender As Object, e As EventArgs)
+        Dim preview As New MainPanel With {.Engine = Me}
+        preview.LoadHandler.Invoke(sender, e)
+    End Sub
+
+    Private Sub AddButton_Click(sender As Object, e As EventArgs)
+        Dim count As Integer = If(_chartViews Is Nothing, 0, _chartViews.Length)
+        ReDim Preserve _chartViews(count)
+        _chartViews(count) = New ChartView(Me, count)
+    End Sub
+
+    Private Sub CancelButton_Click(sender As Object, e As EventArgs)
+        Me.Close()
+    End Sub
+
+    Private Sub OkButton_Click(sender As Object, e As EventArgs)
+        Dim boxes() As TextBox = {PartAMinBox, PartAMaxBox, GapMinBox, GapMaxBox, PartBMinBox, PartBMaxBox, SearchWindowMinBox, SearchWindowMaxBox, MinimumDistanceBox, PositionsCountBox, UpperLimitBox}
+        Dim values() As Long = boxes.Select(Function(b) RandomHelpers.ReadNumber(b, 0)).ToArray
+        _counter1 = values(0) : _counter2 = values(1) : _counter3 = values(2) : _counter4 = values(3)
+        _counter5 = values(4) : _counter6 = values(5) : _counter7 = values(6) : _counter8 = values(7)
+        _counter9 = values(8) : _counter10 = values(9) : _counter11 = values(10)
+        _flag1 = ComposedRadio.Checked
+        _flag2 = LogCheckBox.Checked
+        _flag3 = BothDirectionsCheckBox.Checked
+        _flag4 = UpperLimitCheckBox.Checked
+        _flag5 = True
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' A box left with no whole number of 0 or more falls back to 0; in each min and max pair the
+    ''' other box follows the one just left, so min never passes max.
+    ''' </summary>
+    Private Sub ValueBox_Leave(sender As Object, e As EventArgs)
+        Dim box As TextBox = DirectCast(sender, TextBox)
+        Dim value As Long = RandomHelpers.ReadNumber(box, 0)
+        For Each pair() As TextBox In {({PartAMinBox, PartAMaxBox}), ({GapMinBox, GapMaxBox}), ({PartBMinBox, PartBMaxBox}), ({SearchWindowMinBox, SearchWindowMaxBox})}
+            If Val(pair(0).Text) > Val(pair(1).Text) Then
+                If box Is pair(0) Then pair(1).Text = CStr(value) Else pair(0).Text = CStr(value)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The composed pattern adds part B and the gap before it.
+    ''' </summary>
+    Private Sub ModeRadio_CheckedChanged(sender As Object, e As EventArgs)
+        SectionPanel3.Visible = ComposedRadio.Checked
+    End Sub
+
+    Private Sub UpperLimitCheckBox_CheckedChanged(sender As Object, e As EventArgs)
+        UpperLimitBox.Enabled = UpperLimitCheckBox.Checked
+    End Sub
+
+    Private Sub ShowHintButton_Click(sender As Object, e As EventArgs)
+        RandomHelpers.hint(5, True)
+    End Sub
 End Class
 
 Partial Friend Class ChartView
@@ -70,4 +134,54 @@ Partial Friend Class ChartView
     Friend _chartMouseHandler As New MouseEventHandler(AddressOf Chart_Click)
     Friend _clickHandler As New EventHandler(AddressOf Chart_Click)
     Friend _changeHandler As New EventHandler(AddressOf Selection_Changed)
+
+    ''' <summary>
+    ''' A row of the form's chart list: region set, parameter, the chart and a button that takes
+    ''' the chart into the search or out of it.
+    ''' </summary>
+    Friend Sub New(ByVal owner As PositionSearchForm, ByVal index As Long)
+        _owner = owner
+        _index = index
+        Dim y As Integer = CInt(index) * 28 + 3
+        _titleLabel.SetBounds(3, y + 3, 50, 15)
+        _titleLabel.Text = "Chart " & index + 1
+        _firstCombo.SetBounds(55, y, 110, 21)
+        _secondCombo.SetBounds(170, y, 80, 21)
+        _firstCombo.DropDownStyle = ComboBoxStyle.DropDownList
+        _secondCombo.DropDownStyle = ComboBoxStyle.DropDownList
+        _chartBox.SetBounds(255, y, 30, 21)
+        _chartBox.BackColor = Color.LightGray
+        _thumbnailBox.SetBounds(290, y, 21, 21)
+        _actionButton.SetBounds(315, y, 30, 21)
+        _actionButton.Text = "In"
+        _valueLabel.SetBounds(170, y + 22, 80, 0)
+        RandomHelpers.ListFrom(ApplicationHost.MainForm.RsetView, _firstCombo)
+        Selection_Changed(_firstCombo, EventArgs.Empty)
+        AddHandler _firstCombo.SelectedIndexChanged, _changeHandler
+        AddHandler _secondCombo.SelectedIndexChanged, _changeHandler
+        AddHandler _chartBox.MouseClick, _chartMouseHandler
+        AddHandler _actionButton.Click, _clickHandler
+        owner.SectionPanel9.Controls.AddRange({_titleLabel, _firstCombo, _secondCombo, _chartBox, _thumbnailBox, _actionButton, _valueLabel})
+    End Sub
+
+    ''' <summary>
+    ''' A click on the chart or on its button takes the chart into the search, or out again.
+    ''' </summary>
+    Friend Sub Chart_Click(sender As Object, e As EventArgs)
+        _active = Not _active
+        _chartBox.BackColor = If(_active, Color.SteelBlue, Color.LightGray)
+        _actionButton.Text = If(_active, "Out", "In")
+    End Sub
+
+    ''' <summary>
+    ''' A new region set lists its parameters.
+    ''' </summary>
+    Friend Sub Selection_Changed(sender As Object, e As EventArgs)
+        If sender Is _firstCombo Then
+            _secondCombo.Items.Clear()
+            _secondCombo.Items.AddRange(RandomHelpers.ParameterTitles(_firstCombo.SelectedIndex))
+            If _secondCombo.Items.Count > 0 Then _secondCombo.SelectedIndex = _secondCombo.Items.Count - 1
+        End If
+        _valueLabel.Text = _secondCombo.Text
+    End Sub
 End Class

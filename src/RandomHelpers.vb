@@ -161,4 +161,33 @@ Module RandomHelpers
             If child.Visible Then DrawControl(child, target, x + child.Left, y + child.Top)
         Next
     End Sub
+    ''' <summary>
+    ''' Fills a list or combo box with the names of one of the main window's lists and selects the
+    ''' row that is current there.
+    ''' </summary>
+    Sub ListFrom(ByVal view As DataGridView, ByVal box As Object)
+        For Each row As DataGridViewRow In view.Rows
+            box.Items.Add(row.Cells(0).Value)
+        Next
+        If box.Items.Count > 0 Then box.SelectedIndex = If(view.CurrentCell Is Nothing, 0, view.CurrentCellAddress.Y)
+    End Sub
+
+    ''' <summary>
+    ''' The titles of the parameters of the region set on a row of the main window's list.
+    ''' </summary>
+    Function ParameterTitles(ByVal row As Long) As String()
+        Dim index As Long = MapIndex(row)
+        If index < 0 Then Return New String() {}
+        Return AppState.RegionSets(CInt(index))._records.Take(AppState.RegionSets(CInt(index))._rowIndex).Select(Function(r) r._title).ToArray
+    End Function
+
+    ''' <summary>
+    ''' The whole number of 0 or more in a value box, or fallback when it holds none.
+    ''' </summary>
+    Function ReadNumber(ByVal box As TextBox, ByVal fallback As Long) As Long
+        Dim value As Long
+        If Not Long.TryParse(box.Text, value) OrElse value < 0 Then value = fallback
+        box.Text = CStr(value)
+        Return value
+    End Function
 End Module

@@ -1,13 +1,13 @@
 Imports App
 
 Public Class RegionSetTests
-    Private Shared Function LoadRegions(ByVal name As String, ByVal ParamArray answers() As Action(Of Form)) As WorkerState2
+    Friend Shared Function LoadRegions(ByVal name As String, ByVal ParamArray answers() As Action(Of Form)) As WorkerState2
         Dim before = AppState.RegionSetCount
         Desk.Answer(Sub() Desk.Main.btnLoadRegions.PerformClick(), {Desk.PickFile(Desk.DataFile(name))}.Concat(answers).ToArray)
         Return If(AppState.RegionSetCount > before, AppState.RegionSets(before), Nothing)
     End Function
 
-    Private Shared Sub SelectRow(ByVal regions As WorkerState2)
+    Friend Shared Sub SelectRow(ByVal regions As WorkerState2)
         Dim row = Enumerable.Range(0, Desk.Main.RsetView.Rows.Count).First(Function(r) AppState.RegionSets(CInt(RandomHelpers.MapIndex(r))) Is regions)
         Desk.Main.RsetView.CurrentCell = Desk.Main.RsetView.Rows(row).Cells(0)
     End Sub
