@@ -38,4 +38,33 @@ Partial Friend Class AnalysisSettingsForm
         AddHandler Load, AddressOf AnalysisSettingsForm_Load
     End Sub
 
+    ''' <summary>
+    ''' Lists the region sets and datasets; the boxes show the fields' values.
+    ''' </summary>
+    Private Sub AnalysisSettingsForm_Load(sender As Object, e As EventArgs)
+        RandomHelpers.ListFrom(ApplicationHost.MainForm.RsetView, RsetCombo)
+        RandomHelpers.ListFrom(ApplicationHost.MainForm.DsetView, DatasetListBox)
+        For Each box As ComboBox In {StartPositionCombo, EndPositionCombo}
+            box.Items.AddRange({"Region start", "Region center", "Region end"})
+        Next
+        For Each box As ComboBox In {StartModeCombo, EndModeCombo}
+            box.Items.AddRange({"Upstream", "Downstream"})
+        Next
+        NormalizationCombo.Items.AddRange({"None", "Per dataset", "Per region"})
+        StartPositionCombo.SelectedIndex = StartPos
+        EndPositionCombo.SelectedIndex = EndPos
+        StartModeCombo.SelectedIndex = StartMode
+        EndModeCombo.SelectedIndex = EndMode
+        NormalizationCombo.SelectedIndex = Normalization
+        StartOffsetTextBox.Text = CStr(StartOffset)
+        EndOffsetTextBox.Text = CStr(EndOffset)
+        NbinsTextBox.Text = CStr(Nbins)
+        KTextBox.Text = CStr(K)
+        GravityTextBox.Text = CStr(Gravity)
+        MinimumSizeTextBox.Text = CStr(MinSize)
+        MaximumSizeTextBox.Text = CStr(MaxSize)
+        LogCheckBox.Checked = UseLog
+        SelectCheckBox.Checked = UseSelection
+    End Sub
+
 End Class

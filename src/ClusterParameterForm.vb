@@ -26,4 +26,18 @@ Partial Friend Class ClusterParameterForm
         AddHandler Load, AddressOf ClusterParameterForm_Load
     End Sub
 
+    ''' <summary>
+    ''' Lists the region sets and the current set's parameters; the boxes show the fields' values.
+    ''' </summary>
+    Private Sub ClusterParameterForm_Load(sender As Object, e As EventArgs)
+        RandomHelpers.ListFrom(ApplicationHost.MainForm.RsetView, ParamRsetSelector)
+        ParamValuesListBox.Items.AddRange(RandomHelpers.ParameterTitles(ParamRsetSelector.SelectedIndex))
+        ParamNormalizationSelector.Items.AddRange({"None", "Per parameter"})
+        ParamNormalizationSelector.SelectedIndex = 0
+        ParamKValueTextBox.Text = CStr(ParamK)
+        ParamLogCheckBox.Checked = LogEnabled
+        ParamSelectOption.Checked = SelectEnabled
+        ParamMakePlotsOption.Checked = PlotsEnabled
+    End Sub
+
 End Class

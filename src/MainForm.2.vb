@@ -201,13 +201,42 @@ Partial Friend Class MainForm
     ''' <summary>
     ''' The buttons whose dialog keeps its choices in its own fields.
     ''' </summary>
-    Private Sub OpenDialog_Click(sender As Object, e As EventArgs) Handles btnTransforRegionset.Click, btnAnnotate.Click, btnPair.Click, btnSortPositions.Click, btnScorePositions.Click, btnPattern.Click
+    Private Sub OpenDialog_Click(sender As Object, e As EventArgs) Handles btnTransforRegionset.Click, btnAnnotate.Click, btnPair.Click, btnSortPositions.Click, btnScorePositions.Click, btnPattern.Click,
+            btnTransformDataset.Click, btnGeneOverlap.Click, btnCluster.Click, btnClusterParameters.Click, btnFeedback.Click
         Dim dialogs As New Dictionary(Of Object, Func(Of Form)) From {
             {btnTransforRegionset, Function() New OverlapRegionsForm}, {btnAnnotate, Function() New RegionSetForm},
             {btnPair, Function() New RegionMappingForm}, {btnSortPositions, Function() New LevelSettingsForm},
-            {btnScorePositions, Function() New LevelSetupForm}, {btnPattern, Function() New PositionSearchForm}}
+            {btnScorePositions, Function() New LevelSetupForm}, {btnPattern, Function() New PositionSearchForm},
+            {btnTransformDataset, Function() New DatasetSampleForm}, {btnGeneOverlap, Function() New GenesetSelectForm},
+            {btnCluster, Function() New AnalysisSettingsForm}, {btnClusterParameters, Function() New ClusterParameterForm},
+            {btnFeedback, Function() New SubmitForm}}
         Using dialog As Form = dialogs(sender)()
             dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub btnMasterSettings_Click(sender As Object, e As EventArgs) Handles btnMasterSettings.Click
+        Using settings As New SettingsDialog
+            settings.ListDatasets()
+            settings.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub btnAbout_Click(sender As Object, e As EventArgs) Handles btnAbout.Click
+        Using about As New SimpleDialogForm With {.Config = Me}
+            about.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The names of the current gene set, which take the new names given.
+    ''' </summary>
+    Private Sub Button36_Click(sender As Object, e As EventArgs) Handles Button36.Click
+        If gsetView.CurrentCell Is Nothing Then Exit Sub
+        Dim genes As WorkerState = AppState.GeneSets(gsetView.CurrentCellAddress.Y)
+        Using names As New PreviousNamesForm With {.OriginalNames = genes.genesInGroup, .CurrentName = genes.Title}
+            names.ShowDialog(Me)
+            If names.HasChanges Then genes.genesInGroup = names.NewNames
         End Using
     End Sub
 

@@ -48,4 +48,74 @@ Partial Friend Class SettingsDialog
         AddHandler PreviewBox.MouseMove, AddressOf PreviewBox_MouseMove
     End Sub
 
+    ''' <summary>
+    ''' The items are the datasets, drawn as bars of their read counts side by side: XValues,
+    ''' YValues, WidthSteps and HeightSteps place each bar, Flags marks the chosen ones.
+    ''' </summary>
+    Friend Sub ListDatasets()
+        Count = AppState.nrVseries
+        ReDim Flags(Count - 1), XValues(Count - 1), YValues(Count - 1), WidthSteps(Count - 1), HeightSteps(Count - 1)
+        Dim most As Long = 1
+        For i As Integer = 0 To Count - 1
+            most = Math.Max(most, AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(i))).Reads.ReadsTotal)
+        Next
+        For i As Integer = 0 To Count - 1
+            WidthSteps(i) = PreviewBox.Width \ Math.Max(Count, 1)
+            XValues(i) = i * WidthSteps(i)
+            HeightSteps(i) = CInt(AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(i))).Reads.ReadsTotal * (PreviewBox.Height - 10) / most)
+            YValues(i) = PreviewBox.Height - HeightSteps(i)
+        Next
+        DrawBars()
+    End Sub
+
+    Private Sub DrawBars()
+        barChartBitmap = New Bitmap(PreviewBox.Width, PreviewBox.Height)
+        barChartGraphics = Graphics.FromImage(barChartBitmap)
+        For i As Integer = 0 To Count - 1
+            barChartGraphics.FillRectangle(If(Flags(i), Brushes.SteelBlue, Brushes.LightGray), XValues(i) + 1, YValues(i), WidthSteps(i) - 2, HeightSteps(i))
+        Next
+        PreviewBox.Image = barChartBitmap
+    End Sub
+
+    ''' <summary>
+    ''' The item under the pointer, or -1.
+    ''' </summary>
+    Private Function ItemAt(ByVal x As Integer) As Integer
+        For i As Integer = 0 To Count - 1
+            If x >= XValues(i) AndAlso x < XValues(i) + WidthSteps(i) Then Return i
+        Next
+        Return -1
+    End Function
+
+    Private Sub SelectAllCheckBox_CheckedChanged(sender As Object, e As EventArgs)
+        For i As Integer = 0 To Count - 1
+            Flags(i) = SelectAllCheckBox.Checked
+        Next
+        DrawBars()
+    End Sub
+
+    Private Sub CancelButton_Click(sender As Object, e As EventArgs)
+        Me.Close()
+    End Sub
+
+    Private Sub OkButton_Click(sender As Object, e As EventArgs)
+        IsChanged = True
+        Me.Close()
+    End Sub
+
+    Private Sub PreviewBox_MouseClick(sender As Object, e As MouseEventArgs)
+        Selection = ItemAt(e.X)
+        If Selection < 0 Then Exit Sub
+        Flags(Selection) = Not Flags(Selection)
+        DrawBars()
+    End Sub
+
+    Private Sub PreviewBox_MouseMove(sender As Object, e As MouseEventArgs)
+        Dim i As Integer = ItemAt(e.X)
+        If i < 0 Then Exit Sub
+        Dim dataset As DatasetInfo = AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(i)))
+        UpperTagLabel.Text = dataset.Name
+        LowerTagLabel.Text = dataset.Reads.ReadsTotal & " reads"
+    End Sub
+
 End Class

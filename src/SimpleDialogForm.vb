@@ -8,4 +8,8 @@ Partial Class SimpleDialogForm
         InitializeComponent()
         AddHandler Button1.Click, AddressOf Button1_Click
     End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs)
+        Me.Close()
+    End Sub
 End Class

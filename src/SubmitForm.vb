@@ -22,4 +22,9 @@ Partial Class SubmitForm
     Dim submissionResults As SearchSettings
     Dim submissionThread As System.Threading.Thread
 
+    Private Sub SubmitForm_Load(sender As Object, e As EventArgs)
+        TopicComboBox.Items.AddRange({"Question", "Problem", "Suggestion"})
+        TopicComboBox.SelectedIndex = 0
+    End Sub
+
 End Class

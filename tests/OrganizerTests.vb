@@ -38,7 +38,7 @@ Public Class OrganizerTests
                End Sub
     End Function
 
-    Private Shared Sub TwoDatasets()
+    Friend Shared Sub TwoDatasets()
         Do While AppState.nrVseries < 2
             BamImportTests.Load(Desk.DataFile("reads.bam"), BamImportTests.Accept(False))
         Loop

@@ -5,7 +5,7 @@ Public Class RegionDialogTests
     ''' <summary>
     ''' Two region sets and a gene set, with the second region set current in the main window.
     ''' </summary>
-    Private Shared Function Prepare() As WorkerState2
+    Friend Shared Function Prepare() As WorkerState2
         Do While Desk.Main.RsetView.Rows.Count < 2
             RegionSetTests.LoadRegions("regions.txt")
         Loop
@@ -15,7 +15,7 @@ Public Class RegionDialogTests
         Return current
     End Function
 
-    Private Shared Function Open(Of T As Form)(ByVal button As Button, ByVal answer As Action(Of T)) As T
+    Friend Shared Function Open(Of T As Form)(ByVal button As Button, ByVal answer As Action(Of T)) As T
         Dim dialog As T = Nothing
         Desk.Answer(Sub() button.PerformClick(), Sub(f)
                                                      dialog = DirectCast(f, T)
