@@ -39,7 +39,7 @@ Public Class DatasetDialogTests
             End Sub)
         RegionDialogTests.Open(Of AnalysisSettingsForm)(Desk.Main.btnCluster,
             Sub(f)
-                Assert.Equal(1, f.RsetCombo.SelectedIndex)
+                Assert.Equal(Desk.Main.RsetView.CurrentCellAddress.Y, f.RsetCombo.SelectedIndex)
                 Assert.Equal(AppState.nrVseries, f.DatasetListBox.Items.Count)
                 f.OkButton.PerformClick()
             End Sub)

@@ -30,19 +30,26 @@ Friend Module Desk
 
     ''' <summary>
     ''' Runs click and answers the windows it opens, in order: each answer gets the next new
-    ''' window. A window left over is closed and fails the test, so no test waits on a modal box.
+    ''' window. A window left over, or one whose answer fails, is closed and fails the test, so no
+    ''' test waits on a modal box.
     ''' </summary>
     Friend Sub Answer(ByVal click As Action, ByVal ParamArray answers() As Action(Of Form))
         Dim pending As New Queue(Of Action(Of Form))(answers)
         Assert.NotNull(Main)
         Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim unexpected As String = Nothing
+        Dim failure As Exception = Nothing
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
                                        If f.Visible AndAlso seen.Add(f) Then
                                            If pending.Count > 0 Then
-                                               pending.Dequeue()(f)
+                                               Try
+                                                   pending.Dequeue()(f)
+                                               Catch ex As Exception
+                                                   failure = ex
+                                                   f.Close()
+                                               End Try
                                            Else
                                                unexpected = f.GetType.Name
                                                f.Close()
@@ -56,6 +63,7 @@ Friend Module Desk
         Finally
             timer.Dispose()
         End Try
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         Assert.Null(unexpected)
         Assert.Empty(pending)
     End Sub

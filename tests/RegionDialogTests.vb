@@ -3,14 +3,12 @@ Imports App
 
 Public Class RegionDialogTests
     ''' <summary>
-    ''' Two region sets and a gene set, with the second region set current in the main window.
+    ''' A new region set, current in the main window, beside another one and a gene set.
     ''' </summary>
     Friend Shared Function Prepare() As WorkerState2
-        Do While Desk.Main.RsetView.Rows.Count < 2
-            RegionSetTests.LoadRegions("regions.txt")
-        Loop
+        Dim current = RegionSetTests.LoadRegions("regions.txt")
+        If Desk.Main.RsetView.Rows.Count < 2 Then RegionSetTests.LoadRegions("regions.txt")
         If AppState.GeneSets.Count = 0 Then Desk.Answer(Sub() Desk.Main.btnImportGeneset.PerformClick(), Desk.PickFile(Desk.DataFile("genes.txt")))
-        Dim current = AppState.RegionSets(CInt(RandomHelpers.MapIndex(1)))
         RegionSetTests.SelectRow(current)
         Return current
     End Function
@@ -33,7 +31,7 @@ Public Class RegionDialogTests
         Dim current = Prepare()
         Dim overlap = Open(Of OverlapRegionsForm)(Desk.Main.btnTransforRegionset,
             Sub(f)
-                Assert.Equal(1, f._cmbSource2.SelectedIndex)
+                Assert.Equal(Desk.Main.RsetView.CurrentCellAddress.Y, f._cmbSource2.SelectedIndex)
                 Assert.False(f._txtDivisionSize2.Enabled)
                 f._rbtDivide2.Checked = True
                 Assert.True(f._txtDivisionSize2.Enabled)
@@ -87,7 +85,7 @@ Public Class RegionDialogTests
         Assert.True(pair.IsSelected)
         Assert.Equal({True, True, True, True, True}, pair.SelectedParams)
         Assert.Equal(pair.SourceIndex, pair.TargetIndex)
-        Assert.Equal(CInt(RandomHelpers.MapIndex(1)), pair.SourceIndex)
+        Assert.Equal(Array.IndexOf(AppState.RegionSets, current), pair.SourceIndex)
     End Sub
 
     <Fact>
@@ -134,7 +132,7 @@ Public Class RegionDialogTests
                 Assert.Equal("0", f.GapMinBox.Text)
                 f.AddButton.PerformClick()
                 f.AddButton.PerformClick()
-                Assert.Equal("Counts", f._chartViews(1)._secondCombo.Text)
+                Assert.Equal(RandomHelpers.ParameterTitles(f._chartViews(1)._firstCombo.SelectedIndex).Last, f._chartViews(1)._secondCombo.Text)
                 f._chartViews(1)._actionButton.PerformClick()
                 Assert.Equal(Color.SteelBlue, f._chartViews(1)._chartBox.BackColor)
                 f.UpperLimitCheckBox.Checked = True
