@@ -86,4 +86,60 @@ Friend Class ChartCanvas
         ' IsReady is set last, after the bitmap and its graphics exist.
         IsReady = True
     End Sub
+
+    ''' <summary>
+    ''' The rows shown, in order: those that pass Filter.
+    ''' </summary>
+    Friend Shown As New List(Of Integer)
+    Friend HoverRow As Integer = -1
+
+    Friend ReadOnly Property RowHeight As Integer
+        Get
+            Return RegularFont.Height + CInt(LabelPadding)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Shows the rows holding every word of IncludeText and none of ExcludeText, in any case.
+    ''' </summary>
+    Friend Sub Filter()
+        Dim include() As String = LCase(IncludeText & "").Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+        Dim exclude() As String = LCase(ExcludeText & "").Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+        Shown = Enumerable.Range(0, Rows.Length).Where(Function(i) include.All(Function(w) LCase(Join(Rows(i))).Contains(w)) AndAlso Not exclude.Any(Function(w) LCase(Join(Rows(i))).Contains(w))).ToList
+        Total = Rows.Length
+        Count = Shown.Count
+        Offset = 0
+        ScrollBarVertical.Maximum = CInt(Math.Max(0, Count - 1))
+        ScrollBarVertical.Value = 0
+        Draw()
+    End Sub
+
+    Friend Sub Draw()
+        ChartGraphics.Clear(BackgroundColor)
+        For r As Integer = 0 To ChartBox.Height \ RowHeight
+            If Offset + r >= Shown.Count Then Exit For
+            Dim i As Integer = Shown(CInt(Offset) + r), y As Integer = r * RowHeight
+            If RowSelected(i) Then
+                ChartGraphics.FillRectangle(New SolidBrush(HighlightColor), 0, y, ChartBitmap.Width, RowHeight)
+            ElseIf i = HoverRow Then
+                ChartGraphics.FillRectangle(New SolidBrush(GridColor), 0, y, ChartBitmap.Width, RowHeight)
+            End If
+            Dim x As Long = -Position
+            For c As Integer = 0 To Rows(i).Length - 1
+                ChartGraphics.DrawString(Rows(i)(c), If(c = 0, BoldFont, RegularFont), New SolidBrush(If(RowSelected(i), LightColor, TextColor)), x + 4, y + CInt(LabelPadding) \ 2)
+                x += ColumnWidths(Math.Min(c, ColumnWidths.Length - 1))
+            Next
+            ChartGraphics.DrawLine(New Pen(GridColor), 0, y + RowHeight - 1, ChartBitmap.Width, y + RowHeight - 1)
+        Next
+        ChartBox.Image = ChartBitmap
+        ChartBox.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' The row drawn at height y, or -1.
+    ''' </summary>
+    Friend Function RowAt(ByVal y As Integer) As Integer
+        Dim n As Long = Offset + y \ RowHeight
+        Return If(y >= 0 AndAlso n < Shown.Count, Shown(CInt(n)), -1)
+    End Function
 End Class

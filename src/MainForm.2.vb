@@ -202,14 +202,14 @@ Partial Friend Class MainForm
     ''' The buttons whose dialog keeps its choices in its own fields.
     ''' </summary>
     Private Sub OpenDialog_Click(sender As Object, e As EventArgs) Handles btnTransforRegionset.Click, btnAnnotate.Click, btnPair.Click, btnSortPositions.Click, btnScorePositions.Click, btnPattern.Click,
-            btnTransformDataset.Click, btnGeneOverlap.Click, btnCluster.Click, btnClusterParameters.Click, btnFeedback.Click
+            btnTransformDataset.Click, btnGeneOverlap.Click, btnCluster.Click, btnClusterParameters.Click, btnFeedback.Click, Button38.Click
         Dim dialogs As New Dictionary(Of Object, Func(Of Form)) From {
             {btnTransforRegionset, Function() New OverlapRegionsForm}, {btnAnnotate, Function() New RegionSetForm},
             {btnPair, Function() New RegionMappingForm}, {btnSortPositions, Function() New LevelSettingsForm},
             {btnScorePositions, Function() New LevelSetupForm}, {btnPattern, Function() New PositionSearchForm},
             {btnTransformDataset, Function() New DatasetSampleForm}, {btnGeneOverlap, Function() New GenesetSelectForm},
             {btnCluster, Function() New AnalysisSettingsForm}, {btnClusterParameters, Function() New ClusterParameterForm},
-            {btnFeedback, Function() New SubmitForm}}
+            {btnFeedback, Function() New SubmitForm}, {Button38, Function() New DatasetBrowserForm}}
         Using dialog As Form = dialogs(sender)()
             dialog.ShowDialog(Me)
         End Using

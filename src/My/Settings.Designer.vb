@@ -26,6 +26,22 @@ Namespace My
 #End If
 #End Region
 
+        ''' <summary>
+        ''' The catalog of the public repository of datasets. The default is the stand-in catalog
+        ''' of stubs/, found from the program's folder.
+        ''' </summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("../../../../stubs/catalog/catalog.tsv")> _
+        Public Property DatasetCatalog() As String
+            Get
+                Return CType(Me("DatasetCatalog"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DatasetCatalog") = value
+            End Set
+        End Property
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
 
