@@ -24,6 +24,10 @@ Partial Friend Class MainForm
     ''' Declared with upper bound 44, so the array holds 45 buttons, indices 0 to 44.
     ''' </summary>
     Private _figureButtons(44) As System.Windows.Forms.Button
+    ''' <summary>
+    ''' Sends and fetches the messages of the messages panel.
+    ''' </summary>
+    Friend Transfer As New TransferController
 
     Public Sub New()
         InitializeComponent()
@@ -202,14 +206,15 @@ Partial Friend Class MainForm
     ''' The buttons whose dialog keeps its choices in its own fields.
     ''' </summary>
     Private Sub OpenDialog_Click(sender As Object, e As EventArgs) Handles btnTransforRegionset.Click, btnAnnotate.Click, btnPair.Click, btnSortPositions.Click, btnScorePositions.Click, btnPattern.Click,
-            btnTransformDataset.Click, btnGeneOverlap.Click, btnCluster.Click, btnClusterParameters.Click, btnFeedback.Click, Button38.Click
+            btnTransformDataset.Click, btnGeneOverlap.Click, btnCluster.Click, btnClusterParameters.Click, btnFeedback.Click, Button38.Click, Button37.Click
         Dim dialogs As New Dictionary(Of Object, Func(Of Form)) From {
             {btnTransforRegionset, Function() New OverlapRegionsForm}, {btnAnnotate, Function() New RegionSetForm},
             {btnPair, Function() New RegionMappingForm}, {btnSortPositions, Function() New LevelSettingsForm},
             {btnScorePositions, Function() New LevelSetupForm}, {btnPattern, Function() New PositionSearchForm},
             {btnTransformDataset, Function() New DatasetSampleForm}, {btnGeneOverlap, Function() New GenesetSelectForm},
             {btnCluster, Function() New AnalysisSettingsForm}, {btnClusterParameters, Function() New ClusterParameterForm},
-            {btnFeedback, Function() New SubmitForm}, {Button38, Function() New DatasetBrowserForm}}
+            {btnFeedback, Function() New SubmitForm}, {Button38, Function() New DatasetBrowserForm},
+            {Button37, Function() New RegistrationForm}}
         Using dialog As Form = dialogs(sender)()
             dialog.ShowDialog(Me)
         End Using
@@ -247,10 +252,20 @@ Partial Friend Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Lists a region set once its computation is done.
+    ''' Lists a region set once its computation is done, and new messages.
     ''' </summary>
     Private Sub MainTimer_Tick(sender As Object, e As EventArgs) Handles MainTimer.Tick
         If RandomHelpers.MapIndex(RsetView.Rows.Count) > -1 Then RefreshLists()
+        If Transfer.IsDirty Then
+            Transfer.IsDirty = False
+            rtbSqueaks.Text = String.Join(vbLf, Enumerable.Range(0, CInt(Transfer.Total)).Select(Function(i) Transfer.Timestamps(i).ToString("g") & " " & Transfer.Names(i) & ": " & Transfer.Messages(i)))
+        End If
+    End Sub
+
+    Private Sub btnSendSqueak_Click(sender As Object, e As EventArgs) Handles btnSendSqueak.Click
+        If txtWriteSqueak.Text.Trim = "" Then Exit Sub
+        Transfer.Send(txtWriteSqueak.Text)
+        txtWriteSqueak.Clear()
     End Sub
     ''' <summary>
     ''' Handles clauses follow the WithEvents field, so assigning a different control to one of

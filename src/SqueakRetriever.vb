@@ -5,4 +5,13 @@ Friend Class SqueakRetriever
     Friend Rows()() As String
     Friend Index As Long
     Friend IsComplete As Boolean
+
+    ''' <summary>
+    ''' Reads the message server's rows; Index is how many there are.
+    ''' </summary>
+    Friend Sub Fetch()
+        Rows = MessageServer.Rows
+        Index = Rows.Length
+        IsComplete = True
+    End Sub
 End Class

@@ -80,4 +80,73 @@ Partial Friend Class TransferController
         AddHandler SentTimer.Tick, AddressOf SentTimer_Tick
         AddHandler ReceiveTimer.Tick, AddressOf ReceiveTimer_Tick
     End Sub
+
+    ''' <summary>
+    ''' Sends a message through Sender on SendThread; SentTimer records it when it is done.
+    ''' </summary>
+    Friend Sub Send(ByVal text As String)
+        Sender.Message = text
+        Sender.IsDone = False
+        IsSending = True
+        Clock.Restart()
+        SendThread = New System.Threading.Thread(AddressOf Sender.Send)
+        SendThread.Start()
+        SentTimer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Fetches the messages through Retriever on ReceiveThread; ReceiveTimer takes them in.
+    ''' </summary>
+    Friend Sub Fetch()
+        If IsReceiving Then Exit Sub
+        IsReceiving = True
+        Retriever.IsComplete = False
+        ReceiveThread = New System.Threading.Thread(AddressOf Retriever.Fetch)
+        ReceiveThread.Start()
+        ReceiveTimer.Start()
+    End Sub
+
+    Private Sub CheckTimer_Tick(sender As Object, e As EventArgs)
+        ElapsedSeconds += 1
+        If ElapsedSeconds Mod Interval = 0 Then Fetch()
+    End Sub
+
+    ''' <summary>
+    ''' Records a finished send, then fetches so that it shows.
+    ''' </summary>
+    Private Sub SentTimer_Tick(sender As Object, e As EventArgs)
+        If Not Me.Sender.IsDone Then Exit Sub
+        SentTimer.Stop()
+        Dim slot As Integer = CInt(SentCount Mod (MaxItems + 1))
+        SendTimes(slot) = Now.Ticks
+        Latency(slot) = Clock.ElapsedMilliseconds
+        SentFlags(slot) = True
+        SentCount += 1
+        IsSending = False
+        Fetch()
+    End Sub
+
+    ''' <summary>
+    ''' Takes in the rows past LastSequence, keeping the last MaxItems messages.
+    ''' </summary>
+    Private Sub ReceiveTimer_Tick(sender As Object, e As EventArgs)
+        If Not Retriever.IsComplete Then Exit Sub
+        ReceiveTimer.Stop()
+        IsReceiving = False
+        If Messages Is Nothing Then ReDim Messages(CInt(MaxItems))
+        For Each row() As String In Retriever.Rows.Where(Function(r) CLng(r(0)) > LastSequence)
+            If Total = MaxItems Then
+                Array.Copy(Names, 1, Names, 0, MaxItems)
+                Array.Copy(Messages, 1, Messages, 0, MaxItems)
+                Array.Copy(Timestamps, 1, Timestamps, 0, MaxItems)
+                Total -= 1
+            End If
+            Names(CInt(Total)) = row(1)
+            Timestamps(CInt(Total)) = Date.Parse(row(2), Nothing, Globalization.DateTimeStyles.RoundtripKind)
+            Messages(CInt(Total)) = row(3)
+            Total += 1
+            LastSequence = CLng(row(0))
+            IsDirty = True
+        Next
+    End Sub
 End Class

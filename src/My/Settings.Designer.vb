@@ -42,6 +42,36 @@ Namespace My
             End Set
         End Property
 
+        ''' <summary>
+        ''' The folder of the registration service's stand-in, relative to the temporary folder.
+        ''' </summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("registrations")> _
+        Public Property RegistrationService() As String
+            Get
+                Return CType(Me("RegistrationService"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("RegistrationService") = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' The folder of the message server's stand-in, relative to the temporary folder.
+        ''' </summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("messages")> _
+        Public Property MessageServer() As String
+            Get
+                Return CType(Me("MessageServer"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("MessageServer") = value
+            End Set
+        End Property
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
 
