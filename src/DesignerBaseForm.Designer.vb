@@ -19,4 +19,19 @@ Partial Class DesignerBaseForm
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'DesignerBaseForm
+        '
+        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.Name = "DesignerBaseForm"
+        Me.ResumeLayout(False)
+
+    End Sub
+
 End Class

@@ -206,7 +206,9 @@ Partial Friend Class MainForm
     ''' The buttons whose dialog keeps its choices in its own fields.
     ''' </summary>
     Private Sub OpenDialog_Click(sender As Object, e As EventArgs) Handles btnTransforRegionset.Click, btnAnnotate.Click, btnPair.Click, btnSortPositions.Click, btnScorePositions.Click, btnPattern.Click,
-            btnTransformDataset.Click, btnGeneOverlap.Click, btnCluster.Click, btnClusterParameters.Click, btnFeedback.Click, Button38.Click, Button37.Click
+            btnTransformDataset.Click, btnGeneOverlap.Click, btnCluster.Click, btnClusterParameters.Click, btnFeedback.Click, Button38.Click, Button37.Click,
+            btnPeakFind.Click, btnGatePositions.Click, btnQuantify.Click, btnNormalize.Click, btnMatchedControls.Click, btnCalculatePositions.Click, btnRandomize.Click,
+            btnExtractRegionsFromAnnotation.Click, Button39.Click, btnExportDataset.Click, btnCooccurence.Click, btnWizard.Click, Button40.Click, Button41.Click
         Dim dialogs As New Dictionary(Of Object, Func(Of Form)) From {
             {btnTransforRegionset, Function() New OverlapRegionsForm}, {btnAnnotate, Function() New RegionSetForm},
             {btnPair, Function() New RegionMappingForm}, {btnSortPositions, Function() New LevelSettingsForm},
@@ -214,7 +216,13 @@ Partial Friend Class MainForm
             {btnTransformDataset, Function() New DatasetSampleForm}, {btnGeneOverlap, Function() New GenesetSelectForm},
             {btnCluster, Function() New AnalysisSettingsForm}, {btnClusterParameters, Function() New ClusterParameterForm},
             {btnFeedback, Function() New SubmitForm}, {Button38, Function() New DatasetBrowserForm},
-            {Button37, Function() New RegistrationForm}}
+            {Button37, Function() New RegistrationForm}, {btnPeakFind, Function() New PeakAnalysisForm},
+            {btnGatePositions, Function() New DistributionFitForm}, {btnQuantify, Function() New ExampleOptionsForm},
+            {btnNormalize, Function() New RegressionOptionsForm}, {btnMatchedControls, Function() New DeviationForm},
+            {btnCalculatePositions, Function() New CalculatorForm}, {btnRandomize, Function() New RandomizeOptionsForm},
+            {btnExtractRegionsFromAnnotation, Function() New RangeOptionsDialog}, {Button39, Function() New FindReplaceForm},
+            {btnExportDataset, Function() New ExportOptionsDialog}, {btnCooccurence, Function() New RegionSearchForm},
+            {btnWizard, Function() New GenomeWizardForm}, {Button40, Function() New PasswordForm}, {Button41, Function() New AnalysisRunForm}}
         Using dialog As Form = dialogs(sender)()
             dialog.ShowDialog(Me)
         End Using

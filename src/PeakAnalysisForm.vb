@@ -100,3 +100,12 @@ Partial Friend Class PeakAnalysisForm
         InitializeComponent()
     End Sub
 End Class
+
+''' <summary>
+''' Types of PeakAnalysisForm's fields that nothing else names: kept in their plainest form.
+''' </summary>
+Friend Class BinSummary
+End Class
+
+Friend Class AnalysisSettings
+End Class

@@ -96,4 +96,17 @@ Friend Class PlotRenderer
         BufferGraphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAliasGridFit
 
     End Sub
+
+    ''' <summary>
+    ''' Sets the scale before anything is drawn: no bin under the pointer, an empty value range, no
+    ''' selection and no zoom.
+    ''' </summary>
+    Private Sub setdefaultscalevars(ByVal hover As Long, ByVal minimum As Long, ByVal maximum As Long, ByVal selStart As Long, ByVal selEnd As Long, ByVal zoomed As Boolean)
+        HoverIndex = hover
+        MinValue = minimum
+        MaxValue = maximum
+        SelectionStart = selStart
+        SelectionEnd = selEnd
+        IsZoomed = zoomed
+    End Sub
 End Class

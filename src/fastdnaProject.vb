@@ -334,6 +334,20 @@ Friend Class PlotCanvas
 
     End Sub
 
+    ''' <summary>
+    ''' The genome PlotSession hands on: its chromosome lengths.
+    ''' </summary>
+    Friend Genome As Array
+
+    ''' <summary>
+    ''' Keeps the genome and zooms so that it spans the display: ZoomLevel base pairs a pixel.
+    ''' </summary>
+    Friend Sub bjf(ByVal genomeArray As Array)
+        Genome = genomeArray
+        Dim total As Double = genomeArray.Cast(Of Object).Sum(Function(length) CDbl(length))
+        ZoomLevel = CInt(Math.Max(1, Math.Ceiling(total / Math.Max(1, Display.Width))))
+    End Sub
+
 End Class
 
 Friend Class ColorSeries
@@ -389,4 +403,16 @@ End Class
 
 Friend Class PlaceholderType
 
+End Class
+
+''' <summary>
+''' Types that JobRequest, StreamSession and PlotSession create and nothing else names: kept in
+''' their plainest form.
+''' </summary>
+Friend Class PlotTask
+End Class
+
+Friend Class ProgressForm
+    Friend Sub New(ByVal modal As Boolean)
+    End Sub
 End Class
