@@ -208,7 +208,7 @@ Partial Friend Class MainForm
     Private Sub OpenDialog_Click(sender As Object, e As EventArgs) Handles btnTransforRegionset.Click, btnAnnotate.Click, btnPair.Click, btnSortPositions.Click, btnScorePositions.Click, btnPattern.Click,
             btnTransformDataset.Click, btnGeneOverlap.Click, btnCluster.Click, btnClusterParameters.Click, btnFeedback.Click, Button38.Click, Button37.Click,
             btnPeakFind.Click, btnGatePositions.Click, btnQuantify.Click, btnNormalize.Click, btnMatchedControls.Click, btnCalculatePositions.Click, btnRandomize.Click,
-            btnExtractRegionsFromAnnotation.Click, Button39.Click, btnExportDataset.Click, btnCooccurence.Click, btnWizard.Click, Button40.Click, Button41.Click
+            btnExtractRegionsFromAnnotation.Click, Button39.Click, btnExportDataset.Click, btnCooccurence.Click, btnWizard.Click, Button40.Click, Button41.Click, btnGlobalCorr.Click
         Dim dialogs As New Dictionary(Of Object, Func(Of Form)) From {
             {btnTransforRegionset, Function() New OverlapRegionsForm}, {btnAnnotate, Function() New RegionSetForm},
             {btnPair, Function() New RegionMappingForm}, {btnSortPositions, Function() New LevelSettingsForm},
@@ -222,7 +222,8 @@ Partial Friend Class MainForm
             {btnCalculatePositions, Function() New CalculatorForm}, {btnRandomize, Function() New RandomizeOptionsForm},
             {btnExtractRegionsFromAnnotation, Function() New RangeOptionsDialog}, {Button39, Function() New FindReplaceForm},
             {btnExportDataset, Function() New ExportOptionsDialog}, {btnCooccurence, Function() New RegionSearchForm},
-            {btnWizard, Function() New GenomeWizardForm}, {Button40, Function() New PasswordForm}, {Button41, Function() New AnalysisRunForm}}
+            {btnWizard, Function() New GenomeWizardForm}, {Button40, Function() New PasswordForm}, {Button41, Function() New AnalysisRunForm},
+            {btnGlobalCorr, Function() New AnalysisForm}}
         Using dialog As Form = dialogs(sender)()
             dialog.ShowDialog(Me)
         End Using

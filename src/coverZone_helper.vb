@@ -21,7 +21,16 @@ Friend Class ComputationJob
     Friend _startTime As DateTime
     Friend _settings As PlotSession
 
+    ''' <summary>
+    ''' Keeps what its task found.
+    ''' </summary>
+    Private Sub Task_ResultReady(ByVal sID As Integer, ByVal status As String, ByVal progress As Integer, ByVal maxCount As Long, ByVal countArray(,) As Long, ByVal pearson As Double) Handles Task.ResultReady
+        _countTable = countArray
+        _pearsonValue = pearson
+    End Sub
+
 End Class
+
 
 Friend Class ComputationTask
 
@@ -53,4 +62,55 @@ Friend Class ComputationTask
     Friend _varianceX As Double
     Friend _varianceY As Double
     Friend _covariance As Double
+
+    ''' <summary>
+    ''' Sums the coverage of the owner's reference dataset and of the job's dataset in windows of
+    ''' the job's size, chromosome by chromosome; leaves out windows where both stay below
+    ''' _lowerCount, caps values at _upperCount (counting the capped ones in _reducedCount), counts
+    ''' the joint table of window values and the Pearson correlation of them. Touches no control;
+    ''' stops early when the owner is finished.
+    ''' </summary>
+    Friend Sub Run(ByVal job As ComputationJob, ByVal sID As Integer)
+        Dim reference As ProgressReporter = _owner._dataset.Reads, other As ProgressReporter = job._dataset.Reads
+        Dim pairs As New List(Of Long())
+        _totalSteps = Math.Min(reference.Chromosomes.Length, other.Chromosomes.Length)
+        For _currentStep = 0 To _totalSteps - 1
+            If _owner._isFinished Then Exit Sub
+            Dim x() As Long = WindowSums(reference.Chromosomes(_currentStep), job._windowStart)
+            Dim y() As Long = WindowSums(other.Chromosomes(_currentStep), job._windowStart)
+            For w As Integer = 0 To Math.Min(x.Length, y.Length) - 1
+                _totalCount += 1
+                If x(w) < _lowerCount AndAlso y(w) < _lowerCount Then Continue For
+                If x(w) > _upperCount OrElse y(w) > _upperCount Then _reducedCount += 1
+                pairs.Add({Math.Min(x(w), _upperCount), Math.Min(y(w), _upperCount)})
+            Next
+            _progressValue = CInt(100 * (_currentStep + 1) / _totalSteps)
+            RaiseEvent ProgressChanged(sID, "Chromosome " & _currentStep + 1 & " of " & _totalSteps, _progressValue)
+        Next
+        _pairCount = pairs.Count
+        _matchCount = pairs.LongCount(Function(p) p(0) = p(1))
+        _maxCount = If(_pairCount = 0, 0, pairs.Max(Function(p) Math.Max(p(0), p(1))))
+        ReDim _jointCounts(CInt(_maxCount), CInt(_maxCount))
+        For Each p As Long() In pairs
+            _jointCounts(CInt(p(0)), CInt(p(1))) += 1
+        Next
+        _countMatrix = _jointCounts
+        _meanX = If(_pairCount = 0, 0, pairs.Average(Function(p) p(0)))
+        _meanY = If(_pairCount = 0, 0, pairs.Average(Function(p) p(1)))
+        _varianceX = pairs.Sum(Function(p) (p(0) - _meanX) ^ 2)
+        _varianceY = pairs.Sum(Function(p) (p(1) - _meanY) ^ 2)
+        _covariance = pairs.Sum(Function(p) (p(0) - _meanX) * (p(1) - _meanY))
+        RaiseEvent ResultReady(sID, "Done", 100, _maxCount, _jointCounts, _covariance / Math.Sqrt(_varianceX * _varianceY))
+    End Sub
+
+    ''' <summary>
+    ''' The coverage of a chromosome summed in windows of size base pairs, rounded.
+    ''' </summary>
+    Private Shared Function WindowSums(ByVal chromosome As ChromosomeStats, ByVal size As Long) As Long()
+        Dim sums(CInt((chromosome.[End] - 1) \ size)) As Double
+        For b As Integer = 0 To chromosome.Coverage.Length - 1
+            sums(CInt(Math.Min(sums.Length - 1, b * CLng(chromosome.Bin) \ size))) += chromosome.Coverage(b)
+        Next
+        Return sums.Select(Function(s) CLng(Math.Round(s))).ToArray
+    End Function
 End Class

@@ -12,11 +12,11 @@ Namespace My
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
-            Global.PdfSharp.Fonts.GlobalFontSettings.FontResolver = New Global.App.FontResolver
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            Global.PdfSharp.Fonts.GlobalFontSettings.FontResolver = New Global.App.FontResolver
             Global.App.ApplicationHost.MainForm = New Global.App.MainForm
             Me.MainForm = Global.App.ApplicationHost.MainForm
         End Sub
