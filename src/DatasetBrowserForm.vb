@@ -48,6 +48,10 @@ Partial Friend Class DatasetBrowserForm
         Canvas.IncludeText = TxtInclude.Text
         Canvas.ExcludeText = TxtExclude.Text
         Canvas.Filter()
+        ShowCount()
+    End Sub
+
+    Private Sub ShowCount()
         LblEntryStatus.Text = Canvas.Count & " of " & Canvas.Total & " datasets, " & Canvas.RowSelected.Count(Function(s) s) & " chosen"
     End Sub
 
@@ -78,7 +82,7 @@ Partial Friend Class DatasetBrowserForm
         Else
             Canvas.IsDragging = False
             If row > -1 Then Canvas.RowSelected(row) = Not Canvas.RowSelected(row)
-            LblEntryStatus.Text = Canvas.Count & " of " & Canvas.Total & " datasets, " & Canvas.RowSelected.Count(Function(s) s) & " chosen"
+            ShowCount()
         End If
         Canvas.Draw()
     End Sub

@@ -174,13 +174,6 @@ Partial Friend Class MainForm
         RefreshLists()
     End Sub
 
-    Private Sub Button35_Click(sender As Object, e As EventArgs) Handles Button35.Click
-        Using organizer As New EaSeq.DatasetOrganizer
-            organizer.ShowDialog(Me)
-        End Using
-        RefreshLists()
-    End Sub
-
     Private Sub btnProjector_Click(sender As Object, e As EventArgs) Handles btnProjector.Click
         If AppState.frmOutput Is Nothing OrElse AppState.frmOutput.IsDisposed Then AppState.frmOutput = New EaSeq.SecondaryOutput
         AppState.frmOutput.Show()
@@ -203,13 +196,14 @@ Partial Friend Class MainForm
     End Sub
 
     ''' <summary>
-    ''' The buttons whose dialog keeps its choices in its own fields.
+    ''' The buttons that open a dialog of their own; the lists show what it changed.
     ''' </summary>
-    Private Sub OpenDialog_Click(sender As Object, e As EventArgs) Handles btnTransforRegionset.Click, btnAnnotate.Click, btnPair.Click, btnSortPositions.Click, btnScorePositions.Click, btnPattern.Click,
+    Private Sub OpenDialog_Click(sender As Object, e As EventArgs) Handles Button34.Click, Button35.Click, btnTransforRegionset.Click, btnAnnotate.Click, btnPair.Click, btnSortPositions.Click, btnScorePositions.Click, btnPattern.Click,
             btnTransformDataset.Click, btnGeneOverlap.Click, btnCluster.Click, btnClusterParameters.Click, btnFeedback.Click, Button38.Click, Button37.Click,
             btnPeakFind.Click, btnGatePositions.Click, btnQuantify.Click, btnNormalize.Click, btnMatchedControls.Click, btnCalculatePositions.Click, btnRandomize.Click,
             btnExtractRegionsFromAnnotation.Click, Button39.Click, btnExportDataset.Click, btnCooccurence.Click, btnWizard.Click, Button40.Click, Button41.Click, btnGlobalCorr.Click
         Dim dialogs As New Dictionary(Of Object, Func(Of Form)) From {
+            {Button34, Function() New EaSeq.CondenseRegions}, {Button35, Function() New EaSeq.DatasetOrganizer},
             {btnTransforRegionset, Function() New OverlapRegionsForm}, {btnAnnotate, Function() New RegionSetForm},
             {btnPair, Function() New RegionMappingForm}, {btnSortPositions, Function() New LevelSettingsForm},
             {btnScorePositions, Function() New LevelSetupForm}, {btnPattern, Function() New PositionSearchForm},
@@ -227,6 +221,7 @@ Partial Friend Class MainForm
         Using dialog As Form = dialogs(sender)()
             dialog.ShowDialog(Me)
         End Using
+        RefreshLists()
     End Sub
 
     Private Sub btnMasterSettings_Click(sender As Object, e As EventArgs) Handles btnMasterSettings.Click
@@ -254,12 +249,6 @@ Partial Friend Class MainForm
         End Using
     End Sub
 
-    Private Sub Button34_Click(sender As Object, e As EventArgs) Handles Button34.Click
-        Using condense As New EaSeq.CondenseRegions
-            condense.ShowDialog(Me)
-        End Using
-    End Sub
-
     ''' <summary>
     ''' Lists a region set once its computation is done, and new messages.
     ''' </summary>
@@ -276,6 +265,7 @@ Partial Friend Class MainForm
         Transfer.Send(txtWriteSqueak.Text)
         txtWriteSqueak.Clear()
     End Sub
+
     ''' <summary>
     ''' Handles clauses follow the WithEvents field, so assigning a different control to one of
     ''' these fields moves its event handlers to the new control.
