@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports App
-
 Public Class BrowserTests
     Private Shared Function Canvas(ByVal browser As DatasetBrowserForm) As ChartCanvas
         Return DirectCast(GetType(DatasetBrowserForm).GetField("Canvas", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(browser), ChartCanvas)

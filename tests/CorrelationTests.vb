@@ -1,5 +1,3 @@
-Imports App
-
 Public Class CorrelationTests
     ''' <summary>
     ''' Imports the two correlation datasets once; returns their rows in the dataset lists.

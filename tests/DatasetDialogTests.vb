@@ -1,5 +1,3 @@
-Imports App
-
 Public Class DatasetDialogTests
     <Fact>
     Public Sub TransformKeepsASizeWithinTheDatasetAndThePooledDatasets()

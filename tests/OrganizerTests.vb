@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports App
-
 Public Class OrganizerTests
     Private Shared Sub Mouse(ByVal organizer As EaSeq.DatasetOrganizer, ByVal name As String, ByVal p As Point)
         GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(organizer.PreviewBox, {New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)})

@@ -1,5 +1,3 @@
-Imports App
-
 Public Class ProjectorTests
     <Fact>
     Public Sub ProjectorMirrorsTheMainWindowAndFollowsItsButtons()

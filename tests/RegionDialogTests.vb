@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports App
-
 Public Class RegionDialogTests
     ''' <summary>
     ''' A new region set, current in the main window, beside another one and a gene set.

@@ -1,5 +1,3 @@
-Imports App
-
 Public Class RegionSetTests
     Friend Shared Function LoadRegions(ByVal name As String, ByVal ParamArray answers() As Action(Of Form)) As WorkerState2
         Dim before = AppState.RegionSetCount

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports App
-
 Public Class ScreenTests
     ''' <summary>
     ''' Every control the form declares stands on the form.

@@ -1,5 +1,3 @@
-Imports App
-
 Public Class ServiceTests
     Private Shared Sub Fill(ByVal form As RegistrationForm, ByVal institution As String, ByVal email As String)
         form.InstitutionTextBox.Text = institution
