@@ -52,16 +52,19 @@ Partial Friend Class AnalysisForm
         _threadLimit = Environment.ProcessorCount
     End Sub
 
-    ''' <summary>
-    ''' Closes, and stops the jobs still running: they see _isFinished.
-    ''' </summary>
     Private Sub Cancelclick_Click(sender As Object, e As EventArgs)
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' However the form closes, the jobs still running stop: they see _isFinished.
+    ''' </summary>
+    Private Sub AnalysisForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         _isFinished = True
         _computationMonitor.Stop()
         For Each worker As System.Threading.Thread In _workerThreads
             worker.Join()
         Next
-        Me.Close()
     End Sub
 
     ''' <summary>

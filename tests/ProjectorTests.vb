@@ -23,6 +23,11 @@ Public Class ProjectorTests
         Next
         projector.CloseButton.PerformClick()
         Assert.Null(AppState.frmOutput)
+        Desk.Answer(Sub() Desk.Main.btnProjector.PerformClick(), Desk.Dismiss)
+        Dim second = AppState.frmOutput
+        second.Close()
+        Assert.Null(AppState.frmOutput)
+        Assert.False(second.GrabbingTask.IsActive)
     End Sub
 
     <Fact>

@@ -152,6 +152,15 @@ Partial Public Class SecondaryOutput
     End Sub
 
     ''' <summary>
+    ''' However the window closes, mirroring stops and no projector is open.
+    ''' </summary>
+    Private Sub SecondaryOutput_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        CaptureTimer.Stop()
+        If GrabbingTask IsNot Nothing Then GrabbingTask.takeSnapShot()
+        AppState.frmOutput = Nothing
+    End Sub
+
+    ''' <summary>
     ''' The window's inside and the picture both take width x height.
     ''' </summary>
     Friend Sub SetSize(ByVal width As Integer, ByVal height As Integer)
