@@ -46,6 +46,7 @@ Friend Class PositionSearchForm
         AddHandler UpperLimitCheckBox.CheckedChanged, AddressOf UpperLimitCheckBox_CheckedChanged
         AddHandler ShowHintButton.Click, AddressOf ShowHintButton_Click
     End Sub
+
     ''' <summary>
     ''' The value boxes and options fill: _counter1 and _counter2 part A min and max, _counter3 and
     ''' _counter4 the gap, _counter5 and _counter6 part B, _counter7 and _counter8 the search

@@ -11,6 +11,7 @@ Module RandomHelpers
         ' A new unique id on each call, safe on any thread.
         Return Guid.NewGuid().ToString()
     End Function
+
     ''' <summary>
     ''' Shows hint id when asked (show = True); the hints' texts are hidden strings.
     ''' </summary>
@@ -50,6 +51,7 @@ Module RandomHelpers
         AppState.RegionSetCount += 1
         Return AppState.RegionSetCount - 1
     End Function
+
     ''' <summary>
     ''' The index of the position-th shown item (not Nothing, not hidden); -1 past the end.
     ''' </summary>
@@ -150,6 +152,7 @@ Module RandomHelpers
     Function ShortenText(ByVal text As String, ByVal length As Integer) As String
         Return Left(text & "", length)
     End Function
+
     ''' <summary>
     ''' Draws a control with DrawToBitmap at x, y of target, then its child controls, which Mono's
     ''' DrawToBitmap leaves out.
@@ -161,6 +164,7 @@ Module RandomHelpers
             If child.Visible Then DrawControl(child, target, x + child.Left, y + child.Top)
         Next
     End Sub
+
     ''' <summary>
     ''' Fills a list or combo box with the names of one of the main window's lists and selects the
     ''' row that is current there.

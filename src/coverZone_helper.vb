@@ -31,7 +31,6 @@ Friend Class ComputationJob
 
 End Class
 
-
 Friend Class ComputationTask
 
     Friend _owner As AnalysisForm

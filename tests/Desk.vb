@@ -86,6 +86,7 @@ Friend Module Desk
     Friend Function DataFile(ByVal name As String) As String
         Return Path.Combine(Path.GetDirectoryName(GetType(Desk).Assembly.Location), "data", name)
     End Function
+
     ''' <summary>
     ''' Lets the main window's timers run until condition holds, ten seconds at most.
     ''' </summary>
