@@ -188,7 +188,7 @@ Partial Friend Class MainForm
             Using window As New Bitmap(Width, Height)
                 RandomHelpers.DrawControl(Me, window, 0, 0)
                 Dim snapshot As New EaSeq.DoubleGraphics(Width, Height, 1)
-                snapshot.DrawBitmapAt(window, 0, 0)
+                snapshot.DrawBitmapAt(window, 0, 0, Width, Height)
                 snapshot.Document.Save(dialog.FileName)
                 snapshot.RasterImage.Save(Path.ChangeExtension(dialog.FileName, ".png"), Imaging.ImageFormat.Png)
             End Using
