@@ -104,21 +104,25 @@ Module RandomHelpers
     End Sub
 
     ''' <summary>
-    ''' Removes a sample (shown = False); its slot stays, empty.
+    ''' Removes a sample (shown = False); the samples after it move down one slot.
     ''' </summary>
     Sub SetSampleState(ByVal id As Long, ByVal shown As Boolean)
-        If Not shown AndAlso AppState.vsamps(CInt(id)) IsNot Nothing Then
-            AppState.vsamps(CInt(id)) = Nothing
-            AppState.nrVsamples -= 1
-        End If
+        If Not shown Then AppState.nrVsamples = RemoveAt(AppState.vsamps, CInt(id))
     End Sub
 
     Sub SetReplicateState(ByVal id As Long, ByVal shown As Boolean)
-        If Not shown AndAlso AppState.vreps(CInt(id)) IsNot Nothing Then
-            AppState.vreps(CInt(id)) = Nothing
-            AppState.nrVreplicates -= 1
-        End If
+        If Not shown Then AppState.nrVreplicates = RemoveAt(AppState.vreps, CInt(id))
     End Sub
+
+    Private Function RemoveAt(Of T As SequenceBase)(ByRef items() As T, ByVal id As Integer) As Integer
+        Dim kept As List(Of T) = items.ToList
+        kept.RemoveAt(id)
+        For i = 0 To kept.Count - 1
+            kept(i).Index = i
+        Next
+        items = kept.ToArray
+        Return kept.Count
+    End Function
 
     ''' <summary>
     ''' Adds an empty sample, counts it and returns its index.

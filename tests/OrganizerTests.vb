@@ -35,6 +35,8 @@ Public Class OrganizerTests
                End Sub
     End Function
 
+    Private Shared ReadOnly Yes As Action(Of Form) = Sub(box) box.Controls.OfType(Of Button).First(Function(b) b.Text = "Yes").PerformClick()
+
     Friend Shared Sub TwoDatasets()
         Do While AppState.nrVseries < 2
             BamImportTests.Load(Desk.DataFile("reads.bam"), BamImportTests.Accept(False))
@@ -79,13 +81,38 @@ Public Class OrganizerTests
         Desk.Answer(Sub() Desk.Main.Button35.PerformClick(),
                     Sub(f)
                         Dim organizer = DirectCast(f, EaSeq.DatasetOrganizer)
-                        MenuEntry(organizer, "vspecies", 0, 10, 45, Sub(box) box.Controls.OfType(Of Button).First(Function(b) b.Text = "Yes").PerformClick())
+                        MenuEntry(organizer, "vspecies", 0, 10, 45, Yes)
                         Assert.Equal(shown - 1, Boxes(organizer, "vspecies").Length)
                         organizer.OkButton.PerformClick()
                     End Sub)
         Assert.True(removed.IsHidden)
         Assert.Equal(shown - 1, AppState.nrVseries)
         Assert.Equal(shown - 1, Desk.Main.DsetView.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub RemovedSamplesAndReplicatesLeaveNoGapBeforeTheNextOne()
+        TwoDatasets()
+        Dim dataset = AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(0)))
+        Desk.Answer(Sub() Desk.Main.Button35.PerformClick(),
+                    Sub(f)
+                        Dim organizer = DirectCast(f, EaSeq.DatasetOrganizer)
+                        For Each add In {organizer.AddReplicatesButton, organizer.AddReplicatesButton, organizer.AddSeriesButton, organizer.AddSeriesButton}
+                            add.PerformClick()
+                        Next
+                        MenuEntry(organizer, "vsamples", AppState.nrVsamples - 2, 10, 45, Yes)
+                        MenuEntry(organizer, "vreplicates", AppState.nrVreplicates - 2, 10, 45, Yes)
+                        organizer.AddReplicatesButton.PerformClick()
+                        organizer.AddSeriesButton.PerformClick()
+                        Drag(organizer, "vspecies", 0, "vsamples", AppState.nrVsamples - 1)
+                        Drag(organizer, "vspecies", 0, "vreplicates", AppState.nrVreplicates - 1)
+                        Assert.Equal(AppState.nrVsamples, Boxes(organizer, "vsamples").Length)
+                        Assert.Equal(AppState.nrVreplicates, Boxes(organizer, "vreplicates").Length)
+                        organizer.OkButton.PerformClick()
+                    End Sub)
+        Assert.Equal(AppState.nrVsamples, AppState.vsamps.Length)
+        Assert.Equal({dataset.itemID}, AppState.vsamps(AppState.nrVsamples - 1).Names)
+        Assert.Equal({dataset.itemID}, AppState.vreps(AppState.nrVreplicates - 1).Names)
     End Sub
 
     <Fact>
