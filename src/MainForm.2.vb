@@ -61,17 +61,27 @@ Partial Friend Class MainForm
     ''' Lists the datasets, region sets and gene sets of AppState by name.
     ''' </summary>
     Friend Sub RefreshLists()
+        Dim views() As DataGridView = {DsetView, RsetView, gsetView}
+        Dim current() As Object = views.Select(Function(v) If(v.CurrentRow Is Nothing, Nothing, v.CurrentRow.Tag)).ToArray
         DsetView.Rows.Clear()
         For i As Integer = 0 To AppState.nrVseries - 1
-            DsetView.Rows.Add(AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(i))).Name)
+            Dim dataset As DatasetInfo = AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(i)))
+            DsetView.Rows(DsetView.Rows.Add(dataset.Name)).Tag = dataset
         Next
         RsetView.Rows.Clear()
         Do While RandomHelpers.MapIndex(RsetView.Rows.Count) > -1
-            RsetView.Rows.Add(AppState.RegionSets(RandomHelpers.MapIndex(RsetView.Rows.Count))._outputPath)
+            Dim regionSet As WorkerState2 = AppState.RegionSets(RandomHelpers.MapIndex(RsetView.Rows.Count))
+            RsetView.Rows(RsetView.Rows.Add(regionSet._outputPath)).Tag = regionSet
         Loop
         gsetView.Rows.Clear()
         For Each geneSet As WorkerState In AppState.GeneSets
-            gsetView.Rows.Add(geneSet.Title)
+            gsetView.Rows(gsetView.Rows.Add(geneSet.Title)).Tag = geneSet
+        Next
+        ' Each list keeps its current row where that row is still listed.
+        For v As Integer = 0 To views.Length - 1
+            For Each row As DataGridViewRow In views(v).Rows
+                If current(v) IsNot Nothing AndAlso row.Tag Is current(v) Then views(v).CurrentCell = row.Cells(0)
+            Next
         Next
     End Sub
 
@@ -117,7 +127,7 @@ Partial Friend Class MainForm
     End Sub
 
     Private Sub btnLoadRegions_Click(sender As Object, e As EventArgs) Handles btnLoadRegions.Click
-        Using dialog As New OpenFileDialog With {.Filter = "Region sets (*.txt;*.tsv;*.bed)|*.txt;*.tsv;*.bed|All files (*.*)|*.*"}
+        Using dialog As New OpenFileDialog With {.Filter = "Region sets (*.txt;*.tsv)|*.txt;*.tsv"}
             If dialog.ShowDialog(Me) = DialogResult.OK Then LoadRegionSet(dialog.FileName)
         End Using
     End Sub
@@ -127,16 +137,19 @@ Partial Friend Class MainForm
     ''' chromosome, start, end and further parameters. A faulty line is reported and loads nothing.
     ''' </summary>
     Private Sub LoadRegionSet(ByVal fileName As String)
-        Dim lines() As String = File.ReadAllLines(fileName).Where(Function(l) l.Trim <> "").ToArray
+        Dim all() As String = File.ReadAllLines(fileName)
+        ' Blank lines are skipped; numbers keeps each kept line's number in the file.
+        Dim numbers() As Integer = Enumerable.Range(1, all.Length).Where(Function(k) all(k - 1).Trim <> "").ToArray
+        Dim lines() As String = numbers.Select(Function(k) all(k - 1)).ToArray
         Dim titles() As String = If(lines.Length > 0, lines(0).Split(ControlChars.Tab), New String() {})
         If titles.Length < 3 Then
-            MsgBox(fileName & ", line 1: the titles of chromosome, start and end are missing.", MsgBoxStyle.Exclamation)
+            MsgBox(fileName & ", line " & If(numbers.Length > 0, numbers(0), 1) & ": the titles of chromosome, start and end are missing.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         For n As Integer = 1 To lines.Length - 1
             Dim cells() As String = lines(n).Split(ControlChars.Tab)
             If cells.Length < titles.Length OrElse Not IsNumeric(cells(1)) OrElse Not IsNumeric(cells(2)) Then
-                MsgBox(fileName & ", line " & n + 1 & ": " & If(cells.Length < titles.Length, "too few columns.", "start and end must be numbers."), MsgBoxStyle.Exclamation)
+                MsgBox(fileName & ", line " & numbers(n) & ": " & If(cells.Length < titles.Length, "too few columns.", "start and end must be numbers."), MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
         Next

@@ -1,10 +1,10 @@
 Public Class RegionDialogTests
     ''' <summary>
-    ''' A new region set, current in the main window, beside another one and a gene set.
+    ''' A new region set, current in the main window below another one, and a gene set.
     ''' </summary>
     Friend Shared Function Prepare() As WorkerState2
+        If Desk.Main.RsetView.Rows.Count = 0 Then RegionSetTests.LoadRegions("regions.txt")
         Dim current = RegionSetTests.LoadRegions("regions.txt")
-        If Desk.Main.RsetView.Rows.Count < 2 Then RegionSetTests.LoadRegions("regions.txt")
         If AppState.GeneSets.Count = 0 Then Desk.Answer(Sub() Desk.Main.btnImportGeneset.PerformClick(), Desk.PickFile(Desk.DataFile("genes.txt")))
         RegionSetTests.SelectRow(current)
         Return current
@@ -65,6 +65,8 @@ Public Class RegionDialogTests
         Assert.Same(AppState.GeneSets(0), annotate.GsetValue)
         Assert.Equal(1, annotate.ModeIndex)
         Assert.Equal(current._outputPath, annotate.RsetText)
+        ' The main window's refill after the dialog keeps the current row.
+        Assert.Same(current, AppState.RegionSets(RandomHelpers.MapIndex(Desk.Main.RsetView.CurrentCellAddress.Y)))
     End Sub
 
     <Fact>

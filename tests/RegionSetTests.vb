@@ -23,8 +23,14 @@ Public Class RegionSetTests
     End Sub
 
     <Fact>
-    Public Sub AMalformedRegionFileLoadsNothing()
-        Assert.Null(LoadRegions("bad-regions.txt", Desk.Dismiss))
+    Public Sub AMalformedRegionFileLoadsNothingAndNamesTheFaultyLine()
+        Dim message As String = Nothing
+        Assert.Null(LoadRegions("bad-regions.txt", Sub(box)
+                                                       message = CStr(box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                                       box.Close()
+                                                   End Sub))
+        ' Line 3 is blank: the faulty line is the file's fourth.
+        Assert.Contains("line 4:", message)
     End Sub
 
     <Fact>
