@@ -164,7 +164,7 @@ Partial Class AnalysisForm
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(12, 252)
+        Me.Label6.Location = New System.Drawing.Point(12, 300)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(120, 13)
         Me.Label6.TabIndex = 13
@@ -173,7 +173,7 @@ Partial Class AnalysisForm
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(12, 272)
+        Me.Label2.Location = New System.Drawing.Point(12, 320)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(0, 13)
         Me.Label2.TabIndex = 14
@@ -182,7 +182,7 @@ Partial Class AnalysisForm
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(12, 292)
+        Me.Label3.Location = New System.Drawing.Point(12, 340)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(0, 13)
         Me.Label3.TabIndex = 15
@@ -190,14 +190,14 @@ Partial Class AnalysisForm
         '
         'PictureBox1
         '
-        Me.PictureBox1.Location = New System.Drawing.Point(12, 470)
+        Me.PictureBox1.Location = New System.Drawing.Point(12, 250)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(40, 40)
         Me.PictureBox1.TabIndex = 16
         '
         '_btnShowHint
         '
-        Me._btnShowHint.Location = New System.Drawing.Point(60, 478)
+        Me._btnShowHint.Location = New System.Drawing.Point(60, 258)
         Me._btnShowHint.Name = "_btnShowHint"
         Me._btnShowHint.Size = New System.Drawing.Size(25, 22)
         Me._btnShowHint.TabIndex = 17
@@ -206,7 +206,7 @@ Partial Class AnalysisForm
         '
         'OKclick
         '
-        Me.OKclick.Location = New System.Drawing.Point(238, 478)
+        Me.OKclick.Location = New System.Drawing.Point(238, 254)
         Me.OKclick.Name = "OKclick"
         Me.OKclick.Size = New System.Drawing.Size(90, 30)
         Me.OKclick.TabIndex = 18
@@ -215,7 +215,7 @@ Partial Class AnalysisForm
         '
         'Cancelclick
         '
-        Me.Cancelclick.Location = New System.Drawing.Point(338, 478)
+        Me.Cancelclick.Location = New System.Drawing.Point(338, 254)
         Me.Cancelclick.Name = "Cancelclick"
         Me.Cancelclick.Size = New System.Drawing.Size(90, 30)
         Me.Cancelclick.TabIndex = 19
@@ -224,7 +224,8 @@ Partial Class AnalysisForm
         '
         'AnalysisForm
         '
-        Me.ClientSize = New System.Drawing.Size(440, 520)
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(450, 520)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me._cmbDset)
         Me.Controls.Add(Me.Label5)

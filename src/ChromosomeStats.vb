@@ -1,5 +1,6 @@
 Friend Class ChromosomeStats
     Friend Index As Integer
+    Friend Name As String
     Friend Bin As Integer
     Friend Start As Integer
     ''' <summary>

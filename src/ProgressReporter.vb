@@ -102,8 +102,9 @@ Partial Friend Class ProgressReporter
         p += 4
         For i As Integer = 0 To count - 1
             If used < p + 4 OrElse used < p + 8 + BitConverter.ToInt32(data, p) Then Return 0
+            Dim name As String = System.Text.Encoding.ASCII.GetString(data, p + 4, BitConverter.ToInt32(data, p) - 1)
             p += 4 + BitConverter.ToInt32(data, p)
-            refs(i) = New ChromosomeStats With {.Index = i, .Bin = bin, .Start = 0, .[End] = BitConverter.ToInt32(data, p)}
+            refs(i) = New ChromosomeStats With {.Index = i, .Name = name, .Bin = bin, .Start = 0, .[End] = BitConverter.ToInt32(data, p)}
             ReDim refs(i).Coverage(CInt(Math.Ceiling(refs(i).[End] / bin)))
             lengths.Add(New List(Of UShort))
             qualities.Add(New List(Of UShort))

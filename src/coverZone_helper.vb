@@ -64,19 +64,21 @@ Friend Class ComputationTask
 
     ''' <summary>
     ''' Sums the coverage of the owner's reference dataset and of the job's dataset in windows of
-    ''' the job's size, chromosome by chromosome; leaves out windows where both stay below
-    ''' _lowerCount, caps values at _upperCount (counting the capped ones in _reducedCount), counts
-    ''' the joint table of window values and the Pearson correlation of them. Touches no control;
-    ''' stops early when the owner is finished.
+    ''' the job's size, chromosome by chromosome of the same name; leaves out windows where both
+    ''' stay below _lowerCount, caps values at _upperCount (counting the capped ones in
+    ''' _reducedCount), counts the joint table of window values and the Pearson correlation of them.
+    ''' Touches no control; stops early when the owner is finished.
     ''' </summary>
     Friend Sub Run(ByVal job As ComputationJob, ByVal sID As Integer)
         Dim reference As ProgressReporter = _owner._dataset.Reads, other As ProgressReporter = job._dataset.Reads
         Dim pairs As New List(Of Long())
-        _totalSteps = Math.Min(reference.Chromosomes.Length, other.Chromosomes.Length)
+        Dim names() As String = reference.Chromosomes.Select(Function(c) c.Name).Intersect(other.Chromosomes.Select(Function(c) c.Name)).ToArray
+        _totalSteps = names.Length
         For _currentStep = 0 To _totalSteps - 1
             If _owner._isFinished Then Exit Sub
-            Dim x() As Long = WindowSums(reference.Chromosomes(_currentStep), job._windowStart)
-            Dim y() As Long = WindowSums(other.Chromosomes(_currentStep), job._windowStart)
+            Dim name As String = names(_currentStep)
+            Dim x() As Long = WindowSums(reference.Chromosomes.First(Function(c) c.Name = name), job._windowStart)
+            Dim y() As Long = WindowSums(other.Chromosomes.First(Function(c) c.Name = name), job._windowStart)
             For w As Integer = 0 To Math.Min(x.Length, y.Length) - 1
                 _totalCount += 1
                 If x(w) < _lowerCount AndAlso y(w) < _lowerCount Then Continue For

@@ -2,20 +2,20 @@ Public Class CorrelationTests
     ''' <summary>
     ''' Imports the two correlation datasets once; returns their rows in the dataset lists.
     ''' </summary>
-    Private Shared Function TwoDatasets() As Integer()
-        For Each name In {"corr-a.bam", "corr-b.bam"}
+    Private Shared Function TwoDatasets(Optional ByVal other As String = "corr-b.bam") As Integer()
+        For Each name In {"corr-a.bam", other}
             If AppState.vspecs Is Nothing OrElse Not AppState.vspecs.Any(Function(d) d.Name = name AndAlso Not d.IsHidden) Then BamImportTests.Load(Desk.DataFile(name), BamImportTests.Accept(False))
         Next
         Dim rows = Enumerable.Range(0, AppState.nrVseries).Select(Function(i) AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(i))).Name).ToList
-        Return {rows.IndexOf("corr-a.bam"), rows.IndexOf("corr-b.bam")}
+        Return {rows.IndexOf("corr-a.bam"), rows.IndexOf(other)}
     End Function
 
     ''' <summary>
-    ''' Runs the correlation of corr-a against both datasets from the main window and returns the
-    ''' form with its finished jobs.
+    ''' Runs the correlation of corr-a against itself and the other dataset from the main window and
+    ''' returns the form with its finished jobs.
     ''' </summary>
-    Private Shared Function Correlate(ByVal windows As String, ByVal setup As Action(Of AnalysisForm)) As AnalysisForm
-        Dim rows = TwoDatasets()
+    Private Shared Function Correlate(ByVal windows As String, ByVal setup As Action(Of AnalysisForm), Optional ByVal other As String = "corr-b.bam") As AnalysisForm
+        Dim rows = TwoDatasets(other)
         Return RegionDialogTests.Open(Of AnalysisForm)(Desk.Main.btnGlobalCorr,
             Sub(f)
                 f._cmbDset.SelectedIndex = rows(0)
@@ -38,6 +38,14 @@ Public Class CorrelationTests
         Assert.Equal(1.0, run._jobs(0)._pearsonValue, 6)
         Assert.InRange(run._jobs(1)._pearsonValue, -0.25, 0.25)
         Assert.Equal(2, run._passCount)
+    End Sub
+
+    <Fact>
+    Public Sub ChromosomesPairByNameWhateverTheirOrderInTheHeader()
+        ' The same reads under a header that lists a chromosome without reads first.
+        Dim run = Correlate("500", Sub(f)
+                                      End Sub, "corr-a-reordered.bam")
+        Assert.Equal(1.0, run._jobs(1)._pearsonValue, 6)
     End Sub
 
     <Fact>
