@@ -68,12 +68,12 @@ Partial Friend Class DatasetBrowserForm
     End Sub
 
     ''' <summary>
-    ''' A move (no clicks) marks the row under the pointer; a press starts a click and the click
-    ''' that follows it chooses the row or leaves it.
+    ''' A move (no button pressed) marks the row under the pointer; a press starts a click and the
+    ''' click that follows it chooses the row or leaves it.
     ''' </summary>
     Private Sub PbxDatasets_Mouse(sender As Object, e As MouseEventArgs)
         Dim row As Integer = Canvas.RowAt(e.Y)
-        If e.Clicks = 0 Then
+        If e.Button = MouseButtons.None Then
             Canvas.IsHovering = row > -1
             Canvas.HoverRow = row
         ElseIf Not Canvas.IsDragging Then

@@ -4,13 +4,14 @@ Public Class BrowserTests
     End Function
 
     ''' <summary>
-    ''' Chooses the shown row that holds name, with a press and a click on it.
+    ''' Chooses the shown row that holds name: the pointer moves onto it (a move carries one click
+    ''' on Mono), presses and clicks.
     ''' </summary>
     Private Shared Sub Choose(ByVal browser As DatasetBrowserForm, ByVal name As String)
         Dim rows = Canvas(browser)
         Dim y = rows.Shown.FindIndex(Function(i) rows.Rows(i)(0) = name) * rows.RowHeight + 3
-        For Each kind In {"OnMouseDown", "OnMouseClick"}
-            RegionDialogTests.Raise(browser.PbxDatasets, kind, New MouseEventArgs(MouseButtons.Left, 1, 30, y, 0))
+        For Each kind In {"OnMouseMove", "OnMouseDown", "OnMouseClick"}
+            RegionDialogTests.Raise(browser.PbxDatasets, kind, New MouseEventArgs(If(kind = "OnMouseMove", MouseButtons.None, MouseButtons.Left), 1, 30, y, 0))
         Next
     End Sub
 
