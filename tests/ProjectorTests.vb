@@ -9,6 +9,9 @@ Public Class ProjectorTests
         Dim frame = DirectCast(projector.OutputBox.Image, Bitmap)
         Assert.Equal(projector.OutputBox.Size, frame.Size)
         Assert.Equal(Color.White.ToArgb, frame.GetPixel(labDesk.Left + labDesk.Width \ 2, labDesk.Top + labDesk.Height \ 2).ToArgb)
+        ' A frame is released once the next one is shown, the last one when the window closes.
+        Desk.WaitFor(Function() projector.OutputBox.Image IsNot frame)
+        Assert.Throws(Of ArgumentException)(Function() frame.Width)
 
         projector.ShowButton.PerformClick()
         Assert.False(projector.GrabbingTask.IsActive)
@@ -25,7 +28,10 @@ Public Class ProjectorTests
         Assert.Null(AppState.frmOutput)
         Desk.Answer(Sub() Desk.Main.btnProjector.PerformClick(), Desk.Dismiss)
         Dim second = AppState.frmOutput
+        Desk.WaitFor(Function() second.OutputBox.Image IsNot Nothing)
+        Dim last = second.OutputBox.Image
         second.Close()
+        Assert.Throws(Of ArgumentException)(Function() last.Width)
         Assert.Null(AppState.frmOutput)
         Assert.False(second.GrabbingTask.IsActive)
     End Sub

@@ -74,10 +74,12 @@ Partial Public Class SecondaryOutput
     End Sub
     ''' <summary>
     ''' HasFrame is set only after the image is shown. DoEvents lets the box repaint inside the
-    ''' handler.
+    ''' handler. The frame replaced is released.
     ''' </summary>
     Friend Sub ShowFrame(img As Bitmap) Handles GrabbingTask.FrameReady
+        Dim shown As Image = OutputBox.Image
         OutputBox.Image = img
+        If shown IsNot Nothing Then shown.Dispose()
         GrabbingTask.HasFrame = True
         Application.DoEvents()
     End Sub
@@ -152,11 +154,13 @@ Partial Public Class SecondaryOutput
     End Sub
 
     ''' <summary>
-    ''' However the window closes, mirroring stops and no projector is open.
+    ''' However the window closes, mirroring stops, its last frame is released and no projector is
+    ''' open.
     ''' </summary>
     Private Sub SecondaryOutput_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         CaptureTimer.Stop()
         If GrabbingTask IsNot Nothing Then GrabbingTask.takeSnapShot()
+        If OutputBox.Image IsNot Nothing Then OutputBox.Image.Dispose()
         AppState.frmOutput = Nothing
     End Sub
 
