@@ -117,67 +117,87 @@ Partial Class GenomeWizardForm
         Me.MainTabControl.Controls.Add(Me.ResultTabPage)
         Me.MainTabControl.Location = New System.Drawing.Point(12, 12)
         Me.MainTabControl.Name = "MainTabControl"
-        Me.MainTabControl.Size = New System.Drawing.Size(390, 63)
+        Me.MainTabControl.Size = New System.Drawing.Size(390, 332)
         Me.MainTabControl.TabIndex = 0
         '
         'DatasetTabPage
         '
+        Me.DatasetTabPage.Controls.Add(Me.DatasetLabel)
+        Me.DatasetTabPage.Controls.Add(Me.DatasetPanel)
+        Me.DatasetTabPage.Controls.Add(Me.DatasetListPanel)
+        Me.DatasetTabPage.Controls.Add(Me.DatasetWarningLabel)
+        Me.DatasetTabPage.Controls.Add(Me.NextButton1)
         Me.DatasetTabPage.Location = New System.Drawing.Point(4, 22)
         Me.DatasetTabPage.Name = "DatasetTabPage"
-        Me.DatasetTabPage.Size = New System.Drawing.Size(382, 37)
+        Me.DatasetTabPage.Size = New System.Drawing.Size(382, 306)
         Me.DatasetTabPage.TabIndex = 1
         Me.DatasetTabPage.Text = "Dataset"
         '
         'RegionTabPage
         '
+        Me.RegionTabPage.Controls.Add(Me.RegionLabel)
+        Me.RegionTabPage.Controls.Add(Me.RegionPanel)
+        Me.RegionTabPage.Controls.Add(Me.PeakPanel)
+        Me.RegionTabPage.Controls.Add(Me.RegionSetWarningLabel)
+        Me.RegionTabPage.Controls.Add(Me.NextButton2)
         Me.RegionTabPage.Location = New System.Drawing.Point(4, 22)
         Me.RegionTabPage.Name = "RegionTabPage"
-        Me.RegionTabPage.Size = New System.Drawing.Size(382, 37)
+        Me.RegionTabPage.Size = New System.Drawing.Size(382, 306)
         Me.RegionTabPage.TabIndex = 2
         Me.RegionTabPage.Text = "Region"
         '
         'FeatureTabPage
         '
+        Me.FeatureTabPage.Controls.Add(Me.FeatureLabel)
+        Me.FeatureTabPage.Controls.Add(Me.FeatureComboBox)
+        Me.FeatureTabPage.Controls.Add(Me.FeaturePanel)
+        Me.FeatureTabPage.Controls.Add(Me.NextButton3)
         Me.FeatureTabPage.Location = New System.Drawing.Point(4, 22)
         Me.FeatureTabPage.Name = "FeatureTabPage"
-        Me.FeatureTabPage.Size = New System.Drawing.Size(382, 37)
+        Me.FeatureTabPage.Size = New System.Drawing.Size(382, 306)
         Me.FeatureTabPage.TabIndex = 3
         Me.FeatureTabPage.Text = "Feature"
         '
         'ResultTabPage
         '
+        Me.ResultTabPage.Controls.Add(Me.ResultPanel)
+        Me.ResultTabPage.Controls.Add(Me.NextButton4)
         Me.ResultTabPage.Location = New System.Drawing.Point(4, 22)
         Me.ResultTabPage.Name = "ResultTabPage"
-        Me.ResultTabPage.Size = New System.Drawing.Size(382, 37)
+        Me.ResultTabPage.Size = New System.Drawing.Size(382, 306)
         Me.ResultTabPage.TabIndex = 4
         Me.ResultTabPage.Text = "Result"
         '
         'DatasetListPanel
         '
-        Me.DatasetListPanel.Location = New System.Drawing.Point(12, 82)
+        Me.DatasetListPanel.Controls.Add(Me.DatasetTitleLabel)
+        Me.DatasetListPanel.Controls.Add(Me.DatasetListBox)
+        Me.DatasetListPanel.Controls.Add(Me.SelectAllCheckBox)
+        Me.DatasetListPanel.Location = New System.Drawing.Point(6, 63)
         Me.DatasetListPanel.Name = "DatasetListPanel"
-        Me.DatasetListPanel.Size = New System.Drawing.Size(390, 23)
+        Me.DatasetListPanel.Size = New System.Drawing.Size(370, 114)
         Me.DatasetListPanel.TabIndex = 5
         '
         'DatasetLabel
         '
         Me.DatasetLabel.AutoSize = True
-        Me.DatasetLabel.Location = New System.Drawing.Point(12, 115)
+        Me.DatasetLabel.Location = New System.Drawing.Point(6, 6)
         Me.DatasetLabel.Name = "DatasetLabel"
-        Me.DatasetLabel.Size = New System.Drawing.Size(390, 13)
+        Me.DatasetLabel.Size = New System.Drawing.Size(370, 13)
         Me.DatasetLabel.TabIndex = 6
         Me.DatasetLabel.Text = "Dataset"
         '
         'DatasetPanel
         '
-        Me.DatasetPanel.Location = New System.Drawing.Point(12, 139)
+        Me.DatasetPanel.Controls.Add(Me.LoadDatasetButton)
+        Me.DatasetPanel.Location = New System.Drawing.Point(6, 25)
         Me.DatasetPanel.Name = "DatasetPanel"
-        Me.DatasetPanel.Size = New System.Drawing.Size(390, 23)
+        Me.DatasetPanel.Size = New System.Drawing.Size(370, 32)
         Me.DatasetPanel.TabIndex = 7
         '
         'LoadDatasetButton
         '
-        Me.LoadDatasetButton.Location = New System.Drawing.Point(12, 169)
+        Me.LoadDatasetButton.Location = New System.Drawing.Point(3, 3)
         Me.LoadDatasetButton.Name = "LoadDatasetButton"
         Me.LoadDatasetButton.Size = New System.Drawing.Size(180, 23)
         Me.LoadDatasetButton.TabIndex = 8
@@ -187,7 +207,7 @@ Partial Class GenomeWizardForm
         'DatasetTitleLabel
         '
         Me.DatasetTitleLabel.AutoSize = True
-        Me.DatasetTitleLabel.Location = New System.Drawing.Point(12, 199)
+        Me.DatasetTitleLabel.Location = New System.Drawing.Point(3, 6)
         Me.DatasetTitleLabel.Name = "DatasetTitleLabel"
         Me.DatasetTitleLabel.Size = New System.Drawing.Size(145, 13)
         Me.DatasetTitleLabel.TabIndex = 9
@@ -195,53 +215,53 @@ Partial Class GenomeWizardForm
         '
         'DatasetListBox
         '
-        Me.DatasetListBox.Location = New System.Drawing.Point(162, 196)
+        Me.DatasetListBox.Location = New System.Drawing.Point(153, 3)
         Me.DatasetListBox.Name = "DatasetListBox"
-        Me.DatasetListBox.Size = New System.Drawing.Size(240, 83)
+        Me.DatasetListBox.Size = New System.Drawing.Size(214, 82)
         Me.DatasetListBox.TabIndex = 10
         '
         'SelectAllCheckBox
         '
         Me.SelectAllCheckBox.AutoSize = True
-        Me.SelectAllCheckBox.Location = New System.Drawing.Point(12, 289)
+        Me.SelectAllCheckBox.Location = New System.Drawing.Point(3, 91)
         Me.SelectAllCheckBox.Name = "SelectAllCheckBox"
-        Me.SelectAllCheckBox.Size = New System.Drawing.Size(390, 17)
+        Me.SelectAllCheckBox.Size = New System.Drawing.Size(364, 17)
         Me.SelectAllCheckBox.TabIndex = 11
         Me.SelectAllCheckBox.Text = "Select all"
         Me.SelectAllCheckBox.UseVisualStyleBackColor = True
         '
         'NextButton1
         '
-        Me.NextButton1.Location = New System.Drawing.Point(12, 313)
+        Me.NextButton1.Location = New System.Drawing.Point(6, 202)
         Me.NextButton1.Name = "NextButton1"
-        Me.NextButton1.Size = New System.Drawing.Size(180, 23)
+        Me.NextButton1.Size = New System.Drawing.Size(90, 23)
         Me.NextButton1.TabIndex = 12
         Me.NextButton1.Text = "Next"
         Me.NextButton1.UseVisualStyleBackColor = True
         '
         'NextButton2
         '
-        Me.NextButton2.Location = New System.Drawing.Point(12, 340)
+        Me.NextButton2.Location = New System.Drawing.Point(6, 277)
         Me.NextButton2.Name = "NextButton2"
-        Me.NextButton2.Size = New System.Drawing.Size(180, 23)
+        Me.NextButton2.Size = New System.Drawing.Size(90, 23)
         Me.NextButton2.TabIndex = 13
         Me.NextButton2.Text = "Next"
         Me.NextButton2.UseVisualStyleBackColor = True
         '
         'NextButton3
         '
-        Me.NextButton3.Location = New System.Drawing.Point(12, 367)
+        Me.NextButton3.Location = New System.Drawing.Point(6, 147)
         Me.NextButton3.Name = "NextButton3"
-        Me.NextButton3.Size = New System.Drawing.Size(180, 23)
+        Me.NextButton3.Size = New System.Drawing.Size(90, 23)
         Me.NextButton3.TabIndex = 14
         Me.NextButton3.Text = "Next"
         Me.NextButton3.UseVisualStyleBackColor = True
         '
         'NextButton4
         '
-        Me.NextButton4.Location = New System.Drawing.Point(12, 394)
+        Me.NextButton4.Location = New System.Drawing.Point(6, 252)
         Me.NextButton4.Name = "NextButton4"
-        Me.NextButton4.Size = New System.Drawing.Size(180, 23)
+        Me.NextButton4.Size = New System.Drawing.Size(90, 23)
         Me.NextButton4.TabIndex = 15
         Me.NextButton4.Text = "Next"
         Me.NextButton4.UseVisualStyleBackColor = True
@@ -249,32 +269,38 @@ Partial Class GenomeWizardForm
         'DatasetWarningLabel
         '
         Me.DatasetWarningLabel.AutoSize = True
-        Me.DatasetWarningLabel.Location = New System.Drawing.Point(12, 424)
+        Me.DatasetWarningLabel.Location = New System.Drawing.Point(6, 183)
         Me.DatasetWarningLabel.Name = "DatasetWarningLabel"
-        Me.DatasetWarningLabel.Size = New System.Drawing.Size(390, 13)
+        Me.DatasetWarningLabel.Size = New System.Drawing.Size(370, 13)
         Me.DatasetWarningLabel.TabIndex = 16
         Me.DatasetWarningLabel.Text = "Dataset warning"
         '
         'RegionLabel
         '
         Me.RegionLabel.AutoSize = True
-        Me.RegionLabel.Location = New System.Drawing.Point(12, 451)
+        Me.RegionLabel.Location = New System.Drawing.Point(6, 6)
         Me.RegionLabel.Name = "RegionLabel"
-        Me.RegionLabel.Size = New System.Drawing.Size(390, 13)
+        Me.RegionLabel.Size = New System.Drawing.Size(370, 13)
         Me.RegionLabel.TabIndex = 17
         Me.RegionLabel.Text = "Region"
         '
         'RegionPanel
         '
-        Me.RegionPanel.Location = New System.Drawing.Point(12, 475)
+        Me.RegionPanel.Controls.Add(Me.LoadRegionsButton)
+        Me.RegionPanel.Controls.Add(Me.DownloadGenesetComboBox)
+        Me.RegionPanel.Controls.Add(Me.RegionSetLabel)
+        Me.RegionPanel.Controls.Add(Me.RegionSetListBox)
+        Me.RegionPanel.Controls.Add(Me.SelectAllRegionSetsCheckBox)
+        Me.RegionPanel.Controls.Add(Me.RegionSetCountLabel)
+        Me.RegionPanel.Location = New System.Drawing.Point(6, 25)
         Me.RegionPanel.Name = "RegionPanel"
-        Me.RegionPanel.Size = New System.Drawing.Size(390, 23)
+        Me.RegionPanel.Size = New System.Drawing.Size(370, 189)
         Me.RegionPanel.TabIndex = 18
         '
         'RegionSetLabel
         '
         Me.RegionSetLabel.AutoSize = True
-        Me.RegionSetLabel.Location = New System.Drawing.Point(12, 508)
+        Me.RegionSetLabel.Location = New System.Drawing.Point(3, 62)
         Me.RegionSetLabel.Name = "RegionSetLabel"
         Me.RegionSetLabel.Size = New System.Drawing.Size(145, 13)
         Me.RegionSetLabel.TabIndex = 19
@@ -283,14 +309,14 @@ Partial Class GenomeWizardForm
         'DownloadGenesetComboBox
         '
         Me.DownloadGenesetComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.DownloadGenesetComboBox.Location = New System.Drawing.Point(162, 505)
+        Me.DownloadGenesetComboBox.Location = New System.Drawing.Point(3, 32)
         Me.DownloadGenesetComboBox.Name = "DownloadGenesetComboBox"
-        Me.DownloadGenesetComboBox.Size = New System.Drawing.Size(240, 21)
+        Me.DownloadGenesetComboBox.Size = New System.Drawing.Size(364, 21)
         Me.DownloadGenesetComboBox.TabIndex = 20
         '
         'LoadRegionsButton
         '
-        Me.LoadRegionsButton.Location = New System.Drawing.Point(12, 532)
+        Me.LoadRegionsButton.Location = New System.Drawing.Point(3, 3)
         Me.LoadRegionsButton.Name = "LoadRegionsButton"
         Me.LoadRegionsButton.Size = New System.Drawing.Size(180, 23)
         Me.LoadRegionsButton.TabIndex = 21
@@ -299,7 +325,7 @@ Partial Class GenomeWizardForm
         '
         'PeakFindButton
         '
-        Me.PeakFindButton.Location = New System.Drawing.Point(12, 559)
+        Me.PeakFindButton.Location = New System.Drawing.Point(3, 3)
         Me.PeakFindButton.Name = "PeakFindButton"
         Me.PeakFindButton.Size = New System.Drawing.Size(180, 23)
         Me.PeakFindButton.TabIndex = 22
@@ -308,17 +334,18 @@ Partial Class GenomeWizardForm
         '
         'PeakPanel
         '
-        Me.PeakPanel.Location = New System.Drawing.Point(12, 586)
+        Me.PeakPanel.Controls.Add(Me.PeakFindButton)
+        Me.PeakPanel.Location = New System.Drawing.Point(6, 220)
         Me.PeakPanel.Name = "PeakPanel"
-        Me.PeakPanel.Size = New System.Drawing.Size(390, 23)
+        Me.PeakPanel.Size = New System.Drawing.Size(370, 32)
         Me.PeakPanel.TabIndex = 23
         '
         'SelectAllRegionSetsCheckBox
         '
         Me.SelectAllRegionSetsCheckBox.AutoSize = True
-        Me.SelectAllRegionSetsCheckBox.Location = New System.Drawing.Point(12, 619)
+        Me.SelectAllRegionSetsCheckBox.Location = New System.Drawing.Point(3, 147)
         Me.SelectAllRegionSetsCheckBox.Name = "SelectAllRegionSetsCheckBox"
-        Me.SelectAllRegionSetsCheckBox.Size = New System.Drawing.Size(390, 17)
+        Me.SelectAllRegionSetsCheckBox.Size = New System.Drawing.Size(364, 17)
         Me.SelectAllRegionSetsCheckBox.TabIndex = 24
         Me.SelectAllRegionSetsCheckBox.Text = "Select all region sets"
         Me.SelectAllRegionSetsCheckBox.UseVisualStyleBackColor = True
@@ -326,49 +353,49 @@ Partial Class GenomeWizardForm
         'RegionSetCountLabel
         '
         Me.RegionSetCountLabel.AutoSize = True
-        Me.RegionSetCountLabel.Location = New System.Drawing.Point(414, 15)
+        Me.RegionSetCountLabel.Location = New System.Drawing.Point(3, 170)
         Me.RegionSetCountLabel.Name = "RegionSetCountLabel"
-        Me.RegionSetCountLabel.Size = New System.Drawing.Size(145, 13)
+        Me.RegionSetCountLabel.Size = New System.Drawing.Size(364, 13)
         Me.RegionSetCountLabel.TabIndex = 25
         Me.RegionSetCountLabel.Text = "Region set count:"
         '
         'RegionSetListBox
         '
-        Me.RegionSetListBox.Location = New System.Drawing.Point(564, 12)
+        Me.RegionSetListBox.Location = New System.Drawing.Point(153, 59)
         Me.RegionSetListBox.Name = "RegionSetListBox"
-        Me.RegionSetListBox.Size = New System.Drawing.Size(240, 83)
+        Me.RegionSetListBox.Size = New System.Drawing.Size(214, 82)
         Me.RegionSetListBox.TabIndex = 26
         '
         'FeatureLabel
         '
         Me.FeatureLabel.AutoSize = True
-        Me.FeatureLabel.Location = New System.Drawing.Point(414, 105)
+        Me.FeatureLabel.Location = New System.Drawing.Point(6, 9)
         Me.FeatureLabel.Name = "FeatureLabel"
-        Me.FeatureLabel.Size = New System.Drawing.Size(390, 13)
+        Me.FeatureLabel.Size = New System.Drawing.Size(145, 13)
         Me.FeatureLabel.TabIndex = 27
         Me.FeatureLabel.Text = "Feature"
         '
         'ChromosomeLabel
         '
         Me.ChromosomeLabel.AutoSize = True
-        Me.ChromosomeLabel.Location = New System.Drawing.Point(414, 132)
+        Me.ChromosomeLabel.Location = New System.Drawing.Point(3, 51)
         Me.ChromosomeLabel.Name = "ChromosomeLabel"
-        Me.ChromosomeLabel.Size = New System.Drawing.Size(390, 13)
+        Me.ChromosomeLabel.Size = New System.Drawing.Size(364, 13)
         Me.ChromosomeLabel.TabIndex = 28
         Me.ChromosomeLabel.Text = "Chromosome"
         '
         'BinLabel
         '
         Me.BinLabel.AutoSize = True
-        Me.BinLabel.Location = New System.Drawing.Point(414, 159)
+        Me.BinLabel.Location = New System.Drawing.Point(3, 70)
         Me.BinLabel.Name = "BinLabel"
-        Me.BinLabel.Size = New System.Drawing.Size(390, 13)
+        Me.BinLabel.Size = New System.Drawing.Size(364, 13)
         Me.BinLabel.TabIndex = 29
         Me.BinLabel.Text = "Bin"
         '
         'DownloadReferenceGenomeButton
         '
-        Me.DownloadReferenceGenomeButton.Location = New System.Drawing.Point(414, 183)
+        Me.DownloadReferenceGenomeButton.Location = New System.Drawing.Point(3, 22)
         Me.DownloadReferenceGenomeButton.Name = "DownloadReferenceGenomeButton"
         Me.DownloadReferenceGenomeButton.Size = New System.Drawing.Size(180, 23)
         Me.DownloadReferenceGenomeButton.TabIndex = 30
@@ -378,120 +405,140 @@ Partial Class GenomeWizardForm
         'GenomeLabel
         '
         Me.GenomeLabel.AutoSize = True
-        Me.GenomeLabel.Location = New System.Drawing.Point(414, 213)
+        Me.GenomeLabel.Location = New System.Drawing.Point(3, 3)
         Me.GenomeLabel.Name = "GenomeLabel"
-        Me.GenomeLabel.Size = New System.Drawing.Size(390, 13)
+        Me.GenomeLabel.Size = New System.Drawing.Size(364, 13)
         Me.GenomeLabel.TabIndex = 31
         Me.GenomeLabel.Text = "Genome"
         '
         'PositionLabel
         '
         Me.PositionLabel.AutoSize = True
-        Me.PositionLabel.Location = New System.Drawing.Point(414, 240)
+        Me.PositionLabel.Location = New System.Drawing.Point(3, 89)
         Me.PositionLabel.Name = "PositionLabel"
-        Me.PositionLabel.Size = New System.Drawing.Size(145, 13)
+        Me.PositionLabel.Size = New System.Drawing.Size(364, 13)
         Me.PositionLabel.TabIndex = 32
-        Me.PositionLabel.Text = "Position ition:"
+        Me.PositionLabel.Text = "Position:"
         '
         'FeatureComboBox
         '
         Me.FeatureComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.FeatureComboBox.Location = New System.Drawing.Point(564, 237)
+        Me.FeatureComboBox.Location = New System.Drawing.Point(156, 6)
         Me.FeatureComboBox.Name = "FeatureComboBox"
-        Me.FeatureComboBox.Size = New System.Drawing.Size(240, 21)
+        Me.FeatureComboBox.Size = New System.Drawing.Size(220, 21)
         Me.FeatureComboBox.TabIndex = 33
         '
         'FeaturePanel
         '
-        Me.FeaturePanel.Location = New System.Drawing.Point(414, 264)
+        Me.FeaturePanel.Controls.Add(Me.GenomeLabel)
+        Me.FeaturePanel.Controls.Add(Me.DownloadReferenceGenomeButton)
+        Me.FeaturePanel.Controls.Add(Me.ChromosomeLabel)
+        Me.FeaturePanel.Controls.Add(Me.BinLabel)
+        Me.FeaturePanel.Controls.Add(Me.PositionLabel)
+        Me.FeaturePanel.Location = New System.Drawing.Point(6, 33)
         Me.FeaturePanel.Name = "FeaturePanel"
-        Me.FeaturePanel.Size = New System.Drawing.Size(390, 23)
+        Me.FeaturePanel.Size = New System.Drawing.Size(370, 108)
         Me.FeaturePanel.TabIndex = 34
         '
         'ResultPanel
         '
-        Me.ResultPanel.Location = New System.Drawing.Point(414, 294)
+        Me.ResultPanel.Controls.Add(Me.OptionPanel)
+        Me.ResultPanel.Controls.Add(Me.DisplayPanel)
+        Me.ResultPanel.Controls.Add(Me.SelectionPanel)
+        Me.ResultPanel.Location = New System.Drawing.Point(6, 6)
         Me.ResultPanel.Name = "ResultPanel"
-        Me.ResultPanel.Size = New System.Drawing.Size(390, 23)
+        Me.ResultPanel.Size = New System.Drawing.Size(370, 240)
         Me.ResultPanel.TabIndex = 35
         '
         'OptionPanel
         '
-        Me.OptionPanel.Location = New System.Drawing.Point(414, 324)
+        Me.OptionPanel.Controls.Add(Me.ScatterCheckBox)
+        Me.OptionPanel.Controls.Add(Me.HistogramCheckBox)
+        Me.OptionPanel.Controls.Add(Me.GraphCheckBox)
+        Me.OptionPanel.Controls.Add(Me.HeatmapCheckBox)
+        Me.OptionPanel.Controls.Add(Me.AverageTrackCheckBox)
+        Me.OptionPanel.Controls.Add(Me.FillTrackCheckBox)
+        Me.OptionPanel.Location = New System.Drawing.Point(3, 3)
         Me.OptionPanel.Name = "OptionPanel"
-        Me.OptionPanel.Size = New System.Drawing.Size(390, 23)
+        Me.OptionPanel.Size = New System.Drawing.Size(364, 49)
         Me.OptionPanel.TabIndex = 36
         '
         'RegionSetWarningLabel
         '
         Me.RegionSetWarningLabel.AutoSize = True
-        Me.RegionSetWarningLabel.Location = New System.Drawing.Point(414, 357)
+        Me.RegionSetWarningLabel.Location = New System.Drawing.Point(6, 258)
         Me.RegionSetWarningLabel.Name = "RegionSetWarningLabel"
-        Me.RegionSetWarningLabel.Size = New System.Drawing.Size(390, 13)
+        Me.RegionSetWarningLabel.Size = New System.Drawing.Size(370, 13)
         Me.RegionSetWarningLabel.TabIndex = 37
         Me.RegionSetWarningLabel.Text = "Region set warning"
         '
         'DisplayPanel
         '
-        Me.DisplayPanel.Location = New System.Drawing.Point(414, 381)
+        Me.DisplayPanel.Controls.Add(Me.ScatterPictureBox)
+        Me.DisplayPanel.Controls.Add(Me.HistogramPictureBox)
+        Me.DisplayPanel.Controls.Add(Me.GraphPictureBox)
+        Me.DisplayPanel.Controls.Add(Me.HeatmapPictureBox)
+        Me.DisplayPanel.Controls.Add(Me.AverageTrackPictureBox)
+        Me.DisplayPanel.Controls.Add(Me.FillTrackPictureBox)
+        Me.DisplayPanel.Location = New System.Drawing.Point(3, 58)
         Me.DisplayPanel.Name = "DisplayPanel"
-        Me.DisplayPanel.Size = New System.Drawing.Size(390, 23)
+        Me.DisplayPanel.Size = New System.Drawing.Size(364, 41)
         Me.DisplayPanel.TabIndex = 38
         '
         'FillTrackPictureBox
         '
         Me.FillTrackPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FillTrackPictureBox.Location = New System.Drawing.Point(414, 411)
+        Me.FillTrackPictureBox.Location = New System.Drawing.Point(203, 3)
         Me.FillTrackPictureBox.Name = "FillTrackPictureBox"
-        Me.FillTrackPictureBox.Size = New System.Drawing.Size(390, 83)
+        Me.FillTrackPictureBox.Size = New System.Drawing.Size(32, 32)
         Me.FillTrackPictureBox.TabIndex = 39
         '
         'HistogramPictureBox
         '
         Me.HistogramPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.HistogramPictureBox.Location = New System.Drawing.Point(414, 501)
+        Me.HistogramPictureBox.Location = New System.Drawing.Point(43, 3)
         Me.HistogramPictureBox.Name = "HistogramPictureBox"
-        Me.HistogramPictureBox.Size = New System.Drawing.Size(390, 83)
+        Me.HistogramPictureBox.Size = New System.Drawing.Size(32, 32)
         Me.HistogramPictureBox.TabIndex = 40
         '
         'AverageTrackPictureBox
         '
         Me.AverageTrackPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AverageTrackPictureBox.Location = New System.Drawing.Point(414, 591)
+        Me.AverageTrackPictureBox.Location = New System.Drawing.Point(163, 3)
         Me.AverageTrackPictureBox.Name = "AverageTrackPictureBox"
-        Me.AverageTrackPictureBox.Size = New System.Drawing.Size(390, 83)
+        Me.AverageTrackPictureBox.Size = New System.Drawing.Size(32, 32)
         Me.AverageTrackPictureBox.TabIndex = 41
         '
         'HeatmapPictureBox
         '
         Me.HeatmapPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.HeatmapPictureBox.Location = New System.Drawing.Point(816, 12)
+        Me.HeatmapPictureBox.Location = New System.Drawing.Point(123, 3)
         Me.HeatmapPictureBox.Name = "HeatmapPictureBox"
-        Me.HeatmapPictureBox.Size = New System.Drawing.Size(390, 83)
+        Me.HeatmapPictureBox.Size = New System.Drawing.Size(32, 32)
         Me.HeatmapPictureBox.TabIndex = 42
         '
         'GraphPictureBox
         '
         Me.GraphPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.GraphPictureBox.Location = New System.Drawing.Point(816, 102)
+        Me.GraphPictureBox.Location = New System.Drawing.Point(83, 3)
         Me.GraphPictureBox.Name = "GraphPictureBox"
-        Me.GraphPictureBox.Size = New System.Drawing.Size(390, 83)
+        Me.GraphPictureBox.Size = New System.Drawing.Size(32, 32)
         Me.GraphPictureBox.TabIndex = 43
         '
         'ScatterPictureBox
         '
         Me.ScatterPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ScatterPictureBox.Location = New System.Drawing.Point(816, 192)
+        Me.ScatterPictureBox.Location = New System.Drawing.Point(3, 3)
         Me.ScatterPictureBox.Name = "ScatterPictureBox"
-        Me.ScatterPictureBox.Size = New System.Drawing.Size(390, 83)
+        Me.ScatterPictureBox.Size = New System.Drawing.Size(32, 32)
         Me.ScatterPictureBox.TabIndex = 44
         '
         'ScatterCheckBox
         '
         Me.ScatterCheckBox.AutoSize = True
-        Me.ScatterCheckBox.Location = New System.Drawing.Point(816, 285)
+        Me.ScatterCheckBox.Location = New System.Drawing.Point(3, 3)
         Me.ScatterCheckBox.Name = "ScatterCheckBox"
-        Me.ScatterCheckBox.Size = New System.Drawing.Size(390, 17)
+        Me.ScatterCheckBox.Size = New System.Drawing.Size(114, 17)
         Me.ScatterCheckBox.TabIndex = 45
         Me.ScatterCheckBox.Text = "Scatter"
         Me.ScatterCheckBox.UseVisualStyleBackColor = True
@@ -499,9 +546,9 @@ Partial Class GenomeWizardForm
         'HistogramCheckBox
         '
         Me.HistogramCheckBox.AutoSize = True
-        Me.HistogramCheckBox.Location = New System.Drawing.Point(816, 312)
+        Me.HistogramCheckBox.Location = New System.Drawing.Point(125, 3)
         Me.HistogramCheckBox.Name = "HistogramCheckBox"
-        Me.HistogramCheckBox.Size = New System.Drawing.Size(390, 17)
+        Me.HistogramCheckBox.Size = New System.Drawing.Size(114, 17)
         Me.HistogramCheckBox.TabIndex = 46
         Me.HistogramCheckBox.Text = "Histogram"
         Me.HistogramCheckBox.UseVisualStyleBackColor = True
@@ -509,9 +556,9 @@ Partial Class GenomeWizardForm
         'GraphCheckBox
         '
         Me.GraphCheckBox.AutoSize = True
-        Me.GraphCheckBox.Location = New System.Drawing.Point(816, 339)
+        Me.GraphCheckBox.Location = New System.Drawing.Point(247, 3)
         Me.GraphCheckBox.Name = "GraphCheckBox"
-        Me.GraphCheckBox.Size = New System.Drawing.Size(390, 17)
+        Me.GraphCheckBox.Size = New System.Drawing.Size(114, 17)
         Me.GraphCheckBox.TabIndex = 47
         Me.GraphCheckBox.Text = "Graph"
         Me.GraphCheckBox.UseVisualStyleBackColor = True
@@ -519,9 +566,9 @@ Partial Class GenomeWizardForm
         'HeatmapCheckBox
         '
         Me.HeatmapCheckBox.AutoSize = True
-        Me.HeatmapCheckBox.Location = New System.Drawing.Point(816, 366)
+        Me.HeatmapCheckBox.Location = New System.Drawing.Point(3, 26)
         Me.HeatmapCheckBox.Name = "HeatmapCheckBox"
-        Me.HeatmapCheckBox.Size = New System.Drawing.Size(390, 17)
+        Me.HeatmapCheckBox.Size = New System.Drawing.Size(114, 17)
         Me.HeatmapCheckBox.TabIndex = 48
         Me.HeatmapCheckBox.Text = "Heatmap"
         Me.HeatmapCheckBox.UseVisualStyleBackColor = True
@@ -529,9 +576,9 @@ Partial Class GenomeWizardForm
         'AverageTrackCheckBox
         '
         Me.AverageTrackCheckBox.AutoSize = True
-        Me.AverageTrackCheckBox.Location = New System.Drawing.Point(816, 393)
+        Me.AverageTrackCheckBox.Location = New System.Drawing.Point(125, 26)
         Me.AverageTrackCheckBox.Name = "AverageTrackCheckBox"
-        Me.AverageTrackCheckBox.Size = New System.Drawing.Size(390, 17)
+        Me.AverageTrackCheckBox.Size = New System.Drawing.Size(114, 17)
         Me.AverageTrackCheckBox.TabIndex = 49
         Me.AverageTrackCheckBox.Text = "Average track"
         Me.AverageTrackCheckBox.UseVisualStyleBackColor = True
@@ -539,9 +586,9 @@ Partial Class GenomeWizardForm
         'FillTrackCheckBox
         '
         Me.FillTrackCheckBox.AutoSize = True
-        Me.FillTrackCheckBox.Location = New System.Drawing.Point(816, 420)
+        Me.FillTrackCheckBox.Location = New System.Drawing.Point(247, 26)
         Me.FillTrackCheckBox.Name = "FillTrackCheckBox"
-        Me.FillTrackCheckBox.Size = New System.Drawing.Size(390, 17)
+        Me.FillTrackCheckBox.Size = New System.Drawing.Size(114, 17)
         Me.FillTrackCheckBox.TabIndex = 50
         Me.FillTrackCheckBox.Text = "Fill track"
         Me.FillTrackCheckBox.UseVisualStyleBackColor = True
@@ -549,34 +596,41 @@ Partial Class GenomeWizardForm
         'SelectedLabel
         '
         Me.SelectedLabel.AutoSize = True
-        Me.SelectedLabel.Location = New System.Drawing.Point(816, 447)
+        Me.SelectedLabel.Location = New System.Drawing.Point(3, 22)
         Me.SelectedLabel.Name = "SelectedLabel"
-        Me.SelectedLabel.Size = New System.Drawing.Size(390, 13)
+        Me.SelectedLabel.Size = New System.Drawing.Size(358, 13)
         Me.SelectedLabel.TabIndex = 51
         Me.SelectedLabel.Text = "Selected"
         '
         'SelectionPanel
         '
-        Me.SelectionPanel.Location = New System.Drawing.Point(816, 471)
+        Me.SelectionPanel.Controls.Add(Me.SelectionTitleLabel)
+        Me.SelectionPanel.Controls.Add(Me.SelectedLabel)
+        Me.SelectionPanel.Controls.Add(Me.ApplyCheckBox)
+        Me.SelectionPanel.Controls.Add(Me.ApplyLabel)
+        Me.SelectionPanel.Controls.Add(Me.PositionTitleLabel)
+        Me.SelectionPanel.Controls.Add(Me.PositionComboBox)
+        Me.SelectionPanel.Controls.Add(Me.ChromosomeTitleLabel)
+        Me.SelectionPanel.Location = New System.Drawing.Point(3, 105)
         Me.SelectionPanel.Name = "SelectionPanel"
-        Me.SelectionPanel.Size = New System.Drawing.Size(390, 23)
+        Me.SelectionPanel.Size = New System.Drawing.Size(364, 129)
         Me.SelectionPanel.TabIndex = 52
         '
         'SelectionTitleLabel
         '
         Me.SelectionTitleLabel.AutoSize = True
-        Me.SelectionTitleLabel.Location = New System.Drawing.Point(816, 504)
+        Me.SelectionTitleLabel.Location = New System.Drawing.Point(3, 3)
         Me.SelectionTitleLabel.Name = "SelectionTitleLabel"
-        Me.SelectionTitleLabel.Size = New System.Drawing.Size(390, 13)
+        Me.SelectionTitleLabel.Size = New System.Drawing.Size(358, 13)
         Me.SelectionTitleLabel.TabIndex = 53
         Me.SelectionTitleLabel.Text = "Selection title"
         '
         'ApplyCheckBox
         '
         Me.ApplyCheckBox.AutoSize = True
-        Me.ApplyCheckBox.Location = New System.Drawing.Point(816, 531)
+        Me.ApplyCheckBox.Location = New System.Drawing.Point(3, 41)
         Me.ApplyCheckBox.Name = "ApplyCheckBox"
-        Me.ApplyCheckBox.Size = New System.Drawing.Size(390, 17)
+        Me.ApplyCheckBox.Size = New System.Drawing.Size(358, 17)
         Me.ApplyCheckBox.TabIndex = 54
         Me.ApplyCheckBox.Text = "Apply"
         Me.ApplyCheckBox.UseVisualStyleBackColor = True
@@ -584,96 +638,42 @@ Partial Class GenomeWizardForm
         'ApplyLabel
         '
         Me.ApplyLabel.AutoSize = True
-        Me.ApplyLabel.Location = New System.Drawing.Point(816, 558)
+        Me.ApplyLabel.Location = New System.Drawing.Point(3, 64)
         Me.ApplyLabel.Name = "ApplyLabel"
-        Me.ApplyLabel.Size = New System.Drawing.Size(390, 13)
+        Me.ApplyLabel.Size = New System.Drawing.Size(358, 13)
         Me.ApplyLabel.TabIndex = 55
         Me.ApplyLabel.Text = "Apply"
         '
         'PositionTitleLabel
         '
         Me.PositionTitleLabel.AutoSize = True
-        Me.PositionTitleLabel.Location = New System.Drawing.Point(816, 585)
+        Me.PositionTitleLabel.Location = New System.Drawing.Point(3, 86)
         Me.PositionTitleLabel.Name = "PositionTitleLabel"
-        Me.PositionTitleLabel.Size = New System.Drawing.Size(145, 13)
+        Me.PositionTitleLabel.Size = New System.Drawing.Size(143, 13)
         Me.PositionTitleLabel.TabIndex = 56
-        Me.PositionTitleLabel.Text = "Position ition title:"
+        Me.PositionTitleLabel.Text = "Position title:"
         '
         'PositionComboBox
         '
         Me.PositionComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.PositionComboBox.Location = New System.Drawing.Point(966, 582)
+        Me.PositionComboBox.Location = New System.Drawing.Point(151, 83)
         Me.PositionComboBox.Name = "PositionComboBox"
-        Me.PositionComboBox.Size = New System.Drawing.Size(240, 21)
+        Me.PositionComboBox.Size = New System.Drawing.Size(210, 21)
         Me.PositionComboBox.TabIndex = 57
         '
         'ChromosomeTitleLabel
         '
         Me.ChromosomeTitleLabel.AutoSize = True
-        Me.ChromosomeTitleLabel.Location = New System.Drawing.Point(816, 612)
+        Me.ChromosomeTitleLabel.Location = New System.Drawing.Point(3, 110)
         Me.ChromosomeTitleLabel.Name = "ChromosomeTitleLabel"
-        Me.ChromosomeTitleLabel.Size = New System.Drawing.Size(390, 13)
+        Me.ChromosomeTitleLabel.Size = New System.Drawing.Size(358, 13)
         Me.ChromosomeTitleLabel.TabIndex = 58
         Me.ChromosomeTitleLabel.Text = "Chromosome title"
         '
         'GenomeWizardForm
         '
-        Me.ClientSize = New System.Drawing.Size(1218, 736)
+        Me.ClientSize = New System.Drawing.Size(414, 356)
         Me.Controls.Add(Me.MainTabControl)
-        Me.Controls.Add(Me.DatasetListPanel)
-        Me.Controls.Add(Me.DatasetLabel)
-        Me.Controls.Add(Me.DatasetPanel)
-        Me.Controls.Add(Me.LoadDatasetButton)
-        Me.Controls.Add(Me.DatasetTitleLabel)
-        Me.Controls.Add(Me.DatasetListBox)
-        Me.Controls.Add(Me.SelectAllCheckBox)
-        Me.Controls.Add(Me.NextButton1)
-        Me.Controls.Add(Me.NextButton2)
-        Me.Controls.Add(Me.NextButton3)
-        Me.Controls.Add(Me.NextButton4)
-        Me.Controls.Add(Me.DatasetWarningLabel)
-        Me.Controls.Add(Me.RegionLabel)
-        Me.Controls.Add(Me.RegionPanel)
-        Me.Controls.Add(Me.RegionSetLabel)
-        Me.Controls.Add(Me.DownloadGenesetComboBox)
-        Me.Controls.Add(Me.LoadRegionsButton)
-        Me.Controls.Add(Me.PeakFindButton)
-        Me.Controls.Add(Me.PeakPanel)
-        Me.Controls.Add(Me.SelectAllRegionSetsCheckBox)
-        Me.Controls.Add(Me.RegionSetCountLabel)
-        Me.Controls.Add(Me.RegionSetListBox)
-        Me.Controls.Add(Me.FeatureLabel)
-        Me.Controls.Add(Me.ChromosomeLabel)
-        Me.Controls.Add(Me.BinLabel)
-        Me.Controls.Add(Me.DownloadReferenceGenomeButton)
-        Me.Controls.Add(Me.GenomeLabel)
-        Me.Controls.Add(Me.PositionLabel)
-        Me.Controls.Add(Me.FeatureComboBox)
-        Me.Controls.Add(Me.FeaturePanel)
-        Me.Controls.Add(Me.ResultPanel)
-        Me.Controls.Add(Me.OptionPanel)
-        Me.Controls.Add(Me.RegionSetWarningLabel)
-        Me.Controls.Add(Me.DisplayPanel)
-        Me.Controls.Add(Me.FillTrackPictureBox)
-        Me.Controls.Add(Me.HistogramPictureBox)
-        Me.Controls.Add(Me.AverageTrackPictureBox)
-        Me.Controls.Add(Me.HeatmapPictureBox)
-        Me.Controls.Add(Me.GraphPictureBox)
-        Me.Controls.Add(Me.ScatterPictureBox)
-        Me.Controls.Add(Me.ScatterCheckBox)
-        Me.Controls.Add(Me.HistogramCheckBox)
-        Me.Controls.Add(Me.GraphCheckBox)
-        Me.Controls.Add(Me.HeatmapCheckBox)
-        Me.Controls.Add(Me.AverageTrackCheckBox)
-        Me.Controls.Add(Me.FillTrackCheckBox)
-        Me.Controls.Add(Me.SelectedLabel)
-        Me.Controls.Add(Me.SelectionPanel)
-        Me.Controls.Add(Me.SelectionTitleLabel)
-        Me.Controls.Add(Me.ApplyCheckBox)
-        Me.Controls.Add(Me.ApplyLabel)
-        Me.Controls.Add(Me.PositionTitleLabel)
-        Me.Controls.Add(Me.PositionComboBox)
-        Me.Controls.Add(Me.ChromosomeTitleLabel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "GenomeWizardForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent

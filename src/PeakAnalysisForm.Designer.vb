@@ -145,29 +145,92 @@ Partial Class PeakAnalysisForm
         Me.TabControl1.Controls.Add(Me.GtTab)
         Me.TabControl1.Location = New System.Drawing.Point(12, 12)
         Me.TabControl1.Name = "TabControl1"
-        Me.TabControl1.Size = New System.Drawing.Size(390, 63)
+        Me.TabControl1.Size = New System.Drawing.Size(796, 512)
         Me.TabControl1.TabIndex = 0
         '
         'AltTab
         '
+        Me.AltTab.Controls.Add(Me.Label14)
+        Me.AltTab.Controls.Add(Me.AltSampleCombo)
+        Me.AltTab.Controls.Add(Me.Label15)
+        Me.AltTab.Controls.Add(Me.AltControlCombo)
+        Me.AltTab.Controls.Add(Me.GroupBox2)
+        Me.AltTab.Controls.Add(Me.AutoBinsizeCheck)
+        Me.AltTab.Controls.Add(Me.GroupBox3)
+        Me.AltTab.Controls.Add(Me.Label22)
+        Me.AltTab.Controls.Add(Me.AltMergeBox)
+        Me.AltTab.Controls.Add(Me.Label23)
+        Me.AltTab.Controls.Add(Me.AltPeaksetNameBox)
+        Me.AltTab.Controls.Add(Me.Label24)
+        Me.AltTab.Controls.Add(Me.AltLog2fdBox)
+        Me.AltTab.Controls.Add(Me.AltMonitorCheck)
+        Me.AltTab.Controls.Add(Me.AltPeakfindButton)
+        Me.AltTab.Controls.Add(Me.ProgressBar4)
+        Me.AltTab.Controls.Add(Me.AltStatusLabel)
+        Me.AltTab.Controls.Add(Me.AltExtraStatusLabel)
+        Me.AltTab.Controls.Add(Me.Label21)
+        Me.AltTab.Controls.Add(Me.AltPanel3)
         Me.AltTab.Location = New System.Drawing.Point(4, 22)
         Me.AltTab.Name = "AltTab"
-        Me.AltTab.Size = New System.Drawing.Size(382, 37)
+        Me.AltTab.Size = New System.Drawing.Size(788, 486)
         Me.AltTab.TabIndex = 1
         Me.AltTab.Text = "Alt"
         '
         'GtTab
         '
+        Me.GtTab.Controls.Add(Me.Label9)
+        Me.GtTab.Controls.Add(Me.SampleDatasetCombo)
+        Me.GtTab.Controls.Add(Me.Label1)
+        Me.GtTab.Controls.Add(Me.ControlDatasetCombo)
+        Me.GtTab.Controls.Add(Me.GroupBox1)
+        Me.GtTab.Controls.Add(Me.Label12)
+        Me.GtTab.Controls.Add(Me.WindowSizeBox)
+        Me.GtTab.Controls.Add(Me.Label3)
+        Me.GtTab.Controls.Add(Me.MergeBox)
+        Me.GtTab.Controls.Add(Me.Label13)
+        Me.GtTab.Controls.Add(Me.OmitBox)
+        Me.GtTab.Controls.Add(Me.Label4)
+        Me.GtTab.Controls.Add(Me.ResolutionBox)
+        Me.GtTab.Controls.Add(Me.Label8)
+        Me.GtTab.Controls.Add(Me.NegPValueBox)
+        Me.GtTab.Controls.Add(Me.Label11)
+        Me.GtTab.Controls.Add(Me.PosPValueBox)
+        Me.GtTab.Controls.Add(Me.Label2)
+        Me.GtTab.Controls.Add(Me.PeakSetNameBox)
+        Me.GtTab.Controls.Add(Me.Label6)
+        Me.GtTab.Controls.Add(Me.RelateToBox)
+        Me.GtTab.Controls.Add(Me.Label5)
+        Me.GtTab.Controls.Add(Me.MaxXBox)
+        Me.GtTab.Controls.Add(Me.FitButton)
+        Me.GtTab.Controls.Add(Me.ExploreButton)
+        Me.GtTab.Controls.Add(Me.Threshold1Button)
+        Me.GtTab.Controls.Add(Me.Threshold2Button)
+        Me.GtTab.Controls.Add(Me.Btn2DthrButton)
+        Me.GtTab.Controls.Add(Me.PeaksButton)
+        Me.GtTab.Controls.Add(Me.ReportButton)
+        Me.GtTab.Controls.Add(Me.YlogCheck)
+        Me.GtTab.Controls.Add(Me.HideOverlayCheck)
+        Me.GtTab.Controls.Add(Me.RefineEdgesCheck)
+        Me.GtTab.Controls.Add(Me.ProgressBar1)
+        Me.GtTab.Controls.Add(Me.ProgressBar2)
+        Me.GtTab.Controls.Add(Me.ProgressBar3)
+        Me.GtTab.Controls.Add(Me.StatusLabel)
+        Me.GtTab.Controls.Add(Me.ResultsLabel)
+        Me.GtTab.Controls.Add(Me.Label7)
+        Me.GtTab.Controls.Add(Me.Label10)
+        Me.GtTab.Controls.Add(Me.GtPanel1)
+        Me.GtTab.Controls.Add(Me.Panel2)
+        Me.GtTab.Controls.Add(Me.Panel3)
         Me.GtTab.Location = New System.Drawing.Point(4, 22)
         Me.GtTab.Name = "GtTab"
-        Me.GtTab.Size = New System.Drawing.Size(382, 37)
+        Me.GtTab.Size = New System.Drawing.Size(788, 486)
         Me.GtTab.TabIndex = 2
         Me.GtTab.Text = "Gt"
         '
         'Label22
         '
         Me.Label22.AutoSize = True
-        Me.Label22.Location = New System.Drawing.Point(12, 85)
+        Me.Label22.Location = New System.Drawing.Point(398, 185)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(145, 13)
         Me.Label22.TabIndex = 3
@@ -175,23 +238,23 @@ Partial Class PeakAnalysisForm
         '
         'AltMergeBox
         '
-        Me.AltMergeBox.Location = New System.Drawing.Point(162, 82)
+        Me.AltMergeBox.Location = New System.Drawing.Point(548, 182)
         Me.AltMergeBox.Name = "AltMergeBox"
-        Me.AltMergeBox.Size = New System.Drawing.Size(240, 21)
+        Me.AltMergeBox.Size = New System.Drawing.Size(234, 20)
         Me.AltMergeBox.TabIndex = 4
         '
         'AltStatusLabel
         '
         Me.AltStatusLabel.AutoSize = True
-        Me.AltStatusLabel.Location = New System.Drawing.Point(12, 112)
+        Me.AltStatusLabel.Location = New System.Drawing.Point(398, 338)
         Me.AltStatusLabel.Name = "AltStatusLabel"
-        Me.AltStatusLabel.Size = New System.Drawing.Size(390, 13)
+        Me.AltStatusLabel.Size = New System.Drawing.Size(384, 13)
         Me.AltStatusLabel.TabIndex = 5
         Me.AltStatusLabel.Text = "Alt status"
         '
         'AltPeakfindButton
         '
-        Me.AltPeakfindButton.Location = New System.Drawing.Point(12, 136)
+        Me.AltPeakfindButton.Location = New System.Drawing.Point(398, 283)
         Me.AltPeakfindButton.Name = "AltPeakfindButton"
         Me.AltPeakfindButton.Size = New System.Drawing.Size(180, 23)
         Me.AltPeakfindButton.TabIndex = 6
@@ -200,23 +263,31 @@ Partial Class PeakAnalysisForm
         '
         'GroupBox3
         '
-        Me.GroupBox3.Location = New System.Drawing.Point(12, 163)
+        Me.GroupBox3.Controls.Add(Me.Label18)
+        Me.GroupBox3.Controls.Add(Me.AltControlSizeBox)
+        Me.GroupBox3.Controls.Add(Me.AltSameSizeCheck)
+        Me.GroupBox3.Controls.Add(Me.Label16)
+        Me.GroupBox3.Controls.Add(Me.AltFdrBox)
+        Me.GroupBox3.Controls.Add(Me.AltAnalyseControlButton)
+        Me.GroupBox3.Controls.Add(Me.AltPanel2)
+        Me.GroupBox3.Location = New System.Drawing.Point(398, 6)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(390, 23)
+        Me.GroupBox3.Size = New System.Drawing.Size(384, 170)
         Me.GroupBox3.TabIndex = 7
         Me.GroupBox3.Text = "Options"
         '
         'AltPanel2
         '
-        Me.AltPanel2.Location = New System.Drawing.Point(12, 193)
+        Me.AltPanel2.Controls.Add(Me.AltPictureBox2)
+        Me.AltPanel2.Location = New System.Drawing.Point(6, 123)
         Me.AltPanel2.Name = "AltPanel2"
-        Me.AltPanel2.Size = New System.Drawing.Size(390, 23)
+        Me.AltPanel2.Size = New System.Drawing.Size(372, 41)
         Me.AltPanel2.TabIndex = 8
         '
         'Label18
         '
         Me.Label18.AutoSize = True
-        Me.Label18.Location = New System.Drawing.Point(12, 226)
+        Me.Label18.Location = New System.Drawing.Point(6, 22)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(145, 13)
         Me.Label18.TabIndex = 9
@@ -224,24 +295,24 @@ Partial Class PeakAnalysisForm
         '
         'AltControlSizeBox
         '
-        Me.AltControlSizeBox.Location = New System.Drawing.Point(162, 223)
+        Me.AltControlSizeBox.Location = New System.Drawing.Point(156, 19)
         Me.AltControlSizeBox.Name = "AltControlSizeBox"
-        Me.AltControlSizeBox.Size = New System.Drawing.Size(240, 21)
+        Me.AltControlSizeBox.Size = New System.Drawing.Size(222, 20)
         Me.AltControlSizeBox.TabIndex = 10
         '
         'AltSameSizeCheck
         '
         Me.AltSameSizeCheck.AutoSize = True
-        Me.AltSameSizeCheck.Location = New System.Drawing.Point(12, 253)
+        Me.AltSameSizeCheck.Location = New System.Drawing.Point(6, 45)
         Me.AltSameSizeCheck.Name = "AltSameSizeCheck"
-        Me.AltSameSizeCheck.Size = New System.Drawing.Size(390, 17)
+        Me.AltSameSizeCheck.Size = New System.Drawing.Size(372, 17)
         Me.AltSameSizeCheck.TabIndex = 11
         Me.AltSameSizeCheck.Text = "Alt same size"
         Me.AltSameSizeCheck.UseVisualStyleBackColor = True
         '
         'AltAnalyseControlButton
         '
-        Me.AltAnalyseControlButton.Location = New System.Drawing.Point(12, 277)
+        Me.AltAnalyseControlButton.Location = New System.Drawing.Point(6, 94)
         Me.AltAnalyseControlButton.Name = "AltAnalyseControlButton"
         Me.AltAnalyseControlButton.Size = New System.Drawing.Size(180, 23)
         Me.AltAnalyseControlButton.TabIndex = 12
@@ -251,7 +322,7 @@ Partial Class PeakAnalysisForm
         'Label16
         '
         Me.Label16.AutoSize = True
-        Me.Label16.Location = New System.Drawing.Point(12, 307)
+        Me.Label16.Location = New System.Drawing.Point(6, 71)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(145, 13)
         Me.Label16.TabIndex = 13
@@ -259,23 +330,31 @@ Partial Class PeakAnalysisForm
         '
         'AltFdrBox
         '
-        Me.AltFdrBox.Location = New System.Drawing.Point(162, 304)
+        Me.AltFdrBox.Location = New System.Drawing.Point(156, 68)
         Me.AltFdrBox.Name = "AltFdrBox"
-        Me.AltFdrBox.Size = New System.Drawing.Size(240, 21)
+        Me.AltFdrBox.Size = New System.Drawing.Size(222, 20)
         Me.AltFdrBox.TabIndex = 14
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(12, 331)
+        Me.GroupBox2.Controls.Add(Me.Label20)
+        Me.GroupBox2.Controls.Add(Me.AltSampleSizeBox)
+        Me.GroupBox2.Controls.Add(Me.Label17)
+        Me.GroupBox2.Controls.Add(Me.AltWindowSizeBox)
+        Me.GroupBox2.Controls.Add(Me.Label19)
+        Me.GroupBox2.Controls.Add(Me.AltPValueBox)
+        Me.GroupBox2.Controls.Add(Me.AltAnalyseSampleButton)
+        Me.GroupBox2.Controls.Add(Me.AltPanel1)
+        Me.GroupBox2.Location = New System.Drawing.Point(6, 60)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(390, 23)
+        Me.GroupBox2.Size = New System.Drawing.Size(384, 173)
         Me.GroupBox2.TabIndex = 15
         Me.GroupBox2.Text = "Options"
         '
         'Label20
         '
         Me.Label20.AutoSize = True
-        Me.Label20.Location = New System.Drawing.Point(12, 364)
+        Me.Label20.Location = New System.Drawing.Point(6, 22)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(145, 13)
         Me.Label20.TabIndex = 16
@@ -283,21 +362,22 @@ Partial Class PeakAnalysisForm
         '
         'AltSampleSizeBox
         '
-        Me.AltSampleSizeBox.Location = New System.Drawing.Point(162, 361)
+        Me.AltSampleSizeBox.Location = New System.Drawing.Point(156, 19)
         Me.AltSampleSizeBox.Name = "AltSampleSizeBox"
-        Me.AltSampleSizeBox.Size = New System.Drawing.Size(240, 21)
+        Me.AltSampleSizeBox.Size = New System.Drawing.Size(222, 20)
         Me.AltSampleSizeBox.TabIndex = 17
         '
         'AltPanel1
         '
-        Me.AltPanel1.Location = New System.Drawing.Point(12, 388)
+        Me.AltPanel1.Controls.Add(Me.AltPictureBox1)
+        Me.AltPanel1.Location = New System.Drawing.Point(6, 126)
         Me.AltPanel1.Name = "AltPanel1"
-        Me.AltPanel1.Size = New System.Drawing.Size(390, 23)
+        Me.AltPanel1.Size = New System.Drawing.Size(372, 41)
         Me.AltPanel1.TabIndex = 18
         '
         'AltAnalyseSampleButton
         '
-        Me.AltAnalyseSampleButton.Location = New System.Drawing.Point(12, 418)
+        Me.AltAnalyseSampleButton.Location = New System.Drawing.Point(6, 97)
         Me.AltAnalyseSampleButton.Name = "AltAnalyseSampleButton"
         Me.AltAnalyseSampleButton.Size = New System.Drawing.Size(180, 23)
         Me.AltAnalyseSampleButton.TabIndex = 19
@@ -307,7 +387,7 @@ Partial Class PeakAnalysisForm
         'Label17
         '
         Me.Label17.AutoSize = True
-        Me.Label17.Location = New System.Drawing.Point(12, 448)
+        Me.Label17.Location = New System.Drawing.Point(6, 48)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(145, 13)
         Me.Label17.TabIndex = 20
@@ -315,15 +395,15 @@ Partial Class PeakAnalysisForm
         '
         'AltWindowSizeBox
         '
-        Me.AltWindowSizeBox.Location = New System.Drawing.Point(162, 445)
+        Me.AltWindowSizeBox.Location = New System.Drawing.Point(156, 45)
         Me.AltWindowSizeBox.Name = "AltWindowSizeBox"
-        Me.AltWindowSizeBox.Size = New System.Drawing.Size(240, 21)
+        Me.AltWindowSizeBox.Size = New System.Drawing.Size(222, 20)
         Me.AltWindowSizeBox.TabIndex = 21
         '
         'Label19
         '
         Me.Label19.AutoSize = True
-        Me.Label19.Location = New System.Drawing.Point(12, 475)
+        Me.Label19.Location = New System.Drawing.Point(6, 74)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(145, 13)
         Me.Label19.TabIndex = 22
@@ -331,22 +411,22 @@ Partial Class PeakAnalysisForm
         '
         'AltPValueBox
         '
-        Me.AltPValueBox.Location = New System.Drawing.Point(162, 472)
+        Me.AltPValueBox.Location = New System.Drawing.Point(156, 71)
         Me.AltPValueBox.Name = "AltPValueBox"
-        Me.AltPValueBox.Size = New System.Drawing.Size(240, 21)
+        Me.AltPValueBox.Size = New System.Drawing.Size(222, 20)
         Me.AltPValueBox.TabIndex = 23
         '
         'ProgressBar4
         '
-        Me.ProgressBar4.Location = New System.Drawing.Point(12, 499)
+        Me.ProgressBar4.Location = New System.Drawing.Point(398, 312)
         Me.ProgressBar4.Name = "ProgressBar4"
-        Me.ProgressBar4.Size = New System.Drawing.Size(390, 20)
+        Me.ProgressBar4.Size = New System.Drawing.Size(384, 20)
         Me.ProgressBar4.TabIndex = 24
         '
         'Label14
         '
         Me.Label14.AutoSize = True
-        Me.Label14.Location = New System.Drawing.Point(12, 529)
+        Me.Label14.Location = New System.Drawing.Point(6, 9)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(145, 13)
         Me.Label14.TabIndex = 25
@@ -355,15 +435,15 @@ Partial Class PeakAnalysisForm
         'AltSampleCombo
         '
         Me.AltSampleCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.AltSampleCombo.Location = New System.Drawing.Point(162, 526)
+        Me.AltSampleCombo.Location = New System.Drawing.Point(156, 6)
         Me.AltSampleCombo.Name = "AltSampleCombo"
-        Me.AltSampleCombo.Size = New System.Drawing.Size(240, 21)
+        Me.AltSampleCombo.Size = New System.Drawing.Size(234, 21)
         Me.AltSampleCombo.TabIndex = 26
         '
         'Label15
         '
         Me.Label15.AutoSize = True
-        Me.Label15.Location = New System.Drawing.Point(12, 556)
+        Me.Label15.Location = New System.Drawing.Point(6, 36)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(145, 13)
         Me.Label15.TabIndex = 27
@@ -372,17 +452,17 @@ Partial Class PeakAnalysisForm
         'AltControlCombo
         '
         Me.AltControlCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.AltControlCombo.Location = New System.Drawing.Point(162, 553)
+        Me.AltControlCombo.Location = New System.Drawing.Point(156, 33)
         Me.AltControlCombo.Name = "AltControlCombo"
-        Me.AltControlCombo.Size = New System.Drawing.Size(240, 21)
+        Me.AltControlCombo.Size = New System.Drawing.Size(234, 21)
         Me.AltControlCombo.TabIndex = 28
         '
         'AutoBinsizeCheck
         '
         Me.AutoBinsizeCheck.AutoSize = True
-        Me.AutoBinsizeCheck.Location = New System.Drawing.Point(12, 583)
+        Me.AutoBinsizeCheck.Location = New System.Drawing.Point(6, 239)
         Me.AutoBinsizeCheck.Name = "AutoBinsizeCheck"
-        Me.AutoBinsizeCheck.Size = New System.Drawing.Size(390, 17)
+        Me.AutoBinsizeCheck.Size = New System.Drawing.Size(384, 17)
         Me.AutoBinsizeCheck.TabIndex = 29
         Me.AutoBinsizeCheck.Text = "Auto binsize"
         Me.AutoBinsizeCheck.UseVisualStyleBackColor = True
@@ -390,39 +470,41 @@ Partial Class PeakAnalysisForm
         'Label21
         '
         Me.Label21.AutoSize = True
-        Me.Label21.Location = New System.Drawing.Point(12, 610)
+        Me.Label21.Location = New System.Drawing.Point(398, 376)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(390, 13)
+        Me.Label21.Size = New System.Drawing.Size(384, 13)
         Me.Label21.TabIndex = 30
         Me.Label21.Text = ""
         '
         'AltPanel3
         '
-        Me.AltPanel3.Location = New System.Drawing.Point(414, 12)
+        Me.AltPanel3.Controls.Add(Me.AltPictureBox3)
+        Me.AltPanel3.Location = New System.Drawing.Point(398, 395)
         Me.AltPanel3.Name = "AltPanel3"
-        Me.AltPanel3.Size = New System.Drawing.Size(390, 23)
+        Me.AltPanel3.Size = New System.Drawing.Size(384, 41)
         Me.AltPanel3.TabIndex = 31
         '
         'GtPanel1
         '
-        Me.GtPanel1.Location = New System.Drawing.Point(414, 42)
+        Me.GtPanel1.Controls.Add(Me.GtPictureBox1)
+        Me.GtPanel1.Location = New System.Drawing.Point(398, 345)
         Me.GtPanel1.Name = "GtPanel1"
-        Me.GtPanel1.Size = New System.Drawing.Size(390, 23)
+        Me.GtPanel1.Size = New System.Drawing.Size(384, 41)
         Me.GtPanel1.TabIndex = 32
         '
         'Label5
         '
         Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(414, 75)
+        Me.Label5.Location = New System.Drawing.Point(6, 319)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(390, 13)
+        Me.Label5.Size = New System.Drawing.Size(145, 13)
         Me.Label5.TabIndex = 33
         Me.Label5.Text = ""
         '
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(414, 102)
+        Me.Label8.Location = New System.Drawing.Point(6, 215)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(145, 13)
         Me.Label8.TabIndex = 34
@@ -430,26 +512,26 @@ Partial Class PeakAnalysisForm
         '
         'NegPValueBox
         '
-        Me.NegPValueBox.Location = New System.Drawing.Point(564, 99)
+        Me.NegPValueBox.Location = New System.Drawing.Point(156, 212)
         Me.NegPValueBox.Name = "NegPValueBox"
-        Me.NegPValueBox.Size = New System.Drawing.Size(240, 21)
+        Me.NegPValueBox.Size = New System.Drawing.Size(234, 20)
         Me.NegPValueBox.TabIndex = 35
         '
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(414, 129)
+        Me.Label7.Location = New System.Drawing.Point(398, 307)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(390, 13)
+        Me.Label7.Size = New System.Drawing.Size(384, 13)
         Me.Label7.TabIndex = 36
         Me.Label7.Text = ""
         '
         'HideOverlayCheck
         '
         Me.HideOverlayCheck.AutoSize = True
-        Me.HideOverlayCheck.Location = New System.Drawing.Point(414, 156)
+        Me.HideOverlayCheck.Location = New System.Drawing.Point(398, 145)
         Me.HideOverlayCheck.Name = "HideOverlayCheck"
-        Me.HideOverlayCheck.Size = New System.Drawing.Size(390, 17)
+        Me.HideOverlayCheck.Size = New System.Drawing.Size(384, 17)
         Me.HideOverlayCheck.TabIndex = 37
         Me.HideOverlayCheck.Text = "Hide overlay"
         Me.HideOverlayCheck.UseVisualStyleBackColor = True
@@ -457,18 +539,18 @@ Partial Class PeakAnalysisForm
         'StatusLabel
         '
         Me.StatusLabel.AutoSize = True
-        Me.StatusLabel.Location = New System.Drawing.Point(414, 183)
+        Me.StatusLabel.Location = New System.Drawing.Point(398, 269)
         Me.StatusLabel.Name = "StatusLabel"
-        Me.StatusLabel.Size = New System.Drawing.Size(390, 13)
+        Me.StatusLabel.Size = New System.Drawing.Size(384, 13)
         Me.StatusLabel.TabIndex = 38
         Me.StatusLabel.Text = "Status"
         '
         'YlogCheck
         '
         Me.YlogCheck.AutoSize = True
-        Me.YlogCheck.Location = New System.Drawing.Point(414, 210)
+        Me.YlogCheck.Location = New System.Drawing.Point(398, 122)
         Me.YlogCheck.Name = "YlogCheck"
-        Me.YlogCheck.Size = New System.Drawing.Size(390, 17)
+        Me.YlogCheck.Size = New System.Drawing.Size(384, 17)
         Me.YlogCheck.TabIndex = 39
         Me.YlogCheck.Text = "Log y axis"
         Me.YlogCheck.UseVisualStyleBackColor = True
@@ -476,16 +558,16 @@ Partial Class PeakAnalysisForm
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(414, 237)
+        Me.Label1.Location = New System.Drawing.Point(6, 36)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(390, 13)
+        Me.Label1.Size = New System.Drawing.Size(145, 13)
         Me.Label1.TabIndex = 40
         Me.Label1.Text = ""
         '
         'Label13
         '
         Me.Label13.AutoSize = True
-        Me.Label13.Location = New System.Drawing.Point(414, 264)
+        Me.Label13.Location = New System.Drawing.Point(6, 163)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(145, 13)
         Me.Label13.TabIndex = 41
@@ -493,22 +575,22 @@ Partial Class PeakAnalysisForm
         '
         'OmitBox
         '
-        Me.OmitBox.Location = New System.Drawing.Point(564, 261)
+        Me.OmitBox.Location = New System.Drawing.Point(156, 160)
         Me.OmitBox.Name = "OmitBox"
-        Me.OmitBox.Size = New System.Drawing.Size(240, 21)
+        Me.OmitBox.Size = New System.Drawing.Size(234, 20)
         Me.OmitBox.TabIndex = 42
         '
         'ProgressBar2
         '
-        Me.ProgressBar2.Location = New System.Drawing.Point(414, 288)
+        Me.ProgressBar2.Location = New System.Drawing.Point(398, 217)
         Me.ProgressBar2.Name = "ProgressBar2"
-        Me.ProgressBar2.Size = New System.Drawing.Size(390, 20)
+        Me.ProgressBar2.Size = New System.Drawing.Size(384, 20)
         Me.ProgressBar2.TabIndex = 43
         '
         'Label9
         '
         Me.Label9.AutoSize = True
-        Me.Label9.Location = New System.Drawing.Point(414, 318)
+        Me.Label9.Location = New System.Drawing.Point(6, 9)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(145, 13)
         Me.Label9.TabIndex = 44
@@ -517,21 +599,21 @@ Partial Class PeakAnalysisForm
         'SampleDatasetCombo
         '
         Me.SampleDatasetCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.SampleDatasetCombo.Location = New System.Drawing.Point(564, 315)
+        Me.SampleDatasetCombo.Location = New System.Drawing.Point(156, 6)
         Me.SampleDatasetCombo.Name = "SampleDatasetCombo"
-        Me.SampleDatasetCombo.Size = New System.Drawing.Size(240, 21)
+        Me.SampleDatasetCombo.Size = New System.Drawing.Size(234, 21)
         Me.SampleDatasetCombo.TabIndex = 45
         '
         'MaxXBox
         '
-        Me.MaxXBox.Location = New System.Drawing.Point(564, 342)
+        Me.MaxXBox.Location = New System.Drawing.Point(156, 316)
         Me.MaxXBox.Name = "MaxXBox"
-        Me.MaxXBox.Size = New System.Drawing.Size(240, 21)
+        Me.MaxXBox.Size = New System.Drawing.Size(234, 20)
         Me.MaxXBox.TabIndex = 46
         '
         'Threshold2Button
         '
-        Me.Threshold2Button.Location = New System.Drawing.Point(414, 369)
+        Me.Threshold2Button.Location = New System.Drawing.Point(586, 35)
         Me.Threshold2Button.Name = "Threshold2Button"
         Me.Threshold2Button.Size = New System.Drawing.Size(180, 23)
         Me.Threshold2Button.TabIndex = 47
@@ -541,7 +623,7 @@ Partial Class PeakAnalysisForm
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(414, 399)
+        Me.Label4.Location = New System.Drawing.Point(6, 189)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(145, 13)
         Me.Label4.TabIndex = 48
@@ -549,14 +631,14 @@ Partial Class PeakAnalysisForm
         '
         'ResolutionBox
         '
-        Me.ResolutionBox.Location = New System.Drawing.Point(564, 396)
+        Me.ResolutionBox.Location = New System.Drawing.Point(156, 186)
         Me.ResolutionBox.Name = "ResolutionBox"
-        Me.ResolutionBox.Size = New System.Drawing.Size(240, 21)
+        Me.ResolutionBox.Size = New System.Drawing.Size(234, 20)
         Me.ResolutionBox.TabIndex = 49
         '
         'ReportButton
         '
-        Me.ReportButton.Location = New System.Drawing.Point(414, 423)
+        Me.ReportButton.Location = New System.Drawing.Point(398, 93)
         Me.ReportButton.Name = "ReportButton"
         Me.ReportButton.Size = New System.Drawing.Size(180, 23)
         Me.ReportButton.TabIndex = 50
@@ -566,41 +648,42 @@ Partial Class PeakAnalysisForm
         'ControlDatasetCombo
         '
         Me.ControlDatasetCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ControlDatasetCombo.Location = New System.Drawing.Point(564, 450)
+        Me.ControlDatasetCombo.Location = New System.Drawing.Point(156, 33)
         Me.ControlDatasetCombo.Name = "ControlDatasetCombo"
-        Me.ControlDatasetCombo.Size = New System.Drawing.Size(240, 21)
+        Me.ControlDatasetCombo.Size = New System.Drawing.Size(234, 21)
         Me.ControlDatasetCombo.TabIndex = 51
         '
         'RefineEdgesCheck
         '
         Me.RefineEdgesCheck.AutoSize = True
-        Me.RefineEdgesCheck.Location = New System.Drawing.Point(414, 480)
+        Me.RefineEdgesCheck.Location = New System.Drawing.Point(398, 168)
         Me.RefineEdgesCheck.Name = "RefineEdgesCheck"
-        Me.RefineEdgesCheck.Size = New System.Drawing.Size(390, 17)
+        Me.RefineEdgesCheck.Size = New System.Drawing.Size(384, 17)
         Me.RefineEdgesCheck.TabIndex = 52
         Me.RefineEdgesCheck.Text = "Refine edges"
         Me.RefineEdgesCheck.UseVisualStyleBackColor = True
         '
         'Panel2
         '
-        Me.Panel2.Location = New System.Drawing.Point(414, 504)
+        Me.Panel2.Controls.Add(Me.PictureBox2)
+        Me.Panel2.Location = New System.Drawing.Point(398, 392)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(390, 23)
+        Me.Panel2.Size = New System.Drawing.Size(384, 41)
         Me.Panel2.TabIndex = 53
         '
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(414, 537)
+        Me.Label6.Location = New System.Drawing.Point(6, 293)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(390, 13)
+        Me.Label6.Size = New System.Drawing.Size(145, 13)
         Me.Label6.TabIndex = 54
         Me.Label6.Text = ""
         '
         'Label12
         '
         Me.Label12.AutoSize = True
-        Me.Label12.Location = New System.Drawing.Point(414, 564)
+        Me.Label12.Location = New System.Drawing.Point(6, 111)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(145, 13)
         Me.Label12.TabIndex = 55
@@ -608,15 +691,15 @@ Partial Class PeakAnalysisForm
         '
         'WindowSizeBox
         '
-        Me.WindowSizeBox.Location = New System.Drawing.Point(564, 561)
+        Me.WindowSizeBox.Location = New System.Drawing.Point(156, 108)
         Me.WindowSizeBox.Name = "WindowSizeBox"
-        Me.WindowSizeBox.Size = New System.Drawing.Size(240, 21)
+        Me.WindowSizeBox.Size = New System.Drawing.Size(234, 20)
         Me.WindowSizeBox.TabIndex = 56
         '
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(414, 591)
+        Me.Label3.Location = New System.Drawing.Point(6, 137)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(145, 13)
         Me.Label3.TabIndex = 57
@@ -624,9 +707,9 @@ Partial Class PeakAnalysisForm
         '
         'MergeBox
         '
-        Me.MergeBox.Location = New System.Drawing.Point(564, 588)
+        Me.MergeBox.Location = New System.Drawing.Point(156, 134)
         Me.MergeBox.Name = "MergeBox"
-        Me.MergeBox.Size = New System.Drawing.Size(240, 21)
+        Me.MergeBox.Size = New System.Drawing.Size(234, 20)
         Me.MergeBox.TabIndex = 58
         '
         'GroupBox1
@@ -634,18 +717,18 @@ Partial Class PeakAnalysisForm
         Me.GroupBox1.Controls.Add(Me.NormalRadio)
         Me.GroupBox1.Controls.Add(Me.NegBinomRadio)
         Me.GroupBox1.Controls.Add(Me.PoissonRadio)
-        Me.GroupBox1.Location = New System.Drawing.Point(816, 12)
+        Me.GroupBox1.Location = New System.Drawing.Point(6, 60)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(390, 92)
+        Me.GroupBox1.Size = New System.Drawing.Size(384, 42)
         Me.GroupBox1.TabIndex = 59
         Me.GroupBox1.Text = "Options"
         '
         'NormalRadio
         '
         Me.NormalRadio.AutoSize = True
-        Me.NormalRadio.Location = New System.Drawing.Point(10, 18)
+        Me.NormalRadio.Location = New System.Drawing.Point(6, 19)
         Me.NormalRadio.Name = "NormalRadio"
-        Me.NormalRadio.Size = New System.Drawing.Size(370, 17)
+        Me.NormalRadio.Size = New System.Drawing.Size(118, 17)
         Me.NormalRadio.TabIndex = 60
         Me.NormalRadio.Text = "Normal"
         Me.NormalRadio.UseVisualStyleBackColor = True
@@ -653,9 +736,9 @@ Partial Class PeakAnalysisForm
         'NegBinomRadio
         '
         Me.NegBinomRadio.AutoSize = True
-        Me.NegBinomRadio.Location = New System.Drawing.Point(10, 41)
+        Me.NegBinomRadio.Location = New System.Drawing.Point(132, 19)
         Me.NegBinomRadio.Name = "NegBinomRadio"
-        Me.NegBinomRadio.Size = New System.Drawing.Size(370, 17)
+        Me.NegBinomRadio.Size = New System.Drawing.Size(118, 17)
         Me.NegBinomRadio.TabIndex = 61
         Me.NegBinomRadio.Text = "Neg binom"
         Me.NegBinomRadio.UseVisualStyleBackColor = True
@@ -663,9 +746,9 @@ Partial Class PeakAnalysisForm
         'PoissonRadio
         '
         Me.PoissonRadio.AutoSize = True
-        Me.PoissonRadio.Location = New System.Drawing.Point(10, 64)
+        Me.PoissonRadio.Location = New System.Drawing.Point(258, 19)
         Me.PoissonRadio.Name = "PoissonRadio"
-        Me.PoissonRadio.Size = New System.Drawing.Size(370, 17)
+        Me.PoissonRadio.Size = New System.Drawing.Size(118, 17)
         Me.PoissonRadio.TabIndex = 62
         Me.PoissonRadio.Text = "Poisson"
         Me.PoissonRadio.UseVisualStyleBackColor = True
@@ -673,7 +756,7 @@ Partial Class PeakAnalysisForm
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(816, 114)
+        Me.Label2.Location = New System.Drawing.Point(6, 267)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(145, 13)
         Me.Label2.TabIndex = 63
@@ -681,15 +764,15 @@ Partial Class PeakAnalysisForm
         '
         'PeakSetNameBox
         '
-        Me.PeakSetNameBox.Location = New System.Drawing.Point(966, 111)
+        Me.PeakSetNameBox.Location = New System.Drawing.Point(156, 264)
         Me.PeakSetNameBox.Name = "PeakSetNameBox"
-        Me.PeakSetNameBox.Size = New System.Drawing.Size(240, 21)
+        Me.PeakSetNameBox.Size = New System.Drawing.Size(234, 20)
         Me.PeakSetNameBox.TabIndex = 64
         '
         'Label11
         '
         Me.Label11.AutoSize = True
-        Me.Label11.Location = New System.Drawing.Point(816, 141)
+        Me.Label11.Location = New System.Drawing.Point(6, 241)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(145, 13)
         Me.Label11.TabIndex = 65
@@ -697,28 +780,29 @@ Partial Class PeakAnalysisForm
         '
         'PosPValueBox
         '
-        Me.PosPValueBox.Location = New System.Drawing.Point(966, 138)
+        Me.PosPValueBox.Location = New System.Drawing.Point(156, 238)
         Me.PosPValueBox.Name = "PosPValueBox"
-        Me.PosPValueBox.Size = New System.Drawing.Size(240, 21)
+        Me.PosPValueBox.Size = New System.Drawing.Size(234, 20)
         Me.PosPValueBox.TabIndex = 66
         '
         'ProgressBar1
         '
-        Me.ProgressBar1.Location = New System.Drawing.Point(816, 165)
+        Me.ProgressBar1.Location = New System.Drawing.Point(398, 191)
         Me.ProgressBar1.Name = "ProgressBar1"
-        Me.ProgressBar1.Size = New System.Drawing.Size(390, 20)
+        Me.ProgressBar1.Size = New System.Drawing.Size(384, 20)
         Me.ProgressBar1.TabIndex = 67
         '
         'Panel3
         '
-        Me.Panel3.Location = New System.Drawing.Point(816, 192)
+        Me.Panel3.Controls.Add(Me.PictureBox3)
+        Me.Panel3.Location = New System.Drawing.Point(398, 439)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(390, 23)
+        Me.Panel3.Size = New System.Drawing.Size(384, 41)
         Me.Panel3.TabIndex = 68
         '
         'Btn2DthrButton
         '
-        Me.Btn2DthrButton.Location = New System.Drawing.Point(816, 222)
+        Me.Btn2DthrButton.Location = New System.Drawing.Point(398, 64)
         Me.Btn2DthrButton.Name = "Btn2DthrButton"
         Me.Btn2DthrButton.Size = New System.Drawing.Size(180, 23)
         Me.Btn2DthrButton.TabIndex = 69
@@ -727,14 +811,14 @@ Partial Class PeakAnalysisForm
         '
         'ProgressBar3
         '
-        Me.ProgressBar3.Location = New System.Drawing.Point(816, 249)
+        Me.ProgressBar3.Location = New System.Drawing.Point(398, 243)
         Me.ProgressBar3.Name = "ProgressBar3"
-        Me.ProgressBar3.Size = New System.Drawing.Size(390, 20)
+        Me.ProgressBar3.Size = New System.Drawing.Size(384, 20)
         Me.ProgressBar3.TabIndex = 70
         '
         'Threshold1Button
         '
-        Me.Threshold1Button.Location = New System.Drawing.Point(816, 276)
+        Me.Threshold1Button.Location = New System.Drawing.Point(398, 35)
         Me.Threshold1Button.Name = "Threshold1Button"
         Me.Threshold1Button.Size = New System.Drawing.Size(180, 23)
         Me.Threshold1Button.TabIndex = 71
@@ -744,15 +828,15 @@ Partial Class PeakAnalysisForm
         'Label10
         '
         Me.Label10.AutoSize = True
-        Me.Label10.Location = New System.Drawing.Point(816, 306)
+        Me.Label10.Location = New System.Drawing.Point(398, 326)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(390, 13)
+        Me.Label10.Size = New System.Drawing.Size(384, 13)
         Me.Label10.TabIndex = 72
         Me.Label10.Text = ""
         '
         'PeaksButton
         '
-        Me.PeaksButton.Location = New System.Drawing.Point(816, 330)
+        Me.PeaksButton.Location = New System.Drawing.Point(586, 64)
         Me.PeaksButton.Name = "PeaksButton"
         Me.PeaksButton.Size = New System.Drawing.Size(180, 23)
         Me.PeaksButton.TabIndex = 73
@@ -761,7 +845,7 @@ Partial Class PeakAnalysisForm
         '
         'ExploreButton
         '
-        Me.ExploreButton.Location = New System.Drawing.Point(816, 357)
+        Me.ExploreButton.Location = New System.Drawing.Point(586, 6)
         Me.ExploreButton.Name = "ExploreButton"
         Me.ExploreButton.Size = New System.Drawing.Size(180, 23)
         Me.ExploreButton.TabIndex = 74
@@ -771,22 +855,22 @@ Partial Class PeakAnalysisForm
         'ResultsLabel
         '
         Me.ResultsLabel.AutoSize = True
-        Me.ResultsLabel.Location = New System.Drawing.Point(816, 387)
+        Me.ResultsLabel.Location = New System.Drawing.Point(398, 288)
         Me.ResultsLabel.Name = "ResultsLabel"
-        Me.ResultsLabel.Size = New System.Drawing.Size(145, 13)
+        Me.ResultsLabel.Size = New System.Drawing.Size(384, 13)
         Me.ResultsLabel.TabIndex = 75
         Me.ResultsLabel.Text = "Results:"
         '
         'RelateToBox
         '
-        Me.RelateToBox.Location = New System.Drawing.Point(966, 384)
+        Me.RelateToBox.Location = New System.Drawing.Point(156, 290)
         Me.RelateToBox.Name = "RelateToBox"
-        Me.RelateToBox.Size = New System.Drawing.Size(240, 21)
+        Me.RelateToBox.Size = New System.Drawing.Size(234, 20)
         Me.RelateToBox.TabIndex = 76
         '
         'FitButton
         '
-        Me.FitButton.Location = New System.Drawing.Point(816, 411)
+        Me.FitButton.Location = New System.Drawing.Point(398, 6)
         Me.FitButton.Name = "FitButton"
         Me.FitButton.Size = New System.Drawing.Size(180, 23)
         Me.FitButton.TabIndex = 77
@@ -796,7 +880,7 @@ Partial Class PeakAnalysisForm
         'Label23
         '
         Me.Label23.AutoSize = True
-        Me.Label23.Location = New System.Drawing.Point(816, 441)
+        Me.Label23.Location = New System.Drawing.Point(398, 211)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(145, 13)
         Me.Label23.TabIndex = 78
@@ -804,15 +888,15 @@ Partial Class PeakAnalysisForm
         '
         'AltPeaksetNameBox
         '
-        Me.AltPeaksetNameBox.Location = New System.Drawing.Point(966, 438)
+        Me.AltPeaksetNameBox.Location = New System.Drawing.Point(548, 208)
         Me.AltPeaksetNameBox.Name = "AltPeaksetNameBox"
-        Me.AltPeaksetNameBox.Size = New System.Drawing.Size(240, 21)
+        Me.AltPeaksetNameBox.Size = New System.Drawing.Size(234, 20)
         Me.AltPeaksetNameBox.TabIndex = 79
         '
         'Label24
         '
         Me.Label24.AutoSize = True
-        Me.Label24.Location = New System.Drawing.Point(816, 468)
+        Me.Label24.Location = New System.Drawing.Point(398, 237)
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(145, 13)
         Me.Label24.TabIndex = 80
@@ -820,17 +904,17 @@ Partial Class PeakAnalysisForm
         '
         'AltLog2fdBox
         '
-        Me.AltLog2fdBox.Location = New System.Drawing.Point(966, 465)
+        Me.AltLog2fdBox.Location = New System.Drawing.Point(548, 234)
         Me.AltLog2fdBox.Name = "AltLog2fdBox"
-        Me.AltLog2fdBox.Size = New System.Drawing.Size(240, 21)
+        Me.AltLog2fdBox.Size = New System.Drawing.Size(234, 20)
         Me.AltLog2fdBox.TabIndex = 81
         '
         'AltMonitorCheck
         '
         Me.AltMonitorCheck.AutoSize = True
-        Me.AltMonitorCheck.Location = New System.Drawing.Point(816, 495)
+        Me.AltMonitorCheck.Location = New System.Drawing.Point(398, 260)
         Me.AltMonitorCheck.Name = "AltMonitorCheck"
-        Me.AltMonitorCheck.Size = New System.Drawing.Size(390, 17)
+        Me.AltMonitorCheck.Size = New System.Drawing.Size(384, 17)
         Me.AltMonitorCheck.TabIndex = 82
         Me.AltMonitorCheck.Text = "Alt monitor"
         Me.AltMonitorCheck.UseVisualStyleBackColor = True
@@ -838,80 +922,80 @@ Partial Class PeakAnalysisForm
         'AltExtraStatusLabel
         '
         Me.AltExtraStatusLabel.AutoSize = True
-        Me.AltExtraStatusLabel.Location = New System.Drawing.Point(816, 522)
+        Me.AltExtraStatusLabel.Location = New System.Drawing.Point(398, 357)
         Me.AltExtraStatusLabel.Name = "AltExtraStatusLabel"
-        Me.AltExtraStatusLabel.Size = New System.Drawing.Size(390, 13)
+        Me.AltExtraStatusLabel.Size = New System.Drawing.Size(384, 13)
         Me.AltExtraStatusLabel.TabIndex = 83
         Me.AltExtraStatusLabel.Text = "Alt extra status"
         '
         'Label25
         '
         Me.Label25.AutoSize = True
-        Me.Label25.Location = New System.Drawing.Point(816, 549)
+        Me.Label25.Location = New System.Drawing.Point(85, 539)
         Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(390, 13)
+        Me.Label25.Size = New System.Drawing.Size(200, 13)
         Me.Label25.TabIndex = 84
         Me.Label25.Text = ""
         '
         'TutorialPointerPanel
         '
-        Me.TutorialPointerPanel.Location = New System.Drawing.Point(816, 573)
+        Me.TutorialPointerPanel.Location = New System.Drawing.Point(290, 530)
         Me.TutorialPointerPanel.Name = "TutorialPointerPanel"
-        Me.TutorialPointerPanel.Size = New System.Drawing.Size(390, 23)
+        Me.TutorialPointerPanel.Size = New System.Drawing.Size(32, 23)
         Me.TutorialPointerPanel.TabIndex = 85
         '
         'AltPictureBox2
         '
-        Me.AltPictureBox2.Location = New System.Drawing.Point(12, 644)
+        Me.AltPictureBox2.Location = New System.Drawing.Point(3, 3)
         Me.AltPictureBox2.Name = "AltPictureBox2"
         Me.AltPictureBox2.Size = New System.Drawing.Size(32, 32)
         Me.AltPictureBox2.TabIndex = 86
         '
         'AltPictureBox1
         '
-        Me.AltPictureBox1.Location = New System.Drawing.Point(52, 644)
+        Me.AltPictureBox1.Location = New System.Drawing.Point(3, 3)
         Me.AltPictureBox1.Name = "AltPictureBox1"
         Me.AltPictureBox1.Size = New System.Drawing.Size(32, 32)
         Me.AltPictureBox1.TabIndex = 87
         '
         'GtPictureBox1
         '
-        Me.GtPictureBox1.Location = New System.Drawing.Point(92, 644)
+        Me.GtPictureBox1.Location = New System.Drawing.Point(3, 3)
         Me.GtPictureBox1.Name = "GtPictureBox1"
         Me.GtPictureBox1.Size = New System.Drawing.Size(32, 32)
         Me.GtPictureBox1.TabIndex = 88
         '
         'PictureBox2
         '
-        Me.PictureBox2.Location = New System.Drawing.Point(132, 644)
+        Me.PictureBox2.Location = New System.Drawing.Point(3, 3)
         Me.PictureBox2.Name = "PictureBox2"
         Me.PictureBox2.Size = New System.Drawing.Size(32, 32)
         Me.PictureBox2.TabIndex = 89
         '
         'PictureBox3
         '
-        Me.PictureBox3.Location = New System.Drawing.Point(172, 644)
+        Me.PictureBox3.Location = New System.Drawing.Point(3, 3)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(32, 32)
         Me.PictureBox3.TabIndex = 90
         '
         'PictureBox4
         '
-        Me.PictureBox4.Location = New System.Drawing.Point(212, 644)
+        Me.PictureBox4.Location = New System.Drawing.Point(12, 530)
         Me.PictureBox4.Name = "PictureBox4"
         Me.PictureBox4.Size = New System.Drawing.Size(32, 32)
         Me.PictureBox4.TabIndex = 91
         '
         'AltPictureBox3
         '
-        Me.AltPictureBox3.Location = New System.Drawing.Point(252, 644)
+        Me.AltPictureBox3.Location = New System.Drawing.Point(3, 3)
         Me.AltPictureBox3.Name = "AltPictureBox3"
         Me.AltPictureBox3.Size = New System.Drawing.Size(32, 32)
         Me.AltPictureBox3.TabIndex = 92
         '
         'ShowHintButton
         '
-        Me.ShowHintButton.Location = New System.Drawing.Point(292, 649)
+        Me.ShowHintButton.Location = New System.Drawing.Point(52, 535)
         Me.ShowHintButton.Name = "ShowHintButton"
         Me.ShowHintButton.Size = New System.Drawing.Size(25, 22)
         Me.ShowHintButton.TabIndex = 93
@@ -921,7 +1005,7 @@ Partial Class PeakAnalysisForm
         'ExitButton
         '
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.ExitButton.Location = New System.Drawing.Point(1116, 644)
+        Me.ExitButton.Location = New System.Drawing.Point(718, 530)
         Me.ExitButton.Name = "ExitButton"
         Me.ExitButton.Size = New System.Drawing.Size(90, 30)
         Me.ExitButton.TabIndex = 94
@@ -930,96 +1014,12 @@ Partial Class PeakAnalysisForm
         '
         'PeakAnalysisForm
         '
-        Me.ClientSize = New System.Drawing.Size(1218, 689)
+        Me.ClientSize = New System.Drawing.Size(820, 574)
         Me.Controls.Add(Me.TabControl1)
-        Me.Controls.Add(Me.Label22)
-        Me.Controls.Add(Me.AltMergeBox)
-        Me.Controls.Add(Me.AltStatusLabel)
-        Me.Controls.Add(Me.AltPeakfindButton)
-        Me.Controls.Add(Me.GroupBox3)
-        Me.Controls.Add(Me.AltPanel2)
-        Me.Controls.Add(Me.Label18)
-        Me.Controls.Add(Me.AltControlSizeBox)
-        Me.Controls.Add(Me.AltSameSizeCheck)
-        Me.Controls.Add(Me.AltAnalyseControlButton)
-        Me.Controls.Add(Me.Label16)
-        Me.Controls.Add(Me.AltFdrBox)
-        Me.Controls.Add(Me.GroupBox2)
-        Me.Controls.Add(Me.Label20)
-        Me.Controls.Add(Me.AltSampleSizeBox)
-        Me.Controls.Add(Me.AltPanel1)
-        Me.Controls.Add(Me.AltAnalyseSampleButton)
-        Me.Controls.Add(Me.Label17)
-        Me.Controls.Add(Me.AltWindowSizeBox)
-        Me.Controls.Add(Me.Label19)
-        Me.Controls.Add(Me.AltPValueBox)
-        Me.Controls.Add(Me.ProgressBar4)
-        Me.Controls.Add(Me.Label14)
-        Me.Controls.Add(Me.AltSampleCombo)
-        Me.Controls.Add(Me.Label15)
-        Me.Controls.Add(Me.AltControlCombo)
-        Me.Controls.Add(Me.AutoBinsizeCheck)
-        Me.Controls.Add(Me.Label21)
-        Me.Controls.Add(Me.AltPanel3)
-        Me.Controls.Add(Me.GtPanel1)
-        Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.NegPValueBox)
-        Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.HideOverlayCheck)
-        Me.Controls.Add(Me.StatusLabel)
-        Me.Controls.Add(Me.YlogCheck)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Label13)
-        Me.Controls.Add(Me.OmitBox)
-        Me.Controls.Add(Me.ProgressBar2)
-        Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me.SampleDatasetCombo)
-        Me.Controls.Add(Me.MaxXBox)
-        Me.Controls.Add(Me.Threshold2Button)
-        Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.ResolutionBox)
-        Me.Controls.Add(Me.ReportButton)
-        Me.Controls.Add(Me.ControlDatasetCombo)
-        Me.Controls.Add(Me.RefineEdgesCheck)
-        Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me.Label12)
-        Me.Controls.Add(Me.WindowSizeBox)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.MergeBox)
-        Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.PeakSetNameBox)
-        Me.Controls.Add(Me.Label11)
-        Me.Controls.Add(Me.PosPValueBox)
-        Me.Controls.Add(Me.ProgressBar1)
-        Me.Controls.Add(Me.Panel3)
-        Me.Controls.Add(Me.Btn2DthrButton)
-        Me.Controls.Add(Me.ProgressBar3)
-        Me.Controls.Add(Me.Threshold1Button)
-        Me.Controls.Add(Me.Label10)
-        Me.Controls.Add(Me.PeaksButton)
-        Me.Controls.Add(Me.ExploreButton)
-        Me.Controls.Add(Me.ResultsLabel)
-        Me.Controls.Add(Me.RelateToBox)
-        Me.Controls.Add(Me.FitButton)
-        Me.Controls.Add(Me.Label23)
-        Me.Controls.Add(Me.AltPeaksetNameBox)
-        Me.Controls.Add(Me.Label24)
-        Me.Controls.Add(Me.AltLog2fdBox)
-        Me.Controls.Add(Me.AltMonitorCheck)
-        Me.Controls.Add(Me.AltExtraStatusLabel)
+        Me.Controls.Add(Me.PictureBox4)
+        Me.Controls.Add(Me.ShowHintButton)
         Me.Controls.Add(Me.Label25)
         Me.Controls.Add(Me.TutorialPointerPanel)
-        Me.Controls.Add(Me.AltPictureBox2)
-        Me.Controls.Add(Me.AltPictureBox1)
-        Me.Controls.Add(Me.GtPictureBox1)
-        Me.Controls.Add(Me.PictureBox2)
-        Me.Controls.Add(Me.PictureBox3)
-        Me.Controls.Add(Me.PictureBox4)
-        Me.Controls.Add(Me.AltPictureBox3)
-        Me.Controls.Add(Me.ShowHintButton)
         Me.Controls.Add(Me.ExitButton)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "PeakAnalysisForm"

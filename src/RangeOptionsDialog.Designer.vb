@@ -170,7 +170,7 @@ Partial Class RangeOptionsDialog
         Me.PositionLabel.Name = "PositionLabel"
         Me.PositionLabel.Size = New System.Drawing.Size(145, 13)
         Me.PositionLabel.TabIndex = 13
-        Me.PositionLabel.Text = "Position ition:"
+        Me.PositionLabel.Text = "Position:"
         '
         'FeatureCombo
         '

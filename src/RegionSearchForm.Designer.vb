@@ -46,7 +46,7 @@ Partial Friend Class RegionSearchForm
         Me.PositionLabel.Name = "PositionLabel"
         Me.PositionLabel.Size = New System.Drawing.Size(145, 13)
         Me.PositionLabel.TabIndex = 0
-        Me.PositionLabel.Text = "Position ition:"
+        Me.PositionLabel.Text = "Position:"
         '
         'TargetPosCombo
         '
