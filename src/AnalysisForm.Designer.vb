@@ -119,7 +119,7 @@ Partial Class AnalysisForm
         '
         '_txtThresholdValue
         '
-        Me._txtThresholdValue.Location = New System.Drawing.Point(180, 194)
+        Me._txtThresholdValue.Location = New System.Drawing.Point(190, 194)
         Me._txtThresholdValue.Name = "_txtThresholdValue"
         Me._txtThresholdValue.Size = New System.Drawing.Size(80, 20)
         Me._txtThresholdValue.TabIndex = 8
@@ -128,7 +128,7 @@ Partial Class AnalysisForm
         'Label9
         '
         Me.Label9.AutoSize = True
-        Me.Label9.Location = New System.Drawing.Point(266, 197)
+        Me.Label9.Location = New System.Drawing.Point(276, 197)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(100, 13)
         Me.Label9.TabIndex = 9
@@ -146,7 +146,7 @@ Partial Class AnalysisForm
         '
         '_txtUpperlimit
         '
-        Me._txtUpperlimit.Location = New System.Drawing.Point(180, 220)
+        Me._txtUpperlimit.Location = New System.Drawing.Point(190, 220)
         Me._txtUpperlimit.Name = "_txtUpperlimit"
         Me._txtUpperlimit.Size = New System.Drawing.Size(80, 20)
         Me._txtUpperlimit.TabIndex = 11
@@ -155,7 +155,7 @@ Partial Class AnalysisForm
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(266, 223)
+        Me.Label1.Location = New System.Drawing.Point(276, 223)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(30, 13)
         Me.Label1.TabIndex = 12

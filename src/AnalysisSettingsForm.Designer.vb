@@ -322,7 +322,7 @@ Partial Class AnalysisSettingsForm
         '
         'MinimumSizeTextBox
         '
-        Me.MinimumSizeTextBox.Location = New System.Drawing.Point(90, 73)
+        Me.MinimumSizeTextBox.Location = New System.Drawing.Point(100, 73)
         Me.MinimumSizeTextBox.Name = "MinimumSizeTextBox"
         Me.MinimumSizeTextBox.Size = New System.Drawing.Size(50, 20)
         Me.MinimumSizeTextBox.TabIndex = 28
@@ -331,7 +331,7 @@ Partial Class AnalysisSettingsForm
         'MaxSizeLabel
         '
         Me.MaxSizeLabel.AutoSize = True
-        Me.MaxSizeLabel.Location = New System.Drawing.Point(160, 76)
+        Me.MaxSizeLabel.Location = New System.Drawing.Point(170, 76)
         Me.MaxSizeLabel.Name = "MaxSizeLabel"
         Me.MaxSizeLabel.Size = New System.Drawing.Size(75, 13)
         Me.MaxSizeLabel.TabIndex = 29
@@ -339,7 +339,7 @@ Partial Class AnalysisSettingsForm
         '
         'MaximumSizeTextBox
         '
-        Me.MaximumSizeTextBox.Location = New System.Drawing.Point(240, 73)
+        Me.MaximumSizeTextBox.Location = New System.Drawing.Point(265, 73)
         Me.MaximumSizeTextBox.Name = "MaximumSizeTextBox"
         Me.MaximumSizeTextBox.Size = New System.Drawing.Size(50, 20)
         Me.MaximumSizeTextBox.TabIndex = 30
@@ -348,7 +348,7 @@ Partial Class AnalysisSettingsForm
         'MaxSizeUnitLabel
         '
         Me.MaxSizeUnitLabel.AutoSize = True
-        Me.MaxSizeUnitLabel.Location = New System.Drawing.Point(296, 76)
+        Me.MaxSizeUnitLabel.Location = New System.Drawing.Point(320, 76)
         Me.MaxSizeUnitLabel.Name = "MaxSizeUnitLabel"
         Me.MaxSizeUnitLabel.Size = New System.Drawing.Size(40, 13)
         Me.MaxSizeUnitLabel.TabIndex = 31
@@ -357,7 +357,7 @@ Partial Class AnalysisSettingsForm
         'MaxSizeCaptionLabel
         '
         Me.MaxSizeCaptionLabel.AutoSize = True
-        Me.MaxSizeCaptionLabel.Location = New System.Drawing.Point(340, 76)
+        Me.MaxSizeCaptionLabel.Location = New System.Drawing.Point(368, 76)
         Me.MaxSizeCaptionLabel.Name = "MaxSizeCaptionLabel"
         Me.MaxSizeCaptionLabel.Size = New System.Drawing.Size(140, 13)
         Me.MaxSizeCaptionLabel.TabIndex = 32

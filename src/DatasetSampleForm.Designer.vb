@@ -225,9 +225,9 @@ Partial Class DatasetSampleForm
         '
         Me._dsetListbox2.Enabled = False
         Me._dsetListbox2.SelectionMode = System.Windows.Forms.SelectionMode.MultiSimple
-        Me._dsetListbox2.Location = New System.Drawing.Point(120, 226)
+        Me._dsetListbox2.Location = New System.Drawing.Point(30, 250)
         Me._dsetListbox2.Name = "_dsetListbox2"
-        Me._dsetListbox2.Size = New System.Drawing.Size(258, 64)
+        Me._dsetListbox2.Size = New System.Drawing.Size(348, 44)
         Me._dsetListbox2.TabIndex = 17
         '
         '_chkUnique2
@@ -250,11 +250,11 @@ Partial Class DatasetSampleForm
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(60, 376)
+        Me.Label7.Location = New System.Drawing.Point(60, 374)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(140, 13)
         Me.Label7.TabIndex = 20
-        Me.Label7.Text = "The dataset is transformed."
+        Me.Label7.Text = ""
         '
         '_btnShowHint2
         '

@@ -175,7 +175,7 @@ Partial Class DistributionFitForm
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(145, 13)
         Me.Label2.TabIndex = 12
-        Me.Label2.Text = "_txtn x bins:"
+        Me.Label2.Text = "X bins:"
         '
         '_txtnXBins2
         '

@@ -50,11 +50,9 @@ Partial Class GenesetSelectForm
         '
         Me.MethodGroupBox.Controls.Add(Me.TwoWayRadioButton)
         Me.MethodGroupBox.Controls.Add(Me.ThreeWayRadioButton)
-        Me.MethodGroupBox.Controls.Add(Me.NameRadioButton)
-        Me.MethodGroupBox.Controls.Add(Me.AccessionRadioButton)
         Me.MethodGroupBox.Location = New System.Drawing.Point(12, 12)
         Me.MethodGroupBox.Name = "MethodGroupBox"
-        Me.MethodGroupBox.Size = New System.Drawing.Size(388, 70)
+        Me.MethodGroupBox.Size = New System.Drawing.Size(388, 46)
         Me.MethodGroupBox.TabIndex = 0
         Me.MethodGroupBox.Text = "Overlap"
         '
@@ -83,7 +81,7 @@ Partial Class GenesetSelectForm
         '
         Me.NameRadioButton.AutoSize = True
         Me.NameRadioButton.Checked = True
-        Me.NameRadioButton.Location = New System.Drawing.Point(10, 44)
+        Me.NameRadioButton.Location = New System.Drawing.Point(10, 20)
         Me.NameRadioButton.Name = "NameRadioButton"
         Me.NameRadioButton.Size = New System.Drawing.Size(120, 17)
         Me.NameRadioButton.TabIndex = 3
@@ -93,7 +91,7 @@ Partial Class GenesetSelectForm
         'AccessionRadioButton
         '
         Me.AccessionRadioButton.AutoSize = True
-        Me.AccessionRadioButton.Location = New System.Drawing.Point(180, 44)
+        Me.AccessionRadioButton.Location = New System.Drawing.Point(180, 20)
         Me.AccessionRadioButton.Name = "AccessionRadioButton"
         Me.AccessionRadioButton.Size = New System.Drawing.Size(120, 17)
         Me.AccessionRadioButton.TabIndex = 4
@@ -102,53 +100,51 @@ Partial Class GenesetSelectForm
         '
         'GenesetGroupBox
         '
-        Me.GenesetGroupBox.Controls.Add(Me.GenesetLabel)
-        Me.GenesetGroupBox.Controls.Add(Me.Geneset1ComboBox)
-        Me.GenesetGroupBox.Controls.Add(Me.Geneset2ComboBox)
-        Me.GenesetGroupBox.Controls.Add(Me.Geneset3ComboBox)
-        Me.GenesetGroupBox.Location = New System.Drawing.Point(12, 88)
+        Me.GenesetGroupBox.Controls.Add(Me.NameRadioButton)
+        Me.GenesetGroupBox.Controls.Add(Me.AccessionRadioButton)
+        Me.GenesetGroupBox.Location = New System.Drawing.Point(12, 64)
         Me.GenesetGroupBox.Name = "GenesetGroupBox"
-        Me.GenesetGroupBox.Size = New System.Drawing.Size(388, 120)
+        Me.GenesetGroupBox.Size = New System.Drawing.Size(388, 46)
         Me.GenesetGroupBox.TabIndex = 5
         Me.GenesetGroupBox.Text = "Gene sets"
         '
         'GenesetLabel
         '
         Me.GenesetLabel.AutoSize = True
-        Me.GenesetLabel.Location = New System.Drawing.Point(10, 20)
+        Me.GenesetLabel.Location = New System.Drawing.Point(12, 123)
         Me.GenesetLabel.Name = "GenesetLabel"
-        Me.GenesetLabel.Size = New System.Drawing.Size(120, 13)
+        Me.GenesetLabel.Size = New System.Drawing.Size(124, 13)
         Me.GenesetLabel.TabIndex = 6
         Me.GenesetLabel.Text = "First, second, third:"
         '
         'Geneset1ComboBox
         '
         Me.Geneset1ComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.Geneset1ComboBox.Location = New System.Drawing.Point(130, 17)
+        Me.Geneset1ComboBox.Location = New System.Drawing.Point(142, 120)
         Me.Geneset1ComboBox.Name = "Geneset1ComboBox"
-        Me.Geneset1ComboBox.Size = New System.Drawing.Size(248, 21)
+        Me.Geneset1ComboBox.Size = New System.Drawing.Size(258, 21)
         Me.Geneset1ComboBox.TabIndex = 7
         '
         'Geneset2ComboBox
         '
         Me.Geneset2ComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.Geneset2ComboBox.Location = New System.Drawing.Point(130, 44)
+        Me.Geneset2ComboBox.Location = New System.Drawing.Point(142, 147)
         Me.Geneset2ComboBox.Name = "Geneset2ComboBox"
-        Me.Geneset2ComboBox.Size = New System.Drawing.Size(248, 21)
+        Me.Geneset2ComboBox.Size = New System.Drawing.Size(258, 21)
         Me.Geneset2ComboBox.TabIndex = 8
         '
         'Geneset3ComboBox
         '
         Me.Geneset3ComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.Geneset3ComboBox.Location = New System.Drawing.Point(130, 71)
+        Me.Geneset3ComboBox.Location = New System.Drawing.Point(142, 174)
         Me.Geneset3ComboBox.Name = "Geneset3ComboBox"
-        Me.Geneset3ComboBox.Size = New System.Drawing.Size(248, 21)
+        Me.Geneset3ComboBox.Size = New System.Drawing.Size(258, 21)
         Me.Geneset3ComboBox.TabIndex = 9
         '
         'GenomeLabel
         '
         Me.GenomeLabel.AutoSize = True
-        Me.GenomeLabel.Location = New System.Drawing.Point(12, 220)
+        Me.GenomeLabel.Location = New System.Drawing.Point(12, 204)
         Me.GenomeLabel.Name = "GenomeLabel"
         Me.GenomeLabel.Size = New System.Drawing.Size(50, 13)
         Me.GenomeLabel.TabIndex = 10
@@ -157,7 +153,7 @@ Partial Class GenesetSelectForm
         'GenomeComboBox
         '
         Me.GenomeComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GenomeComboBox.Location = New System.Drawing.Point(142, 217)
+        Me.GenomeComboBox.Location = New System.Drawing.Point(142, 201)
         Me.GenomeComboBox.Name = "GenomeComboBox"
         Me.GenomeComboBox.Size = New System.Drawing.Size(258, 21)
         Me.GenomeComboBox.TabIndex = 11
@@ -165,7 +161,7 @@ Partial Class GenesetSelectForm
         'ExpectedCheckBox
         '
         Me.ExpectedCheckBox.AutoSize = True
-        Me.ExpectedCheckBox.Location = New System.Drawing.Point(142, 244)
+        Me.ExpectedCheckBox.Location = New System.Drawing.Point(142, 228)
         Me.ExpectedCheckBox.Name = "ExpectedCheckBox"
         Me.ExpectedCheckBox.Size = New System.Drawing.Size(160, 17)
         Me.ExpectedCheckBox.TabIndex = 12
@@ -174,7 +170,7 @@ Partial Class GenesetSelectForm
         '
         'LogoPictureBox
         '
-        Me.LogoPictureBox.Location = New System.Drawing.Point(12, 270)
+        Me.LogoPictureBox.Location = New System.Drawing.Point(12, 254)
         Me.LogoPictureBox.Name = "LogoPictureBox"
         Me.LogoPictureBox.Size = New System.Drawing.Size(40, 40)
         Me.LogoPictureBox.TabIndex = 13
@@ -182,7 +178,7 @@ Partial Class GenesetSelectForm
         'FooterLabel
         '
         Me.FooterLabel.AutoSize = True
-        Me.FooterLabel.Location = New System.Drawing.Point(60, 270)
+        Me.FooterLabel.Location = New System.Drawing.Point(60, 254)
         Me.FooterLabel.Name = "FooterLabel"
         Me.FooterLabel.Size = New System.Drawing.Size(140, 13)
         Me.FooterLabel.TabIndex = 14
@@ -190,7 +186,7 @@ Partial Class GenesetSelectForm
         '
         'ShowHintButton
         '
-        Me.ShowHintButton.Location = New System.Drawing.Point(60, 290)
+        Me.ShowHintButton.Location = New System.Drawing.Point(60, 274)
         Me.ShowHintButton.Name = "ShowHintButton"
         Me.ShowHintButton.Size = New System.Drawing.Size(25, 22)
         Me.ShowHintButton.TabIndex = 15
@@ -200,7 +196,7 @@ Partial Class GenesetSelectForm
         'OkButton
         '
         Me.OkButton.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.OkButton.Location = New System.Drawing.Point(210, 285)
+        Me.OkButton.Location = New System.Drawing.Point(210, 269)
         Me.OkButton.Name = "OkButton"
         Me.OkButton.Size = New System.Drawing.Size(90, 30)
         Me.OkButton.TabIndex = 16
@@ -210,7 +206,7 @@ Partial Class GenesetSelectForm
         'CancelButton
         '
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.CancelButton.Location = New System.Drawing.Point(310, 285)
+        Me.CancelButton.Location = New System.Drawing.Point(310, 269)
         Me.CancelButton.Name = "CancelButton"
         Me.CancelButton.Size = New System.Drawing.Size(90, 30)
         Me.CancelButton.TabIndex = 17
@@ -219,9 +215,13 @@ Partial Class GenesetSelectForm
         '
         'GenesetSelectForm
         '
-        Me.ClientSize = New System.Drawing.Size(420, 330)
+        Me.ClientSize = New System.Drawing.Size(420, 314)
         Me.Controls.Add(Me.MethodGroupBox)
         Me.Controls.Add(Me.GenesetGroupBox)
+        Me.Controls.Add(Me.GenesetLabel)
+        Me.Controls.Add(Me.Geneset1ComboBox)
+        Me.Controls.Add(Me.Geneset2ComboBox)
+        Me.Controls.Add(Me.Geneset3ComboBox)
         Me.Controls.Add(Me.GenomeLabel)
         Me.Controls.Add(Me.GenomeComboBox)
         Me.Controls.Add(Me.ExpectedCheckBox)

@@ -589,7 +589,7 @@ Partial Class PositionSearchForm
         'CaptionLabel16
         '
         Me.CaptionLabel16.AutoSize = True
-        Me.CaptionLabel16.Location = New System.Drawing.Point(5, 65)
+        Me.CaptionLabel16.Location = New System.Drawing.Point(2, 65)
         Me.CaptionLabel16.Name = "CaptionLabel16"
         Me.CaptionLabel16.Size = New System.Drawing.Size(360, 13)
         Me.CaptionLabel16.TabIndex = 50

@@ -199,7 +199,7 @@ Partial Class RegionMappingForm
         Me.NoteLabel.Name = "NoteLabel"
         Me.NoteLabel.Size = New System.Drawing.Size(380, 13)
         Me.NoteLabel.TabIndex = 16
-        Me.NoteLabel.Text = "Each source region is paired with the nearest target region."
+        Me.NoteLabel.Text = ""
         '
         'StatusLabel
         '

@@ -107,17 +107,17 @@ Partial Class RegionSetForm
         'RsetPosComboBox
         '
         Me.RsetPosComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.RsetPosComboBox.Location = New System.Drawing.Point(130, 93)
+        Me.RsetPosComboBox.Location = New System.Drawing.Point(150, 93)
         Me.RsetPosComboBox.Name = "RsetPosComboBox"
-        Me.RsetPosComboBox.Size = New System.Drawing.Size(130, 21)
+        Me.RsetPosComboBox.Size = New System.Drawing.Size(120, 21)
         Me.RsetPosComboBox.TabIndex = 7
         '
         'GsetPosComboBox
         '
         Me.GsetPosComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GsetPosComboBox.Location = New System.Drawing.Point(270, 93)
+        Me.GsetPosComboBox.Location = New System.Drawing.Point(280, 93)
         Me.GsetPosComboBox.Name = "GsetPosComboBox"
-        Me.GsetPosComboBox.Size = New System.Drawing.Size(130, 21)
+        Me.GsetPosComboBox.Size = New System.Drawing.Size(120, 21)
         Me.GsetPosComboBox.TabIndex = 8
         '
         'DistanceLabel
@@ -153,7 +153,7 @@ Partial Class RegionSetForm
         Me.NoteLabel.Name = "NoteLabel"
         Me.NoteLabel.Size = New System.Drawing.Size(380, 13)
         Me.NoteLabel.TabIndex = 12
-        Me.NoteLabel.Text = "Each region gets the names of the genes found."
+        Me.NoteLabel.Text = ""
         '
         'StatusLabel
         '
