@@ -61,12 +61,17 @@ Friend Class ComputationTask
     Friend _varianceX As Double
     Friend _varianceY As Double
     Friend _covariance As Double
+    ''' <summary>
+    ''' The joint table's largest side; larger values are counted in its last row and column.
+    ''' </summary>
+    Friend Const TableSide As Integer = 255
 
     ''' <summary>
     ''' Sums the coverage of the owner's reference dataset and of the job's dataset in windows of
     ''' the job's size, chromosome by chromosome of the same name; leaves out windows where both
     ''' stay below _lowerCount, caps values at _upperCount (counting the capped ones in
-    ''' _reducedCount), counts the joint table of window values and the Pearson correlation of them.
+    ''' _reducedCount), counts the joint table of window values, up to TableSide, and the Pearson
+    ''' correlation of them.
     ''' Touches no control; stops early when the owner is finished.
     ''' </summary>
     Friend Sub Run(ByVal job As ComputationJob, ByVal sID As Integer)
@@ -90,10 +95,10 @@ Friend Class ComputationTask
         Next
         _pairCount = pairs.Count
         _matchCount = pairs.LongCount(Function(p) p(0) = p(1))
-        _maxCount = If(_pairCount = 0, 0, pairs.Max(Function(p) Math.Max(p(0), p(1))))
+        _maxCount = Math.Min(TableSide, If(_pairCount = 0, 0, pairs.Max(Function(p) Math.Max(p(0), p(1)))))
         ReDim _jointCounts(CInt(_maxCount), CInt(_maxCount))
         For Each p As Long() In pairs
-            _jointCounts(CInt(p(0)), CInt(p(1))) += 1
+            _jointCounts(CInt(Math.Min(p(0), _maxCount)), CInt(Math.Min(p(1), _maxCount))) += 1
         Next
         _countMatrix = _jointCounts
         _meanX = If(_pairCount = 0, 0, pairs.Average(Function(p) p(0)))

@@ -49,6 +49,16 @@ Public Class CorrelationTests
     End Sub
 
     <Fact>
+    Public Sub APileOfReadsCorrelatesWithoutATableAsLargeAsThePile()
+        ' pile.bam: corr-b's reads and 20,000 more at one place.
+        Dim run = Correlate("500", Sub(f)
+                                      End Sub, "pile.bam")
+        Assert.InRange(run._jobs(1)._pearsonValue, -1.0, 1.0)
+        Assert.Equal(ComputationTask.TableSide, run._jobs(1)._countTable.GetUpperBound(0))
+        Assert.Equal(run._jobs(1).Task._pairCount, run._jobs(1)._countTable.Cast(Of Long).Sum())
+    End Sub
+
+    <Fact>
     Public Sub ThresholdAndUpperLimitChangeTheTable()
         Dim plain = Correlate("2000", Sub(f)
                                          End Sub)
