@@ -103,7 +103,7 @@ Friend Class ScoreState
     ''' </summary>
     Friend Sub New(ByRef initialRank As Integer, ByRef size As Long)
         _initialRank = initialRank
-        ReDim _scores(_size - 1)
+        ReDim _scores(size - 1)
         _size = CInt(size)
     End Sub
 

@@ -27,7 +27,7 @@ Friend Class TextTable
 
 ' Row 0 has two entries. Id 292363 starts most of the rows in the table (0, 1, 3, 4, 5, 9, 10, 14
 ' to 16, 21 to 30, 46 to 62, 65 and 68). Id 292396 here also ends rows 9, 14 to 16, 21, 23 to 30,
-' 65 and 66. Editing the text behind either id changes every one of those rows.
+' 65, 66 and 68. Editing the text behind either id changes every one of those rows.
 Entries(0, 0) = ResourceLoader.GetString(292363)
 Entries(0, 1) = ResourceLoader.GetString(292396)
 ' Row 1 has two entries. Its column 0 matches row 0, so the two rows differ only in column 1.
@@ -1841,6 +1841,6 @@ Entries(66, 2) = ResourceLoader.GetString(292396)
 Entries(67, 0) = ResourceLoader.GetString(293254)
 Entries(67, 1) = ResourceLoader.GetString(293386)
 Entries(68, 0) = ResourceLoader.GetString(292363)
-Entries(68, 2) = ResourceLoader.GetString(292396)
+Entries(68, 1) = ResourceLoader.GetString(292396)
     End Sub
 End Class

@@ -6,6 +6,8 @@ Friend Class VerticalLabel
         ' reads bottom to top.
         e.Graphics.TranslateTransform(0, Height - 2, System.Drawing.Drawing2D.MatrixOrder.Prepend)
         e.Graphics.RotateTransform(270, System.Drawing.Drawing2D.MatrixOrder.Prepend)
-        e.Graphics.DrawString(Text, Font, New SolidBrush(ForeColor), 0, 0)
+        Using brush As New SolidBrush(ForeColor)
+            e.Graphics.DrawString(Text, Font, brush, 0, 0)
+        End Using
     End Sub
 End Class

@@ -60,6 +60,7 @@ Public Class OrganizerTests
                         MenuEntry(organizer, "vreplicates", r, 90, 25, Type("2.5"))
                         MenuEntry(organizer, "vreplicates", r, 10, 60, Type("H3K4me3"))
                         MenuEntry(organizer, "vspecies", 0, 10, 27, Type("input"))
+                        Assert.Equal("Rename", DirectCast(GetType(EaSeq.DatasetOrganizer).GetField("repeateMenuItems", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(organizer), ContextMenuEntry())(1).kap)
                         memberBoxes = Boxes(organizer, "vitems").Length
                         organizer.OkButton.PerformClick()
                     End Sub)
@@ -113,6 +114,26 @@ Public Class OrganizerTests
         Assert.Equal(AppState.nrVsamples, AppState.vsamps.Length)
         Assert.Equal({dataset.itemID}, AppState.vsamps(AppState.nrVsamples - 1).Names)
         Assert.Equal({dataset.itemID}, AppState.vreps(AppState.nrVreplicates - 1).Names)
+    End Sub
+
+    <Fact>
+    Public Sub ATallPictureScrollsOnlyNearTheEdgesOfWhatIsShownAndRedrawsReleaseTheOldPicture()
+        TwoDatasets()
+        Desk.Answer(Sub() Desk.Main.Button35.PerformClick(),
+                    Sub(f)
+                        Dim organizer = DirectCast(f, EaSeq.DatasetOrganizer)
+                        Dim first = organizer.PreviewBox.Image
+                        organizer.AddReplicatesButton.PerformClick()
+                        Assert.Throws(Of ArgumentException)(Function() first.Width)
+                        For n = 1 To 30
+                            Drag(organizer, "vspecies", 0, "vsamples", AppState.nrVsamples - 1)
+                        Next
+                        organizer.PreviewPanel.VerticalScroll.Value = 100
+                        ' The pointer rests in the shown part, more than 100 px from its top and bottom edges.
+                        Mouse(organizer, "OnMouseMove", New Point(50, organizer.PreviewPanel.Height - 50))
+                        Assert.Equal(100, organizer.PreviewPanel.VerticalScroll.Value)
+                        organizer.OkButton.PerformClick()
+                    End Sub)
     End Sub
 
     <Fact>

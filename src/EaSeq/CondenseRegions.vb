@@ -19,7 +19,7 @@ Public Class CondenseRegions
                 _selectedRegionIndex = CLng(RandomHelpers.MapIndex(ApplicationHost.MainForm.RsetView.CurrentCellAddress.Y))
             End If
             For i As Long = 0 To AppState.RegionSetCount - 1
-                If Not IsNothing(AppState.RegionSets(RandomHelpers.MapIndex(i))._outputPath) Then RegionsComboBox.Items.Add(AppState.RegionSets(RandomHelpers.MapIndex(i))._outputPath)
+                If RandomHelpers.MapIndex(i) > -1 Then RegionsComboBox.Items.Add(AppState.RegionSets(RandomHelpers.MapIndex(i))._outputPath & "")
             Next
 
             ' Keeps the preselected index within the existing region sets.
@@ -78,8 +78,8 @@ Public Class CondenseRegions
             Me.Close()
             _dialogClosed = True
 
-            ' The calculation starts only when a region set index of 0 or more was obtained.
-            If _cancelled = False And _selectedRegionIndex > -1 Then
+            ' The calculation starts only when a region set and one of its parameters were chosen.
+            If _cancelled = False And _selectedRegionIndex > -1 And _selectedItemIndex > -1 Then
                 Dim runner As New RunContext
 
                 _newRegionIndex = RandomHelpers.CreateRegionSet()

@@ -93,6 +93,9 @@ Public Class DatasetOrganizer
             End If
 
             ' The width is fixed at 1315 px. Five 260 px columns starting at x = 25 end at 1295.
+            ' The picture shown until now is released once the new one is shown.
+            Dim shown As Bitmap = bmp
+            If Not IsNothing(g) Then g.Dispose()
             bmp = New Bitmap(1315, imHeight)
             g = Graphics.FromImage(bmp)
 
@@ -212,6 +215,7 @@ Public Class DatasetOrganizer
 
             Me.PreviewBox.Image = bmp
             Me.PreviewBox.Size = bmp.Size
+            If Not IsNothing(shown) Then shown.Dispose()
         Catch
         End Try
     End Sub
@@ -423,8 +427,8 @@ Public Class DatasetOrganizer
                 ' 12.5, stored as 12, so the new Value is 388.
                 tmpSVpos = PreviewPanel.VerticalScroll.Value - ((PreviewPanel.VerticalScroll.Value + 100 - e.Y + dragOffY) / 4)
             End If
-            If e.Y - dragOffY > PreviewPanel.Height - 100 Then
-                tmpSVpos = PreviewPanel.VerticalScroll.Value + ((e.Y - PreviewPanel.Height + 100) / 4)
+            If e.Y - dragOffY > PreviewPanel.VerticalScroll.Value + PreviewPanel.Height - 100 Then
+                tmpSVpos = PreviewPanel.VerticalScroll.Value + ((e.Y - PreviewPanel.VerticalScroll.Value - PreviewPanel.Height + 100) / 4)
             End If
 
             ' Both limits are clamped because VerticalScroll.Value throws outside Minimum to
@@ -459,7 +463,7 @@ Public Class DatasetOrganizer
 
             ' alpha / 4 gives a faint background under a full-strength frame. At 255 the
             ' background alpha rounds to 64.
-            repeateMenuItems(1) = New ContextMenuEntry(repL, 3, 18, 80, 18, Color.FromArgb(alpha / 4, 200, 60, 0), Color.FromArgb(alpha, 200, 60, 0), "Delete", 2)
+            repeateMenuItems(1) = New ContextMenuEntry(repL, 3, 18, 80, 18, Color.FromArgb(alpha / 4, 200, 60, 0), Color.FromArgb(alpha, 200, 60, 0), "Rename", 2)
             repeateMenuItems(0) = New ContextMenuEntry(repL, 3, 36, 80, 18, Color.FromArgb(alpha / 4, 200, 60, 0), Color.FromArgb(alpha, 200, 60, 0), "Hide selection", 1)
             If repL.vtype = 2 Then 'Attach repeats
                 ' Two fixed entries, "Attach to series", then one button per weight. With 4
@@ -513,7 +517,7 @@ Public Class DatasetOrganizer
 
                     If dsel.kap = "Hide selection" Then
                         RemoveItem(dsel.vchRef)
-                    ElseIf dsel.kap = "Delete" Then
+                    ElseIf dsel.kap = "Rename" Then
                         RenameItem(dsel.vchRef)
                     ElseIf dsel.kap = "Attach to series" Then
                         EditReplicateLabel(dsel.vchRef)

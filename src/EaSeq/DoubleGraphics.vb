@@ -329,6 +329,7 @@ Public Class DoubleGraphics
         Dim tImg As PdfSharp.Drawing.XImage = PdfSharp.Drawing.XImage.FromStream(PngStream(tBmp32))
         PdfGraphics.DrawImage(tImg, tX * 0.1, tY * 0.1, tWidth * 0.1, tHeigth * 0.1)
         RasterGraphics.DrawImage(tBmp32, tX, tY, tWidth, tHeigth)
+        tBmp32.Dispose()
 
     End Sub
 
@@ -373,6 +374,8 @@ Public Class DoubleGraphics
         sformat.LineAlignment = StringAlignment.Near
 
         'update bitmap and graphics size
+        tempg.Dispose()
+        tempbmp.Dispose()
         tempbmp = New Bitmap(textHeigth, textWidth)
         tempg = Graphics.FromImage(tempbmp)
 
@@ -408,6 +411,8 @@ Public Class DoubleGraphics
         ' The PDF receives the pre-rendered bitmap, so rotated labels appear as images in the PDF,
         ' sized by 0.1 like other images.
         PdfGraphics.DrawImage(tImg, xpos * 0.1, ypos * 0.1, tempbmp.Width * 0.1, tempbmp.Height * 0.1)
+        tempg.Dispose()
+        tempbmp.Dispose()
 
     End Sub
 
