@@ -3,7 +3,7 @@ Module AppState
     ''' The most datasets and region sets the program holds.
     ''' </summary>
     Friend Const maxDatasets As Integer = 1000
-    Friend Const fbq As Integer = 1000
+    Friend Const maxRegionSets As Integer = 1000
     ''' <summary>
     ''' The program's data. The dataset, sample and replicate counts leave out what is hidden or
     ''' removed; RandomHelpers.SeriesIdAt and its kin give the index of a shown item.

@@ -92,7 +92,7 @@ Friend Class ScanOptions
     ''' on.
     ''' </summary>
     Friend Sub New(quietMode As Boolean)
-        OutputDirectory = RandomHelpers.led()
+        OutputDirectory = RandomHelpers.NewId()
         If quietMode Then
             Quiet = True
         End If
@@ -127,7 +127,7 @@ Friend Class SequenceBase
     ''' <summary>
     ''' Evaluated separately for each instance when the object is constructed.
     ''' </summary>
-    Friend Source As String = RandomHelpers.led()
+    Friend Source As String = RandomHelpers.NewId()
     Friend Note As String
 
     ''' <summary>

@@ -15,5 +15,5 @@ Friend Class DatasetInfo
     ''' <summary>
     ''' The key samples and replicates keep for this dataset.
     ''' </summary>
-    Friend itemID As String = RandomHelpers.led()
+    Friend itemID As String = RandomHelpers.NewId()
 End Class

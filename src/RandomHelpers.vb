@@ -7,7 +7,7 @@ Module RandomHelpers
         End Get
     End Property
 
-    Function led() As String
+    Function NewId() As String
         ' A new unique id on each call, safe on any thread.
         Return Guid.NewGuid().ToString()
     End Function

@@ -21,7 +21,7 @@ Friend Class ParameterRecord
         ' 80.
         _lineWidth = -1
         _note = ""
-        _signature = RandomHelpers.led()
+        _signature = RandomHelpers.NewId()
         ' When isNew is False, the flag keeps its default of False.
         If isNew Then _isNew = True
     End Sub
@@ -69,7 +69,7 @@ Friend Class WorkerState2
     End Property
 
     Friend Sub New(ByVal started As Boolean)
-        _tempPath = RandomHelpers.led()
+        _tempPath = RandomHelpers.NewId()
         If started Then _isStarted = True
     End Sub
 

@@ -26,7 +26,7 @@ Partial Friend Class RegionSearchForm
     ''' Read once when the form is constructed. Field initializers run before the constructor body,
     ''' so this is set before InitializeComponent.
     ''' </summary>
-    Friend TotalRegions As Integer = CInt(AppState.fbq)
+    Friend TotalRegions As Integer = AppState.maxRegionSets
     ''' <summary>
     ''' Sized from TotalRegions at construction and not resized when TotalRegions changes later. A
     ''' value of zero gives an empty array, not Nothing.

@@ -36,7 +36,7 @@ Class WorkerState
     ''' </summary>
     Friend Sub New(ByVal geneOrAccession As Boolean)
         ' Title is set on every construction, whatever the argument.
-        Title = RandomHelpers.led()
+        Title = RandomHelpers.NewId()
         If geneOrAccession = True Then
             IsStarted = True
         End If

@@ -190,7 +190,7 @@ Friend Class PlotSession
     ''' </summary>
     Friend Sub New(ByRef Genomex As Array, ByRef extra As PlotCanvas)
 
-        SessionId = RandomHelpers.led()
+        SessionId = RandomHelpers.NewId()
         ' StepSize stays 1 unless the canvas zoom is positive, so a zero or negative ZoomLevel
         ' keeps 1.
         StepSize = 1
