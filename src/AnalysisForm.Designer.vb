@@ -24,23 +24,23 @@ Partial Class AnalysisForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me._cmbDset = New System.Windows.Forms.ComboBox()
+        Me.cmbDset = New System.Windows.Forms.ComboBox()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me._dsetListbox = New System.Windows.Forms.ListBox()
-        Me._chkSelect = New System.Windows.Forms.CheckBox()
+        Me.dsetListbox = New System.Windows.Forms.ListBox()
+        Me.chkSelect = New System.Windows.Forms.CheckBox()
         Me.Label13 = New System.Windows.Forms.Label()
-        Me._txtWindowSize = New System.Windows.Forms.TextBox()
-        Me._chkUseThreshold = New System.Windows.Forms.CheckBox()
-        Me._txtThresholdValue = New System.Windows.Forms.TextBox()
+        Me.txtWindowSize = New System.Windows.Forms.TextBox()
+        Me.chkUseThreshold = New System.Windows.Forms.CheckBox()
+        Me.txtThresholdValue = New System.Windows.Forms.TextBox()
         Me.Label9 = New System.Windows.Forms.Label()
-        Me._chkReduceToUpperLimit = New System.Windows.Forms.CheckBox()
-        Me._txtUpperlimit = New System.Windows.Forms.TextBox()
+        Me.chkReduceToUpperLimit = New System.Windows.Forms.CheckBox()
+        Me.txtUpperlimit = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me._btnShowHint = New System.Windows.Forms.Button()
+        Me.btnShowHint = New System.Windows.Forms.Button()
         Me.OKclick = New System.Windows.Forms.Button()
         Me.Cancelclick = New System.Windows.Forms.Button()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -55,13 +55,13 @@ Partial Class AnalysisForm
         Me.Label4.TabIndex = 0
         Me.Label4.Text = "Reference dataset:"
         '
-        '_cmbDset
+        'cmbDset
         '
-        Me._cmbDset.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me._cmbDset.Location = New System.Drawing.Point(180, 12)
-        Me._cmbDset.Name = "_cmbDset"
-        Me._cmbDset.Size = New System.Drawing.Size(248, 21)
-        Me._cmbDset.TabIndex = 1
+        Me.cmbDset.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbDset.Location = New System.Drawing.Point(180, 12)
+        Me.cmbDset.Name = "cmbDset"
+        Me.cmbDset.Size = New System.Drawing.Size(248, 21)
+        Me.cmbDset.TabIndex = 1
         '
         'Label5
         '
@@ -72,23 +72,23 @@ Partial Class AnalysisForm
         Me.Label5.TabIndex = 2
         Me.Label5.Text = "Compare with:"
         '
-        '_dsetListbox
+        'dsetListbox
         '
-        Me._dsetListbox.SelectionMode = System.Windows.Forms.SelectionMode.MultiSimple
-        Me._dsetListbox.Location = New System.Drawing.Point(180, 42)
-        Me._dsetListbox.Name = "_dsetListbox"
-        Me._dsetListbox.Size = New System.Drawing.Size(248, 95)
-        Me._dsetListbox.TabIndex = 3
+        Me.dsetListbox.SelectionMode = System.Windows.Forms.SelectionMode.MultiSimple
+        Me.dsetListbox.Location = New System.Drawing.Point(180, 42)
+        Me.dsetListbox.Name = "dsetListbox"
+        Me.dsetListbox.Size = New System.Drawing.Size(248, 95)
+        Me.dsetListbox.TabIndex = 3
         '
-        '_chkSelect
+        'chkSelect
         '
-        Me._chkSelect.AutoSize = True
-        Me._chkSelect.Location = New System.Drawing.Point(180, 142)
-        Me._chkSelect.Name = "_chkSelect"
-        Me._chkSelect.Size = New System.Drawing.Size(70, 17)
-        Me._chkSelect.TabIndex = 4
-        Me._chkSelect.Text = "Select all"
-        Me._chkSelect.UseVisualStyleBackColor = True
+        Me.chkSelect.AutoSize = True
+        Me.chkSelect.Location = New System.Drawing.Point(180, 142)
+        Me.chkSelect.Name = "chkSelect"
+        Me.chkSelect.Size = New System.Drawing.Size(70, 17)
+        Me.chkSelect.TabIndex = 4
+        Me.chkSelect.Text = "Select all"
+        Me.chkSelect.UseVisualStyleBackColor = True
         '
         'Label13
         '
@@ -99,31 +99,31 @@ Partial Class AnalysisForm
         Me.Label13.TabIndex = 5
         Me.Label13.Text = "Window sizes (from, to, step):"
         '
-        '_txtWindowSize
+        'txtWindowSize
         '
-        Me._txtWindowSize.Location = New System.Drawing.Point(180, 167)
-        Me._txtWindowSize.Name = "_txtWindowSize"
-        Me._txtWindowSize.Size = New System.Drawing.Size(248, 20)
-        Me._txtWindowSize.TabIndex = 6
-        Me._txtWindowSize.Text = "1000"
+        Me.txtWindowSize.Location = New System.Drawing.Point(180, 167)
+        Me.txtWindowSize.Name = "txtWindowSize"
+        Me.txtWindowSize.Size = New System.Drawing.Size(248, 20)
+        Me.txtWindowSize.TabIndex = 6
+        Me.txtWindowSize.Text = "1000"
         '
-        '_chkUseThreshold
+        'chkUseThreshold
         '
-        Me._chkUseThreshold.AutoSize = True
-        Me._chkUseThreshold.Location = New System.Drawing.Point(12, 196)
-        Me._chkUseThreshold.Name = "_chkUseThreshold"
-        Me._chkUseThreshold.Size = New System.Drawing.Size(160, 17)
-        Me._chkUseThreshold.TabIndex = 7
-        Me._chkUseThreshold.Text = "Leave out windows below"
-        Me._chkUseThreshold.UseVisualStyleBackColor = True
+        Me.chkUseThreshold.AutoSize = True
+        Me.chkUseThreshold.Location = New System.Drawing.Point(12, 196)
+        Me.chkUseThreshold.Name = "chkUseThreshold"
+        Me.chkUseThreshold.Size = New System.Drawing.Size(160, 17)
+        Me.chkUseThreshold.TabIndex = 7
+        Me.chkUseThreshold.Text = "Leave out windows below"
+        Me.chkUseThreshold.UseVisualStyleBackColor = True
         '
-        '_txtThresholdValue
+        'txtThresholdValue
         '
-        Me._txtThresholdValue.Location = New System.Drawing.Point(190, 194)
-        Me._txtThresholdValue.Name = "_txtThresholdValue"
-        Me._txtThresholdValue.Size = New System.Drawing.Size(80, 20)
-        Me._txtThresholdValue.TabIndex = 8
-        Me._txtThresholdValue.Text = "1"
+        Me.txtThresholdValue.Location = New System.Drawing.Point(190, 194)
+        Me.txtThresholdValue.Name = "txtThresholdValue"
+        Me.txtThresholdValue.Size = New System.Drawing.Size(80, 20)
+        Me.txtThresholdValue.TabIndex = 8
+        Me.txtThresholdValue.Text = "1"
         '
         'Label9
         '
@@ -134,23 +134,23 @@ Partial Class AnalysisForm
         Me.Label9.TabIndex = 9
         Me.Label9.Text = "in both datasets"
         '
-        '_chkReduceToUpperLimit
+        'chkReduceToUpperLimit
         '
-        Me._chkReduceToUpperLimit.AutoSize = True
-        Me._chkReduceToUpperLimit.Location = New System.Drawing.Point(12, 222)
-        Me._chkReduceToUpperLimit.Name = "_chkReduceToUpperLimit"
-        Me._chkReduceToUpperLimit.Size = New System.Drawing.Size(160, 17)
-        Me._chkReduceToUpperLimit.TabIndex = 10
-        Me._chkReduceToUpperLimit.Text = "Cap window values at"
-        Me._chkReduceToUpperLimit.UseVisualStyleBackColor = True
+        Me.chkReduceToUpperLimit.AutoSize = True
+        Me.chkReduceToUpperLimit.Location = New System.Drawing.Point(12, 222)
+        Me.chkReduceToUpperLimit.Name = "chkReduceToUpperLimit"
+        Me.chkReduceToUpperLimit.Size = New System.Drawing.Size(160, 17)
+        Me.chkReduceToUpperLimit.TabIndex = 10
+        Me.chkReduceToUpperLimit.Text = "Cap window values at"
+        Me.chkReduceToUpperLimit.UseVisualStyleBackColor = True
         '
-        '_txtUpperlimit
+        'txtUpperlimit
         '
-        Me._txtUpperlimit.Location = New System.Drawing.Point(190, 220)
-        Me._txtUpperlimit.Name = "_txtUpperlimit"
-        Me._txtUpperlimit.Size = New System.Drawing.Size(80, 20)
-        Me._txtUpperlimit.TabIndex = 11
-        Me._txtUpperlimit.Text = "100"
+        Me.txtUpperlimit.Location = New System.Drawing.Point(190, 220)
+        Me.txtUpperlimit.Name = "txtUpperlimit"
+        Me.txtUpperlimit.Size = New System.Drawing.Size(80, 20)
+        Me.txtUpperlimit.TabIndex = 11
+        Me.txtUpperlimit.Text = "100"
         '
         'Label1
         '
@@ -195,14 +195,14 @@ Partial Class AnalysisForm
         Me.PictureBox1.Size = New System.Drawing.Size(40, 40)
         Me.PictureBox1.TabIndex = 16
         '
-        '_btnShowHint
+        'btnShowHint
         '
-        Me._btnShowHint.Location = New System.Drawing.Point(60, 258)
-        Me._btnShowHint.Name = "_btnShowHint"
-        Me._btnShowHint.Size = New System.Drawing.Size(25, 22)
-        Me._btnShowHint.TabIndex = 17
-        Me._btnShowHint.Text = "?"
-        Me._btnShowHint.UseVisualStyleBackColor = True
+        Me.btnShowHint.Location = New System.Drawing.Point(60, 258)
+        Me.btnShowHint.Name = "btnShowHint"
+        Me.btnShowHint.Size = New System.Drawing.Size(25, 22)
+        Me.btnShowHint.TabIndex = 17
+        Me.btnShowHint.Text = "?"
+        Me.btnShowHint.UseVisualStyleBackColor = True
         '
         'OKclick
         '
@@ -227,23 +227,23 @@ Partial Class AnalysisForm
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(450, 520)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me._cmbDset)
+        Me.Controls.Add(Me.cmbDset)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me._dsetListbox)
-        Me.Controls.Add(Me._chkSelect)
+        Me.Controls.Add(Me.dsetListbox)
+        Me.Controls.Add(Me.chkSelect)
         Me.Controls.Add(Me.Label13)
-        Me.Controls.Add(Me._txtWindowSize)
-        Me.Controls.Add(Me._chkUseThreshold)
-        Me.Controls.Add(Me._txtThresholdValue)
+        Me.Controls.Add(Me.txtWindowSize)
+        Me.Controls.Add(Me.chkUseThreshold)
+        Me.Controls.Add(Me.txtThresholdValue)
         Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me._chkReduceToUpperLimit)
-        Me.Controls.Add(Me._txtUpperlimit)
+        Me.Controls.Add(Me.chkReduceToUpperLimit)
+        Me.Controls.Add(Me.txtUpperlimit)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.PictureBox1)
-        Me.Controls.Add(Me._btnShowHint)
+        Me.Controls.Add(Me.btnShowHint)
         Me.Controls.Add(Me.OKclick)
         Me.Controls.Add(Me.Cancelclick)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -257,23 +257,23 @@ Partial Class AnalysisForm
     End Sub
 
     Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents _txtWindowSize As System.Windows.Forms.TextBox
-    Friend WithEvents _chkUseThreshold As System.Windows.Forms.CheckBox
+    Friend WithEvents txtWindowSize As System.Windows.Forms.TextBox
+    Friend WithEvents chkUseThreshold As System.Windows.Forms.CheckBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents _txtThresholdValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtThresholdValue As System.Windows.Forms.TextBox
     Friend WithEvents Cancelclick As System.Windows.Forms.Button
     Friend WithEvents OKclick As System.Windows.Forms.Button
-    Friend WithEvents _chkReduceToUpperLimit As System.Windows.Forms.CheckBox
+    Friend WithEvents chkReduceToUpperLimit As System.Windows.Forms.CheckBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents _txtUpperlimit As System.Windows.Forms.TextBox
-    Friend WithEvents _chkSelect As System.Windows.Forms.CheckBox
-    Friend WithEvents _dsetListbox As System.Windows.Forms.ListBox
+    Friend WithEvents txtUpperlimit As System.Windows.Forms.TextBox
+    Friend WithEvents chkSelect As System.Windows.Forms.CheckBox
+    Friend WithEvents dsetListbox As System.Windows.Forms.ListBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents _cmbDset As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbDset As System.Windows.Forms.ComboBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents _btnShowHint As System.Windows.Forms.Button
+    Friend WithEvents btnShowHint As System.Windows.Forms.Button
 End Class

@@ -38,16 +38,16 @@ Partial Friend Class AnalysisForm
         ' not exist before it runs.
         AddHandler Cancelclick.Click, AddressOf Cancelclick_Click
         AddHandler OKclick.Click, AddressOf OKclick_Click
-        AddHandler _chkSelect.CheckedChanged, AddressOf chkSelect_CheckedChanged
-        AddHandler _btnShowHint.Click, AddressOf btnShowHint_Click
+        AddHandler chkSelect.CheckedChanged, AddressOf chkSelect_CheckedChanged
+        AddHandler btnShowHint.Click, AddressOf btnShowHint_Click
         AddHandler _computationMonitor.Tick, AddressOf computationMonitor_Tick
     End Sub
 
     Private Sub AnalysisForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        RandomHelpers.ListFrom(ApplicationHost.MainForm.DsetView, _cmbDset)
-        RandomHelpers.ListFrom(ApplicationHost.MainForm.DsetView, _dsetListbox)
-        For i As Integer = 0 To _dsetListbox.Items.Count - 1
-            _datasetNames(i) = CStr(_dsetListbox.Items(i))
+        RandomHelpers.ListFrom(ApplicationHost.MainForm.DsetView, cmbDset)
+        RandomHelpers.ListFrom(ApplicationHost.MainForm.DsetView, dsetListbox)
+        For i As Integer = 0 To dsetListbox.Items.Count - 1
+            _datasetNames(i) = CStr(dsetListbox.Items(i))
         Next
         _threadLimit = Environment.ProcessorCount
     End Sub
@@ -71,26 +71,26 @@ Partial Friend Class AnalysisForm
     ''' One job for each dataset compared and each window size: from, to and step, or one size.
     ''' </summary>
     Private Sub OKclick_Click(sender As Object, e As EventArgs)
-        If _cmbDset.SelectedIndex < 0 OrElse _runningCount > 0 Then Exit Sub
-        Dim sizes() As Integer = _txtWindowSize.Text.Split({" "c, ","c, ";"c, "-"c, ":"c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(t) CInt(Math.Max(1, Val(t)))).ToArray
+        If cmbDset.SelectedIndex < 0 OrElse _runningCount > 0 Then Exit Sub
+        Dim sizes() As Integer = txtWindowSize.Text.Split({" "c, ","c, ";"c, "-"c, ":"c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(t) CInt(Math.Max(1, Val(t)))).ToArray
         If sizes.Length = 0 Then sizes = {1000}
         _minWindowSize = sizes(0)
         _maxWindowSize = If(sizes.Length > 1, Math.Max(sizes(0), sizes(1)), sizes(0))
         _stepSize = If(sizes.Length > 2, sizes(2), Math.Max(1, _maxWindowSize - _minWindowSize))
         _pageSizes = Enumerable.Range(0, (_maxWindowSize - _minWindowSize) \ _stepSize + 1).Select(Function(i) _minWindowSize + i * _stepSize).ToArray
         _windowSizeEnabled = _pageSizes.Length > 1
-        _thresholdEnabled = _chkUseThreshold.Checked
-        _reduceEnabled = _chkReduceToUpperLimit.Checked
-        _dataset = AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(_cmbDset.SelectedIndex)))
-        _selectedFlags = Enumerable.Range(0, _dsetListbox.Items.Count).Select(Function(i) _dsetListbox.GetSelected(i)).ToArray
+        _thresholdEnabled = chkUseThreshold.Checked
+        _reduceEnabled = chkReduceToUpperLimit.Checked
+        _dataset = AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(cmbDset.SelectedIndex)))
+        _selectedFlags = Enumerable.Range(0, dsetListbox.Items.Count).Select(Function(i) dsetListbox.GetSelected(i)).ToArray
         Dim jobs As New List(Of ComputationJob)
         For i As Integer = 0 To _selectedFlags.Length - 1
             If Not _selectedFlags(i) Then Continue For
             For Each size As Integer In _pageSizes
                 Dim job As New ComputationJob With {._owner = Me, ._dataset = AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(i))), ._windowStart = size, ._windowEnd = size}
                 job.Task._owner = Me
-                job.Task._lowerCount = If(_thresholdEnabled, CLng(Val(_txtThresholdValue.Text)), 0)
-                job.Task._upperCount = If(_reduceEnabled, CLng(Val(_txtUpperlimit.Text)), Long.MaxValue)
+                job.Task._lowerCount = If(_thresholdEnabled, CLng(Val(txtThresholdValue.Text)), 0)
+                job.Task._upperCount = If(_reduceEnabled, CLng(Val(txtUpperlimit.Text)), Long.MaxValue)
                 jobs.Add(job)
             Next
         Next
@@ -107,9 +107,9 @@ Partial Friend Class AnalysisForm
     End Sub
 
     Private Sub chkSelect_CheckedChanged(sender As Object, e As EventArgs)
-        _selectAllPages = _chkSelect.Checked
-        For i As Integer = 0 To _dsetListbox.Items.Count - 1
-            _dsetListbox.SetSelected(i, _chkSelect.Checked)
+        _selectAllPages = chkSelect.Checked
+        For i As Integer = 0 To dsetListbox.Items.Count - 1
+            dsetListbox.SetSelected(i, chkSelect.Checked)
         Next
     End Sub
 

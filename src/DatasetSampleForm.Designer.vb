@@ -24,27 +24,27 @@ Partial Class DatasetSampleForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me._cmbTarget2 = New System.Windows.Forms.ComboBox()
+        Me.cmbTarget = New System.Windows.Forms.ComboBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me._rbtShrink2 = New System.Windows.Forms.RadioButton()
+        Me.rbtShrink = New System.Windows.Forms.RadioButton()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me._txtDatasetSize2 = New System.Windows.Forms.TextBox()
-        Me._rbtChangeLen2 = New System.Windows.Forms.RadioButton()
+        Me.txtDatasetSize = New System.Windows.Forms.TextBox()
+        Me.rbtChangeLen = New System.Windows.Forms.RadioButton()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me._txtReadLen2 = New System.Windows.Forms.TextBox()
+        Me.txtReadLen = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me._txtDNAlen2 = New System.Windows.Forms.TextBox()
-        Me._rbtShift2 = New System.Windows.Forms.RadioButton()
+        Me.txtDNAlen = New System.Windows.Forms.TextBox()
+        Me.rbtShift = New System.Windows.Forms.RadioButton()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me._txtWShift2 = New System.Windows.Forms.TextBox()
+        Me.txtWShift = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me._txtCShift2 = New System.Windows.Forms.TextBox()
-        Me._rbtPool2 = New System.Windows.Forms.RadioButton()
-        Me._dsetListbox2 = New System.Windows.Forms.ListBox()
-        Me._chkUnique2 = New System.Windows.Forms.CheckBox()
+        Me.txtCShift = New System.Windows.Forms.TextBox()
+        Me.rbtPool = New System.Windows.Forms.RadioButton()
+        Me.dsetListbox = New System.Windows.Forms.ListBox()
+        Me.chkUnique = New System.Windows.Forms.CheckBox()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Label7 = New System.Windows.Forms.Label()
-        Me._btnShowHint2 = New System.Windows.Forms.Button()
+        Me.btnShowHint = New System.Windows.Forms.Button()
         Me.OKclick = New System.Windows.Forms.Button()
         Me.Cancelclick = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
@@ -60,47 +60,47 @@ Partial Class DatasetSampleForm
         Me.Label5.TabIndex = 0
         Me.Label5.Text = "Dataset:"
         '
-        '_cmbTarget2
+        'cmbTarget
         '
-        Me._cmbTarget2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me._cmbTarget2.Location = New System.Drawing.Point(130, 12)
-        Me._cmbTarget2.Name = "_cmbTarget2"
-        Me._cmbTarget2.Size = New System.Drawing.Size(270, 21)
-        Me._cmbTarget2.TabIndex = 1
+        Me.cmbTarget.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbTarget.Location = New System.Drawing.Point(130, 12)
+        Me.cmbTarget.Name = "cmbTarget"
+        Me.cmbTarget.Size = New System.Drawing.Size(270, 21)
+        Me.cmbTarget.TabIndex = 1
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me._rbtShrink2)
+        Me.GroupBox1.Controls.Add(Me.rbtShrink)
         Me.GroupBox1.Controls.Add(Me.Label3)
-        Me.GroupBox1.Controls.Add(Me._txtDatasetSize2)
-        Me.GroupBox1.Controls.Add(Me._rbtChangeLen2)
+        Me.GroupBox1.Controls.Add(Me.txtDatasetSize)
+        Me.GroupBox1.Controls.Add(Me.rbtChangeLen)
         Me.GroupBox1.Controls.Add(Me.Label2)
-        Me.GroupBox1.Controls.Add(Me._txtReadLen2)
+        Me.GroupBox1.Controls.Add(Me.txtReadLen)
         Me.GroupBox1.Controls.Add(Me.Label1)
-        Me.GroupBox1.Controls.Add(Me._txtDNAlen2)
-        Me.GroupBox1.Controls.Add(Me._rbtShift2)
+        Me.GroupBox1.Controls.Add(Me.txtDNAlen)
+        Me.GroupBox1.Controls.Add(Me.rbtShift)
         Me.GroupBox1.Controls.Add(Me.Label4)
-        Me.GroupBox1.Controls.Add(Me._txtWShift2)
+        Me.GroupBox1.Controls.Add(Me.txtWShift)
         Me.GroupBox1.Controls.Add(Me.Label6)
-        Me.GroupBox1.Controls.Add(Me._txtCShift2)
-        Me.GroupBox1.Controls.Add(Me._rbtPool2)
-        Me.GroupBox1.Controls.Add(Me._dsetListbox2)
+        Me.GroupBox1.Controls.Add(Me.txtCShift)
+        Me.GroupBox1.Controls.Add(Me.rbtPool)
+        Me.GroupBox1.Controls.Add(Me.dsetListbox)
         Me.GroupBox1.Location = New System.Drawing.Point(12, 42)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(388, 300)
         Me.GroupBox1.TabIndex = 2
         Me.GroupBox1.Text = "Transformation"
         '
-        '_rbtShrink2
+        'rbtShrink
         '
-        Me._rbtShrink2.AutoSize = True
-        Me._rbtShrink2.Checked = True
-        Me._rbtShrink2.Location = New System.Drawing.Point(10, 20)
-        Me._rbtShrink2.Name = "_rbtShrink2"
-        Me._rbtShrink2.Size = New System.Drawing.Size(150, 17)
-        Me._rbtShrink2.TabIndex = 3
-        Me._rbtShrink2.Text = "Shrink to a size of"
-        Me._rbtShrink2.UseVisualStyleBackColor = True
+        Me.rbtShrink.AutoSize = True
+        Me.rbtShrink.Checked = True
+        Me.rbtShrink.Location = New System.Drawing.Point(10, 20)
+        Me.rbtShrink.Name = "rbtShrink"
+        Me.rbtShrink.Size = New System.Drawing.Size(150, 17)
+        Me.rbtShrink.TabIndex = 3
+        Me.rbtShrink.Text = "Shrink to a size of"
+        Me.rbtShrink.UseVisualStyleBackColor = True
         '
         'Label3
         '
@@ -111,23 +111,23 @@ Partial Class DatasetSampleForm
         Me.Label3.TabIndex = 4
         Me.Label3.Text = "Reads:"
         '
-        '_txtDatasetSize2
+        'txtDatasetSize
         '
-        Me._txtDatasetSize2.Location = New System.Drawing.Point(120, 42)
-        Me._txtDatasetSize2.Name = "_txtDatasetSize2"
-        Me._txtDatasetSize2.Size = New System.Drawing.Size(100, 20)
-        Me._txtDatasetSize2.TabIndex = 5
-        Me._txtDatasetSize2.Text = "0"
+        Me.txtDatasetSize.Location = New System.Drawing.Point(120, 42)
+        Me.txtDatasetSize.Name = "txtDatasetSize"
+        Me.txtDatasetSize.Size = New System.Drawing.Size(100, 20)
+        Me.txtDatasetSize.TabIndex = 5
+        Me.txtDatasetSize.Text = "0"
         '
-        '_rbtChangeLen2
+        'rbtChangeLen
         '
-        Me._rbtChangeLen2.AutoSize = True
-        Me._rbtChangeLen2.Location = New System.Drawing.Point(10, 72)
-        Me._rbtChangeLen2.Name = "_rbtChangeLen2"
-        Me._rbtChangeLen2.Size = New System.Drawing.Size(150, 17)
-        Me._rbtChangeLen2.TabIndex = 6
-        Me._rbtChangeLen2.Text = "Change lengths"
-        Me._rbtChangeLen2.UseVisualStyleBackColor = True
+        Me.rbtChangeLen.AutoSize = True
+        Me.rbtChangeLen.Location = New System.Drawing.Point(10, 72)
+        Me.rbtChangeLen.Name = "rbtChangeLen"
+        Me.rbtChangeLen.Size = New System.Drawing.Size(150, 17)
+        Me.rbtChangeLen.TabIndex = 6
+        Me.rbtChangeLen.Text = "Change lengths"
+        Me.rbtChangeLen.UseVisualStyleBackColor = True
         '
         'Label2
         '
@@ -138,14 +138,14 @@ Partial Class DatasetSampleForm
         Me.Label2.TabIndex = 7
         Me.Label2.Text = "Read length:"
         '
-        '_txtReadLen2
+        'txtReadLen
         '
-        Me._txtReadLen2.Enabled = False
-        Me._txtReadLen2.Location = New System.Drawing.Point(120, 94)
-        Me._txtReadLen2.Name = "_txtReadLen2"
-        Me._txtReadLen2.Size = New System.Drawing.Size(100, 20)
-        Me._txtReadLen2.TabIndex = 8
-        Me._txtReadLen2.Text = "0"
+        Me.txtReadLen.Enabled = False
+        Me.txtReadLen.Location = New System.Drawing.Point(120, 94)
+        Me.txtReadLen.Name = "txtReadLen"
+        Me.txtReadLen.Size = New System.Drawing.Size(100, 20)
+        Me.txtReadLen.TabIndex = 8
+        Me.txtReadLen.Text = "0"
         '
         'Label1
         '
@@ -156,24 +156,24 @@ Partial Class DatasetSampleForm
         Me.Label1.TabIndex = 9
         Me.Label1.Text = "DNA length:"
         '
-        '_txtDNAlen2
+        'txtDNAlen
         '
-        Me._txtDNAlen2.Enabled = False
-        Me._txtDNAlen2.Location = New System.Drawing.Point(120, 120)
-        Me._txtDNAlen2.Name = "_txtDNAlen2"
-        Me._txtDNAlen2.Size = New System.Drawing.Size(100, 20)
-        Me._txtDNAlen2.TabIndex = 10
-        Me._txtDNAlen2.Text = "200"
+        Me.txtDNAlen.Enabled = False
+        Me.txtDNAlen.Location = New System.Drawing.Point(120, 120)
+        Me.txtDNAlen.Name = "txtDNAlen"
+        Me.txtDNAlen.Size = New System.Drawing.Size(100, 20)
+        Me.txtDNAlen.TabIndex = 10
+        Me.txtDNAlen.Text = "200"
         '
-        '_rbtShift2
+        'rbtShift
         '
-        Me._rbtShift2.AutoSize = True
-        Me._rbtShift2.Location = New System.Drawing.Point(10, 150)
-        Me._rbtShift2.Name = "_rbtShift2"
-        Me._rbtShift2.Size = New System.Drawing.Size(150, 17)
-        Me._rbtShift2.TabIndex = 11
-        Me._rbtShift2.Text = "Shift reads"
-        Me._rbtShift2.UseVisualStyleBackColor = True
+        Me.rbtShift.AutoSize = True
+        Me.rbtShift.Location = New System.Drawing.Point(10, 150)
+        Me.rbtShift.Name = "rbtShift"
+        Me.rbtShift.Size = New System.Drawing.Size(150, 17)
+        Me.rbtShift.TabIndex = 11
+        Me.rbtShift.Text = "Shift reads"
+        Me.rbtShift.UseVisualStyleBackColor = True
         '
         'Label4
         '
@@ -184,14 +184,14 @@ Partial Class DatasetSampleForm
         Me.Label4.TabIndex = 12
         Me.Label4.Text = "Shift window:"
         '
-        '_txtWShift2
+        'txtWShift
         '
-        Me._txtWShift2.Enabled = False
-        Me._txtWShift2.Location = New System.Drawing.Point(120, 172)
-        Me._txtWShift2.Name = "_txtWShift2"
-        Me._txtWShift2.Size = New System.Drawing.Size(100, 20)
-        Me._txtWShift2.TabIndex = 13
-        Me._txtWShift2.Text = "0"
+        Me.txtWShift.Enabled = False
+        Me.txtWShift.Location = New System.Drawing.Point(120, 172)
+        Me.txtWShift.Name = "txtWShift"
+        Me.txtWShift.Size = New System.Drawing.Size(100, 20)
+        Me.txtWShift.TabIndex = 13
+        Me.txtWShift.Text = "0"
         '
         'Label6
         '
@@ -202,43 +202,43 @@ Partial Class DatasetSampleForm
         Me.Label6.TabIndex = 14
         Me.Label6.Text = "Shifts:"
         '
-        '_txtCShift2
+        'txtCShift
         '
-        Me._txtCShift2.Enabled = False
-        Me._txtCShift2.Location = New System.Drawing.Point(120, 198)
-        Me._txtCShift2.Name = "_txtCShift2"
-        Me._txtCShift2.Size = New System.Drawing.Size(100, 20)
-        Me._txtCShift2.TabIndex = 15
-        Me._txtCShift2.Text = "0"
+        Me.txtCShift.Enabled = False
+        Me.txtCShift.Location = New System.Drawing.Point(120, 198)
+        Me.txtCShift.Name = "txtCShift"
+        Me.txtCShift.Size = New System.Drawing.Size(100, 20)
+        Me.txtCShift.TabIndex = 15
+        Me.txtCShift.Text = "0"
         '
-        '_rbtPool2
+        'rbtPool
         '
-        Me._rbtPool2.AutoSize = True
-        Me._rbtPool2.Location = New System.Drawing.Point(10, 228)
-        Me._rbtPool2.Name = "_rbtPool2"
-        Me._rbtPool2.Size = New System.Drawing.Size(150, 17)
-        Me._rbtPool2.TabIndex = 16
-        Me._rbtPool2.Text = "Pool with"
-        Me._rbtPool2.UseVisualStyleBackColor = True
+        Me.rbtPool.AutoSize = True
+        Me.rbtPool.Location = New System.Drawing.Point(10, 228)
+        Me.rbtPool.Name = "rbtPool"
+        Me.rbtPool.Size = New System.Drawing.Size(150, 17)
+        Me.rbtPool.TabIndex = 16
+        Me.rbtPool.Text = "Pool with"
+        Me.rbtPool.UseVisualStyleBackColor = True
         '
-        '_dsetListbox2
+        'dsetListbox
         '
-        Me._dsetListbox2.Enabled = False
-        Me._dsetListbox2.SelectionMode = System.Windows.Forms.SelectionMode.MultiSimple
-        Me._dsetListbox2.Location = New System.Drawing.Point(30, 250)
-        Me._dsetListbox2.Name = "_dsetListbox2"
-        Me._dsetListbox2.Size = New System.Drawing.Size(348, 44)
-        Me._dsetListbox2.TabIndex = 17
+        Me.dsetListbox.Enabled = False
+        Me.dsetListbox.SelectionMode = System.Windows.Forms.SelectionMode.MultiSimple
+        Me.dsetListbox.Location = New System.Drawing.Point(30, 250)
+        Me.dsetListbox.Name = "dsetListbox"
+        Me.dsetListbox.Size = New System.Drawing.Size(348, 44)
+        Me.dsetListbox.TabIndex = 17
         '
-        '_chkUnique2
+        'chkUnique
         '
-        Me._chkUnique2.AutoSize = True
-        Me._chkUnique2.Location = New System.Drawing.Point(12, 350)
-        Me._chkUnique2.Name = "_chkUnique2"
-        Me._chkUnique2.Size = New System.Drawing.Size(170, 17)
-        Me._chkUnique2.TabIndex = 18
-        Me._chkUnique2.Text = "Don't use multimapping reads"
-        Me._chkUnique2.UseVisualStyleBackColor = True
+        Me.chkUnique.AutoSize = True
+        Me.chkUnique.Location = New System.Drawing.Point(12, 350)
+        Me.chkUnique.Name = "chkUnique"
+        Me.chkUnique.Size = New System.Drawing.Size(170, 17)
+        Me.chkUnique.TabIndex = 18
+        Me.chkUnique.Text = "Don't use multimapping reads"
+        Me.chkUnique.UseVisualStyleBackColor = True
         '
         'PictureBox1
         '
@@ -256,14 +256,14 @@ Partial Class DatasetSampleForm
         Me.Label7.TabIndex = 20
         Me.Label7.Text = ""
         '
-        '_btnShowHint2
+        'btnShowHint
         '
-        Me._btnShowHint2.Location = New System.Drawing.Point(60, 392)
-        Me._btnShowHint2.Name = "_btnShowHint2"
-        Me._btnShowHint2.Size = New System.Drawing.Size(25, 22)
-        Me._btnShowHint2.TabIndex = 21
-        Me._btnShowHint2.Text = "?"
-        Me._btnShowHint2.UseVisualStyleBackColor = True
+        Me.btnShowHint.Location = New System.Drawing.Point(60, 392)
+        Me.btnShowHint.Name = "btnShowHint"
+        Me.btnShowHint.Size = New System.Drawing.Size(25, 22)
+        Me.btnShowHint.TabIndex = 21
+        Me.btnShowHint.Text = "?"
+        Me.btnShowHint.UseVisualStyleBackColor = True
         '
         'OKclick
         '
@@ -287,12 +287,12 @@ Partial Class DatasetSampleForm
         '
         Me.ClientSize = New System.Drawing.Size(420, 420)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me._cmbTarget2)
+        Me.Controls.Add(Me.cmbTarget)
         Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me._chkUnique2)
+        Me.Controls.Add(Me.chkUnique)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me._btnShowHint2)
+        Me.Controls.Add(Me.btnShowHint)
         Me.Controls.Add(Me.OKclick)
         Me.Controls.Add(Me.Cancelclick)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -310,25 +310,25 @@ Partial Class DatasetSampleForm
     Friend WithEvents Cancelclick As System.Windows.Forms.Button
     Friend WithEvents OKclick As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents _cmbTarget2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTarget As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents _txtDatasetSize2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDatasetSize As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents _txtReadLen2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtReadLen As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents _txtDNAlen2 As System.Windows.Forms.TextBox
-    Friend WithEvents _rbtPool2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _rbtShrink2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _rbtChangeLen2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _chkUnique2 As System.Windows.Forms.CheckBox
-    Friend WithEvents _dsetListbox2 As System.Windows.Forms.ListBox
+    Friend WithEvents txtDNAlen As System.Windows.Forms.TextBox
+    Friend WithEvents rbtPool As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtShrink As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtChangeLen As System.Windows.Forms.RadioButton
+    Friend WithEvents chkUnique As System.Windows.Forms.CheckBox
+    Friend WithEvents dsetListbox As System.Windows.Forms.ListBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents _txtWShift2 As System.Windows.Forms.TextBox
-    Friend WithEvents _rbtShift2 As System.Windows.Forms.RadioButton
+    Friend WithEvents txtWShift As System.Windows.Forms.TextBox
+    Friend WithEvents rbtShift As System.Windows.Forms.RadioButton
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents _txtCShift2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCShift As System.Windows.Forms.TextBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents _btnShowHint2 As Button
+    Friend WithEvents btnShowHint As Button
 End Class

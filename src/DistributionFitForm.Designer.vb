@@ -22,41 +22,41 @@ Partial Class DistributionFitForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me._cmbRegions2 = New System.Windows.Forms.ComboBox()
-        Me._lblStatus2 = New System.Windows.Forms.Label()
+        Me.cmbRegions = New System.Windows.Forms.ComboBox()
+        Me.lblStatus = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me._cmbParam2 = New System.Windows.Forms.ComboBox()
+        Me.cmbParam = New System.Windows.Forms.ComboBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me._rbtNormal2 = New System.Windows.Forms.RadioButton()
-        Me._rbtNegBinom2 = New System.Windows.Forms.RadioButton()
-        Me._rbtPoisson2 = New System.Windows.Forms.RadioButton()
+        Me.rbtNormal = New System.Windows.Forms.RadioButton()
+        Me.rbtNegBinom = New System.Windows.Forms.RadioButton()
+        Me.rbtPoisson = New System.Windows.Forms.RadioButton()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me._btnThreshold2 = New System.Windows.Forms.Button()
-        Me._btnFit2 = New System.Windows.Forms.Button()
+        Me.btnThreshold = New System.Windows.Forms.Button()
+        Me.btnFit = New System.Windows.Forms.Button()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me._txtnXBins2 = New System.Windows.Forms.TextBox()
+        Me.txtnXBins = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me._txtMaxX2 = New System.Windows.Forms.TextBox()
-        Me._chkYlog2 = New System.Windows.Forms.CheckBox()
+        Me.txtMaxX = New System.Windows.Forms.TextBox()
+        Me.chkYlog = New System.Windows.Forms.CheckBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me._txtPvalue2 = New System.Windows.Forms.TextBox()
+        Me.txtPvalue = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
-        Me._lblParameterWarning2 = New System.Windows.Forms.Label()
-        Me._txtIgnoreValue2 = New System.Windows.Forms.TextBox()
-        Me._rbtLogNormal2 = New System.Windows.Forms.RadioButton()
-        Me._chkIgnore2 = New System.Windows.Forms.CheckBox()
-        Me._btnStopFit2 = New System.Windows.Forms.Button()
+        Me.lblParameterWarning = New System.Windows.Forms.Label()
+        Me.txtIgnoreValue = New System.Windows.Forms.TextBox()
+        Me.rbtLogNormal = New System.Windows.Forms.RadioButton()
+        Me.chkIgnore = New System.Windows.Forms.CheckBox()
+        Me.btnStopFit = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me._pbxExampleElement2 = New System.Windows.Forms.PictureBox()
-        Me._btnShowHint2 = New System.Windows.Forms.Button()
+        Me.pbxExampleElement = New System.Windows.Forms.PictureBox()
+        Me.btnShowHint = New System.Windows.Forms.Button()
         Me.Cancelclick = New System.Windows.Forms.Button()
         Me.OKclick = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
         Me.Panel1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me._pbxExampleElement2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pbxExampleElement, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Label5
@@ -68,22 +68,22 @@ Partial Class DistributionFitForm
         Me.Label5.TabIndex = 0
         Me.Label5.Text = "Regions:"
         '
-        '_cmbRegions2
+        'cmbRegions
         '
-        Me._cmbRegions2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me._cmbRegions2.Location = New System.Drawing.Point(162, 12)
-        Me._cmbRegions2.Name = "_cmbRegions2"
-        Me._cmbRegions2.Size = New System.Drawing.Size(240, 21)
-        Me._cmbRegions2.TabIndex = 1
+        Me.cmbRegions.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbRegions.Location = New System.Drawing.Point(162, 12)
+        Me.cmbRegions.Name = "cmbRegions"
+        Me.cmbRegions.Size = New System.Drawing.Size(240, 21)
+        Me.cmbRegions.TabIndex = 1
         '
-        '_lblStatus2
+        'lblStatus
         '
-        Me._lblStatus2.AutoSize = True
-        Me._lblStatus2.Location = New System.Drawing.Point(12, 42)
-        Me._lblStatus2.Name = "_lblStatus2"
-        Me._lblStatus2.Size = New System.Drawing.Size(390, 13)
-        Me._lblStatus2.TabIndex = 2
-        Me._lblStatus2.Text = "Status"
+        Me.lblStatus.AutoSize = True
+        Me.lblStatus.Location = New System.Drawing.Point(12, 42)
+        Me.lblStatus.Name = "lblStatus"
+        Me.lblStatus.Size = New System.Drawing.Size(390, 13)
+        Me.lblStatus.TabIndex = 2
+        Me.lblStatus.Text = "Status"
         '
         'Label1
         '
@@ -94,54 +94,54 @@ Partial Class DistributionFitForm
         Me.Label1.TabIndex = 3
         Me.Label1.Text = "Param:"
         '
-        '_cmbParam2
+        'cmbParam
         '
-        Me._cmbParam2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me._cmbParam2.Location = New System.Drawing.Point(162, 66)
-        Me._cmbParam2.Name = "_cmbParam2"
-        Me._cmbParam2.Size = New System.Drawing.Size(240, 21)
-        Me._cmbParam2.TabIndex = 4
+        Me.cmbParam.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbParam.Location = New System.Drawing.Point(162, 66)
+        Me.cmbParam.Name = "cmbParam"
+        Me.cmbParam.Size = New System.Drawing.Size(240, 21)
+        Me.cmbParam.TabIndex = 4
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me._rbtNormal2)
-        Me.GroupBox1.Controls.Add(Me._rbtNegBinom2)
-        Me.GroupBox1.Controls.Add(Me._rbtPoisson2)
+        Me.GroupBox1.Controls.Add(Me.rbtNormal)
+        Me.GroupBox1.Controls.Add(Me.rbtNegBinom)
+        Me.GroupBox1.Controls.Add(Me.rbtPoisson)
         Me.GroupBox1.Location = New System.Drawing.Point(12, 93)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(390, 92)
         Me.GroupBox1.TabIndex = 5
         Me.GroupBox1.Text = "Options"
         '
-        '_rbtNormal2
+        'rbtNormal
         '
-        Me._rbtNormal2.AutoSize = True
-        Me._rbtNormal2.Location = New System.Drawing.Point(10, 18)
-        Me._rbtNormal2.Name = "_rbtNormal2"
-        Me._rbtNormal2.Size = New System.Drawing.Size(370, 17)
-        Me._rbtNormal2.TabIndex = 6
-        Me._rbtNormal2.Text = "Normal"
-        Me._rbtNormal2.UseVisualStyleBackColor = True
+        Me.rbtNormal.AutoSize = True
+        Me.rbtNormal.Location = New System.Drawing.Point(10, 18)
+        Me.rbtNormal.Name = "rbtNormal"
+        Me.rbtNormal.Size = New System.Drawing.Size(370, 17)
+        Me.rbtNormal.TabIndex = 6
+        Me.rbtNormal.Text = "Normal"
+        Me.rbtNormal.UseVisualStyleBackColor = True
         '
-        '_rbtNegBinom2
+        'rbtNegBinom
         '
-        Me._rbtNegBinom2.AutoSize = True
-        Me._rbtNegBinom2.Location = New System.Drawing.Point(10, 41)
-        Me._rbtNegBinom2.Name = "_rbtNegBinom2"
-        Me._rbtNegBinom2.Size = New System.Drawing.Size(370, 17)
-        Me._rbtNegBinom2.TabIndex = 7
-        Me._rbtNegBinom2.Text = "Neg binom"
-        Me._rbtNegBinom2.UseVisualStyleBackColor = True
+        Me.rbtNegBinom.AutoSize = True
+        Me.rbtNegBinom.Location = New System.Drawing.Point(10, 41)
+        Me.rbtNegBinom.Name = "rbtNegBinom"
+        Me.rbtNegBinom.Size = New System.Drawing.Size(370, 17)
+        Me.rbtNegBinom.TabIndex = 7
+        Me.rbtNegBinom.Text = "Neg binom"
+        Me.rbtNegBinom.UseVisualStyleBackColor = True
         '
-        '_rbtPoisson2
+        'rbtPoisson
         '
-        Me._rbtPoisson2.AutoSize = True
-        Me._rbtPoisson2.Location = New System.Drawing.Point(10, 64)
-        Me._rbtPoisson2.Name = "_rbtPoisson2"
-        Me._rbtPoisson2.Size = New System.Drawing.Size(370, 17)
-        Me._rbtPoisson2.TabIndex = 8
-        Me._rbtPoisson2.Text = "Poisson"
-        Me._rbtPoisson2.UseVisualStyleBackColor = True
+        Me.rbtPoisson.AutoSize = True
+        Me.rbtPoisson.Location = New System.Drawing.Point(10, 64)
+        Me.rbtPoisson.Name = "rbtPoisson"
+        Me.rbtPoisson.Size = New System.Drawing.Size(370, 17)
+        Me.rbtPoisson.TabIndex = 8
+        Me.rbtPoisson.Text = "Poisson"
+        Me.rbtPoisson.UseVisualStyleBackColor = True
         '
         'Panel1
         '
@@ -150,23 +150,23 @@ Partial Class DistributionFitForm
         Me.Panel1.Size = New System.Drawing.Size(390, 23)
         Me.Panel1.TabIndex = 9
         '
-        '_btnThreshold2
+        'btnThreshold
         '
-        Me._btnThreshold2.Location = New System.Drawing.Point(12, 222)
-        Me._btnThreshold2.Name = "_btnThreshold2"
-        Me._btnThreshold2.Size = New System.Drawing.Size(180, 23)
-        Me._btnThreshold2.TabIndex = 10
-        Me._btnThreshold2.Text = "Threshold"
-        Me._btnThreshold2.UseVisualStyleBackColor = True
+        Me.btnThreshold.Location = New System.Drawing.Point(12, 222)
+        Me.btnThreshold.Name = "btnThreshold"
+        Me.btnThreshold.Size = New System.Drawing.Size(180, 23)
+        Me.btnThreshold.TabIndex = 10
+        Me.btnThreshold.Text = "Threshold"
+        Me.btnThreshold.UseVisualStyleBackColor = True
         '
-        '_btnFit2
+        'btnFit
         '
-        Me._btnFit2.Location = New System.Drawing.Point(12, 249)
-        Me._btnFit2.Name = "_btnFit2"
-        Me._btnFit2.Size = New System.Drawing.Size(180, 23)
-        Me._btnFit2.TabIndex = 11
-        Me._btnFit2.Text = "Fit"
-        Me._btnFit2.UseVisualStyleBackColor = True
+        Me.btnFit.Location = New System.Drawing.Point(12, 249)
+        Me.btnFit.Name = "btnFit"
+        Me.btnFit.Size = New System.Drawing.Size(180, 23)
+        Me.btnFit.TabIndex = 11
+        Me.btnFit.Text = "Fit"
+        Me.btnFit.UseVisualStyleBackColor = True
         '
         'Label2
         '
@@ -177,12 +177,12 @@ Partial Class DistributionFitForm
         Me.Label2.TabIndex = 12
         Me.Label2.Text = "X bins:"
         '
-        '_txtnXBins2
+        'txtnXBins
         '
-        Me._txtnXBins2.Location = New System.Drawing.Point(162, 276)
-        Me._txtnXBins2.Name = "_txtnXBins2"
-        Me._txtnXBins2.Size = New System.Drawing.Size(240, 21)
-        Me._txtnXBins2.TabIndex = 13
+        Me.txtnXBins.Location = New System.Drawing.Point(162, 276)
+        Me.txtnXBins.Name = "txtnXBins"
+        Me.txtnXBins.Size = New System.Drawing.Size(240, 21)
+        Me.txtnXBins.TabIndex = 13
         '
         'Label3
         '
@@ -193,22 +193,22 @@ Partial Class DistributionFitForm
         Me.Label3.TabIndex = 14
         Me.Label3.Text = "Max x:"
         '
-        '_txtMaxX2
+        'txtMaxX
         '
-        Me._txtMaxX2.Location = New System.Drawing.Point(564, 12)
-        Me._txtMaxX2.Name = "_txtMaxX2"
-        Me._txtMaxX2.Size = New System.Drawing.Size(240, 21)
-        Me._txtMaxX2.TabIndex = 15
+        Me.txtMaxX.Location = New System.Drawing.Point(564, 12)
+        Me.txtMaxX.Name = "txtMaxX"
+        Me.txtMaxX.Size = New System.Drawing.Size(240, 21)
+        Me.txtMaxX.TabIndex = 15
         '
-        '_chkYlog2
+        'chkYlog
         '
-        Me._chkYlog2.AutoSize = True
-        Me._chkYlog2.Location = New System.Drawing.Point(414, 42)
-        Me._chkYlog2.Name = "_chkYlog2"
-        Me._chkYlog2.Size = New System.Drawing.Size(390, 17)
-        Me._chkYlog2.TabIndex = 16
-        Me._chkYlog2.Text = "Log y axis"
-        Me._chkYlog2.UseVisualStyleBackColor = True
+        Me.chkYlog.AutoSize = True
+        Me.chkYlog.Location = New System.Drawing.Point(414, 42)
+        Me.chkYlog.Name = "chkYlog"
+        Me.chkYlog.Size = New System.Drawing.Size(390, 17)
+        Me.chkYlog.TabIndex = 16
+        Me.chkYlog.Text = "Log y axis"
+        Me.chkYlog.UseVisualStyleBackColor = True
         '
         'Label4
         '
@@ -235,12 +235,12 @@ Partial Class DistributionFitForm
         Me.Label6.TabIndex = 19
         Me.Label6.Text = "Pvalue:"
         '
-        '_txtPvalue2
+        'txtPvalue
         '
-        Me._txtPvalue2.Location = New System.Drawing.Point(564, 120)
-        Me._txtPvalue2.Name = "_txtPvalue2"
-        Me._txtPvalue2.Size = New System.Drawing.Size(240, 21)
-        Me._txtPvalue2.TabIndex = 20
+        Me.txtPvalue.Location = New System.Drawing.Point(564, 120)
+        Me.txtPvalue.Name = "txtPvalue"
+        Me.txtPvalue.Size = New System.Drawing.Size(240, 21)
+        Me.txtPvalue.TabIndex = 20
         '
         'Label7
         '
@@ -251,50 +251,50 @@ Partial Class DistributionFitForm
         Me.Label7.TabIndex = 21
         Me.Label7.Text = ""
         '
-        '_lblParameterWarning2
+        'lblParameterWarning
         '
-        Me._lblParameterWarning2.AutoSize = True
-        Me._lblParameterWarning2.Location = New System.Drawing.Point(414, 177)
-        Me._lblParameterWarning2.Name = "_lblParameterWarning2"
-        Me._lblParameterWarning2.Size = New System.Drawing.Size(145, 13)
-        Me._lblParameterWarning2.TabIndex = 22
-        Me._lblParameterWarning2.Text = "Parameter warning:"
+        Me.lblParameterWarning.AutoSize = True
+        Me.lblParameterWarning.Location = New System.Drawing.Point(414, 177)
+        Me.lblParameterWarning.Name = "lblParameterWarning"
+        Me.lblParameterWarning.Size = New System.Drawing.Size(145, 13)
+        Me.lblParameterWarning.TabIndex = 22
+        Me.lblParameterWarning.Text = "Parameter warning:"
         '
-        '_txtIgnoreValue2
+        'txtIgnoreValue
         '
-        Me._txtIgnoreValue2.Location = New System.Drawing.Point(564, 174)
-        Me._txtIgnoreValue2.Name = "_txtIgnoreValue2"
-        Me._txtIgnoreValue2.Size = New System.Drawing.Size(240, 21)
-        Me._txtIgnoreValue2.TabIndex = 23
+        Me.txtIgnoreValue.Location = New System.Drawing.Point(564, 174)
+        Me.txtIgnoreValue.Name = "txtIgnoreValue"
+        Me.txtIgnoreValue.Size = New System.Drawing.Size(240, 21)
+        Me.txtIgnoreValue.TabIndex = 23
         '
-        '_rbtLogNormal2
+        'rbtLogNormal
         '
-        Me._rbtLogNormal2.AutoSize = True
-        Me._rbtLogNormal2.Location = New System.Drawing.Point(414, 204)
-        Me._rbtLogNormal2.Name = "_rbtLogNormal2"
-        Me._rbtLogNormal2.Size = New System.Drawing.Size(390, 17)
-        Me._rbtLogNormal2.TabIndex = 24
-        Me._rbtLogNormal2.Text = "Log normal"
-        Me._rbtLogNormal2.UseVisualStyleBackColor = True
+        Me.rbtLogNormal.AutoSize = True
+        Me.rbtLogNormal.Location = New System.Drawing.Point(414, 204)
+        Me.rbtLogNormal.Name = "rbtLogNormal"
+        Me.rbtLogNormal.Size = New System.Drawing.Size(390, 17)
+        Me.rbtLogNormal.TabIndex = 24
+        Me.rbtLogNormal.Text = "Log normal"
+        Me.rbtLogNormal.UseVisualStyleBackColor = True
         '
-        '_chkIgnore2
+        'chkIgnore
         '
-        Me._chkIgnore2.AutoSize = True
-        Me._chkIgnore2.Location = New System.Drawing.Point(414, 231)
-        Me._chkIgnore2.Name = "_chkIgnore2"
-        Me._chkIgnore2.Size = New System.Drawing.Size(390, 17)
-        Me._chkIgnore2.TabIndex = 25
-        Me._chkIgnore2.Text = "Ignore"
-        Me._chkIgnore2.UseVisualStyleBackColor = True
+        Me.chkIgnore.AutoSize = True
+        Me.chkIgnore.Location = New System.Drawing.Point(414, 231)
+        Me.chkIgnore.Name = "chkIgnore"
+        Me.chkIgnore.Size = New System.Drawing.Size(390, 17)
+        Me.chkIgnore.TabIndex = 25
+        Me.chkIgnore.Text = "Ignore"
+        Me.chkIgnore.UseVisualStyleBackColor = True
         '
-        '_btnStopFit2
+        'btnStopFit
         '
-        Me._btnStopFit2.Location = New System.Drawing.Point(414, 255)
-        Me._btnStopFit2.Name = "_btnStopFit2"
-        Me._btnStopFit2.Size = New System.Drawing.Size(180, 23)
-        Me._btnStopFit2.TabIndex = 26
-        Me._btnStopFit2.Text = "Stop fit"
-        Me._btnStopFit2.UseVisualStyleBackColor = True
+        Me.btnStopFit.Location = New System.Drawing.Point(414, 255)
+        Me.btnStopFit.Name = "btnStopFit"
+        Me.btnStopFit.Size = New System.Drawing.Size(180, 23)
+        Me.btnStopFit.TabIndex = 26
+        Me.btnStopFit.Text = "Stop fit"
+        Me.btnStopFit.UseVisualStyleBackColor = True
         '
         'PictureBox1
         '
@@ -303,21 +303,21 @@ Partial Class DistributionFitForm
         Me.PictureBox1.Size = New System.Drawing.Size(32, 32)
         Me.PictureBox1.TabIndex = 27
         '
-        '_pbxExampleElement2
+        'pbxExampleElement
         '
-        Me._pbxExampleElement2.Location = New System.Drawing.Point(52, 313)
-        Me._pbxExampleElement2.Name = "_pbxExampleElement2"
-        Me._pbxExampleElement2.Size = New System.Drawing.Size(32, 32)
-        Me._pbxExampleElement2.TabIndex = 28
+        Me.pbxExampleElement.Location = New System.Drawing.Point(52, 313)
+        Me.pbxExampleElement.Name = "pbxExampleElement"
+        Me.pbxExampleElement.Size = New System.Drawing.Size(32, 32)
+        Me.pbxExampleElement.TabIndex = 28
         '
-        '_btnShowHint2
+        'btnShowHint
         '
-        Me._btnShowHint2.Location = New System.Drawing.Point(92, 318)
-        Me._btnShowHint2.Name = "_btnShowHint2"
-        Me._btnShowHint2.Size = New System.Drawing.Size(25, 22)
-        Me._btnShowHint2.TabIndex = 29
-        Me._btnShowHint2.Text = "?"
-        Me._btnShowHint2.UseVisualStyleBackColor = True
+        Me.btnShowHint.Location = New System.Drawing.Point(92, 318)
+        Me.btnShowHint.Name = "btnShowHint"
+        Me.btnShowHint.Size = New System.Drawing.Size(25, 22)
+        Me.btnShowHint.TabIndex = 29
+        Me.btnShowHint.Text = "?"
+        Me.btnShowHint.UseVisualStyleBackColor = True
         '
         'Cancelclick
         '
@@ -343,32 +343,32 @@ Partial Class DistributionFitForm
         '
         Me.ClientSize = New System.Drawing.Size(816, 358)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me._cmbRegions2)
-        Me.Controls.Add(Me._lblStatus2)
+        Me.Controls.Add(Me.cmbRegions)
+        Me.Controls.Add(Me.lblStatus)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me._cmbParam2)
+        Me.Controls.Add(Me.cmbParam)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me._btnThreshold2)
-        Me.Controls.Add(Me._btnFit2)
+        Me.Controls.Add(Me.btnThreshold)
+        Me.Controls.Add(Me.btnFit)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me._txtnXBins2)
+        Me.Controls.Add(Me.txtnXBins)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me._txtMaxX2)
-        Me.Controls.Add(Me._chkYlog2)
+        Me.Controls.Add(Me.txtMaxX)
+        Me.Controls.Add(Me.chkYlog)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.ProgressBar1)
         Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me._txtPvalue2)
+        Me.Controls.Add(Me.txtPvalue)
         Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me._lblParameterWarning2)
-        Me.Controls.Add(Me._txtIgnoreValue2)
-        Me.Controls.Add(Me._rbtLogNormal2)
-        Me.Controls.Add(Me._chkIgnore2)
-        Me.Controls.Add(Me._btnStopFit2)
+        Me.Controls.Add(Me.lblParameterWarning)
+        Me.Controls.Add(Me.txtIgnoreValue)
+        Me.Controls.Add(Me.rbtLogNormal)
+        Me.Controls.Add(Me.chkIgnore)
+        Me.Controls.Add(Me.btnStopFit)
         Me.Controls.Add(Me.PictureBox1)
-        Me.Controls.Add(Me._pbxExampleElement2)
-        Me.Controls.Add(Me._btnShowHint2)
+        Me.Controls.Add(Me.pbxExampleElement)
+        Me.Controls.Add(Me.btnShowHint)
         Me.Controls.Add(Me.Cancelclick)
         Me.Controls.Add(Me.OKclick)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -376,7 +376,7 @@ Partial Class DistributionFitForm
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Gate positions"
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me._pbxExampleElement2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pbxExampleElement, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.Panel1.ResumeLayout(False)
@@ -387,35 +387,35 @@ Partial Class DistributionFitForm
     End Sub
 
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents _cmbRegions2 As System.Windows.Forms.ComboBox
-    Friend WithEvents _lblStatus2 As System.Windows.Forms.Label
+    Friend WithEvents cmbRegions As System.Windows.Forms.ComboBox
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
     Friend WithEvents Cancelclick As System.Windows.Forms.Button
     Friend WithEvents OKclick As System.Windows.Forms.Button
-    Friend WithEvents _cmbParam2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbParam As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents _rbtPoisson2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _rbtNegBinom2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _rbtNormal2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtPoisson As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtNegBinom As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtNormal As System.Windows.Forms.RadioButton
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents _btnThreshold2 As System.Windows.Forms.Button
-    Friend WithEvents _btnFit2 As System.Windows.Forms.Button
-    Friend WithEvents _txtnXBins2 As System.Windows.Forms.TextBox
+    Friend WithEvents btnThreshold As System.Windows.Forms.Button
+    Friend WithEvents btnFit As System.Windows.Forms.Button
+    Friend WithEvents txtnXBins As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents _txtMaxX2 As System.Windows.Forms.TextBox
-    Friend WithEvents _chkYlog2 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtMaxX As System.Windows.Forms.TextBox
+    Friend WithEvents chkYlog As System.Windows.Forms.CheckBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents _txtPvalue2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPvalue As System.Windows.Forms.TextBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents _lblParameterWarning2 As System.Windows.Forms.Label
-    Friend WithEvents _rbtLogNormal2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _chkIgnore2 As System.Windows.Forms.CheckBox
-    Friend WithEvents _txtIgnoreValue2 As System.Windows.Forms.TextBox
-    Friend WithEvents _pbxExampleElement2 As System.Windows.Forms.PictureBox
-    Friend WithEvents _btnStopFit2 As System.Windows.Forms.Button
-    Friend WithEvents _btnShowHint2 As System.Windows.Forms.Button
+    Friend WithEvents lblParameterWarning As System.Windows.Forms.Label
+    Friend WithEvents rbtLogNormal As System.Windows.Forms.RadioButton
+    Friend WithEvents chkIgnore As System.Windows.Forms.CheckBox
+    Friend WithEvents txtIgnoreValue As System.Windows.Forms.TextBox
+    Friend WithEvents pbxExampleElement As System.Windows.Forms.PictureBox
+    Friend WithEvents btnStopFit As System.Windows.Forms.Button
+    Friend WithEvents btnShowHint As System.Windows.Forms.Button
 End Class

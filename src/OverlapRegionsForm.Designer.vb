@@ -24,20 +24,20 @@ Partial Class OverlapRegionsForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me._cmbSource2 = New System.Windows.Forms.ComboBox()
+        Me.cmbSource = New System.Windows.Forms.ComboBox()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me._cmbTarget2 = New System.Windows.Forms.ComboBox()
+        Me.cmbTarget = New System.Windows.Forms.ComboBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me._rbtFindOverlappingRegions2 = New System.Windows.Forms.RadioButton()
-        Me._rbtExcludeOverlappingRegions2 = New System.Windows.Forms.RadioButton()
-        Me._rbtFindOverlap2 = New System.Windows.Forms.RadioButton()
-        Me._rbtMerge2 = New System.Windows.Forms.RadioButton()
-        Me._rbtDivide2 = New System.Windows.Forms.RadioButton()
+        Me.rbtFindOverlappingRegions = New System.Windows.Forms.RadioButton()
+        Me.rbtExcludeOverlappingRegions = New System.Windows.Forms.RadioButton()
+        Me.rbtFindOverlap = New System.Windows.Forms.RadioButton()
+        Me.rbtMerge = New System.Windows.Forms.RadioButton()
+        Me.rbtDivide = New System.Windows.Forms.RadioButton()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me._txtDivisionSize2 = New System.Windows.Forms.TextBox()
+        Me.txtDivisionSize = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me._btnShowHint2 = New System.Windows.Forms.Button()
+        Me.btnShowHint = New System.Windows.Forms.Button()
         Me.OKclick = New System.Windows.Forms.Button()
         Me.Cancelclick = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
@@ -53,13 +53,13 @@ Partial Class OverlapRegionsForm
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Source region set:"
         '
-        '_cmbSource2
+        'cmbSource
         '
-        Me._cmbSource2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me._cmbSource2.Location = New System.Drawing.Point(130, 12)
-        Me._cmbSource2.Name = "_cmbSource2"
-        Me._cmbSource2.Size = New System.Drawing.Size(270, 21)
-        Me._cmbSource2.TabIndex = 1
+        Me.cmbSource.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbSource.Location = New System.Drawing.Point(130, 12)
+        Me.cmbSource.Name = "cmbSource"
+        Me.cmbSource.Size = New System.Drawing.Size(270, 21)
+        Me.cmbSource.TabIndex = 1
         '
         'Label5
         '
@@ -70,23 +70,23 @@ Partial Class OverlapRegionsForm
         Me.Label5.TabIndex = 2
         Me.Label5.Text = "Target region set:"
         '
-        '_cmbTarget2
+        'cmbTarget
         '
-        Me._cmbTarget2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me._cmbTarget2.Location = New System.Drawing.Point(130, 39)
-        Me._cmbTarget2.Name = "_cmbTarget2"
-        Me._cmbTarget2.Size = New System.Drawing.Size(270, 21)
-        Me._cmbTarget2.TabIndex = 3
+        Me.cmbTarget.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbTarget.Location = New System.Drawing.Point(130, 39)
+        Me.cmbTarget.Name = "cmbTarget"
+        Me.cmbTarget.Size = New System.Drawing.Size(270, 21)
+        Me.cmbTarget.TabIndex = 3
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me._rbtFindOverlappingRegions2)
-        Me.GroupBox1.Controls.Add(Me._rbtExcludeOverlappingRegions2)
-        Me.GroupBox1.Controls.Add(Me._rbtFindOverlap2)
-        Me.GroupBox1.Controls.Add(Me._rbtMerge2)
-        Me.GroupBox1.Controls.Add(Me._rbtDivide2)
+        Me.GroupBox1.Controls.Add(Me.rbtFindOverlappingRegions)
+        Me.GroupBox1.Controls.Add(Me.rbtExcludeOverlappingRegions)
+        Me.GroupBox1.Controls.Add(Me.rbtFindOverlap)
+        Me.GroupBox1.Controls.Add(Me.rbtMerge)
+        Me.GroupBox1.Controls.Add(Me.rbtDivide)
         Me.GroupBox1.Controls.Add(Me.Label2)
-        Me.GroupBox1.Controls.Add(Me._txtDivisionSize2)
+        Me.GroupBox1.Controls.Add(Me.txtDivisionSize)
         Me.GroupBox1.Controls.Add(Me.Label3)
         Me.GroupBox1.Location = New System.Drawing.Point(12, 70)
         Me.GroupBox1.Name = "GroupBox1"
@@ -94,56 +94,56 @@ Partial Class OverlapRegionsForm
         Me.GroupBox1.TabIndex = 4
         Me.GroupBox1.Text = "Operation"
         '
-        '_rbtFindOverlappingRegions2
+        'rbtFindOverlappingRegions
         '
-        Me._rbtFindOverlappingRegions2.AutoSize = True
-        Me._rbtFindOverlappingRegions2.Checked = True
-        Me._rbtFindOverlappingRegions2.Location = New System.Drawing.Point(12, 20)
-        Me._rbtFindOverlappingRegions2.Name = "_rbtFindOverlappingRegions2"
-        Me._rbtFindOverlappingRegions2.Size = New System.Drawing.Size(200, 17)
-        Me._rbtFindOverlappingRegions2.TabIndex = 5
-        Me._rbtFindOverlappingRegions2.Text = "Find overlapping regions"
-        Me._rbtFindOverlappingRegions2.UseVisualStyleBackColor = True
+        Me.rbtFindOverlappingRegions.AutoSize = True
+        Me.rbtFindOverlappingRegions.Checked = True
+        Me.rbtFindOverlappingRegions.Location = New System.Drawing.Point(12, 20)
+        Me.rbtFindOverlappingRegions.Name = "rbtFindOverlappingRegions"
+        Me.rbtFindOverlappingRegions.Size = New System.Drawing.Size(200, 17)
+        Me.rbtFindOverlappingRegions.TabIndex = 5
+        Me.rbtFindOverlappingRegions.Text = "Find overlapping regions"
+        Me.rbtFindOverlappingRegions.UseVisualStyleBackColor = True
         '
-        '_rbtExcludeOverlappingRegions2
+        'rbtExcludeOverlappingRegions
         '
-        Me._rbtExcludeOverlappingRegions2.AutoSize = True
-        Me._rbtExcludeOverlappingRegions2.Location = New System.Drawing.Point(12, 43)
-        Me._rbtExcludeOverlappingRegions2.Name = "_rbtExcludeOverlappingRegions2"
-        Me._rbtExcludeOverlappingRegions2.Size = New System.Drawing.Size(200, 17)
-        Me._rbtExcludeOverlappingRegions2.TabIndex = 6
-        Me._rbtExcludeOverlappingRegions2.Text = "Exclude overlapping regions"
-        Me._rbtExcludeOverlappingRegions2.UseVisualStyleBackColor = True
+        Me.rbtExcludeOverlappingRegions.AutoSize = True
+        Me.rbtExcludeOverlappingRegions.Location = New System.Drawing.Point(12, 43)
+        Me.rbtExcludeOverlappingRegions.Name = "rbtExcludeOverlappingRegions"
+        Me.rbtExcludeOverlappingRegions.Size = New System.Drawing.Size(200, 17)
+        Me.rbtExcludeOverlappingRegions.TabIndex = 6
+        Me.rbtExcludeOverlappingRegions.Text = "Exclude overlapping regions"
+        Me.rbtExcludeOverlappingRegions.UseVisualStyleBackColor = True
         '
-        '_rbtFindOverlap2
+        'rbtFindOverlap
         '
-        Me._rbtFindOverlap2.AutoSize = True
-        Me._rbtFindOverlap2.Location = New System.Drawing.Point(12, 66)
-        Me._rbtFindOverlap2.Name = "_rbtFindOverlap2"
-        Me._rbtFindOverlap2.Size = New System.Drawing.Size(200, 17)
-        Me._rbtFindOverlap2.TabIndex = 7
-        Me._rbtFindOverlap2.Text = "Find the overlap"
-        Me._rbtFindOverlap2.UseVisualStyleBackColor = True
+        Me.rbtFindOverlap.AutoSize = True
+        Me.rbtFindOverlap.Location = New System.Drawing.Point(12, 66)
+        Me.rbtFindOverlap.Name = "rbtFindOverlap"
+        Me.rbtFindOverlap.Size = New System.Drawing.Size(200, 17)
+        Me.rbtFindOverlap.TabIndex = 7
+        Me.rbtFindOverlap.Text = "Find the overlap"
+        Me.rbtFindOverlap.UseVisualStyleBackColor = True
         '
-        '_rbtMerge2
+        'rbtMerge
         '
-        Me._rbtMerge2.AutoSize = True
-        Me._rbtMerge2.Location = New System.Drawing.Point(12, 89)
-        Me._rbtMerge2.Name = "_rbtMerge2"
-        Me._rbtMerge2.Size = New System.Drawing.Size(200, 17)
-        Me._rbtMerge2.TabIndex = 8
-        Me._rbtMerge2.Text = "Merge regions"
-        Me._rbtMerge2.UseVisualStyleBackColor = True
+        Me.rbtMerge.AutoSize = True
+        Me.rbtMerge.Location = New System.Drawing.Point(12, 89)
+        Me.rbtMerge.Name = "rbtMerge"
+        Me.rbtMerge.Size = New System.Drawing.Size(200, 17)
+        Me.rbtMerge.TabIndex = 8
+        Me.rbtMerge.Text = "Merge regions"
+        Me.rbtMerge.UseVisualStyleBackColor = True
         '
-        '_rbtDivide2
+        'rbtDivide
         '
-        Me._rbtDivide2.AutoSize = True
-        Me._rbtDivide2.Location = New System.Drawing.Point(12, 112)
-        Me._rbtDivide2.Name = "_rbtDivide2"
-        Me._rbtDivide2.Size = New System.Drawing.Size(200, 17)
-        Me._rbtDivide2.TabIndex = 9
-        Me._rbtDivide2.Text = "Divide regions"
-        Me._rbtDivide2.UseVisualStyleBackColor = True
+        Me.rbtDivide.AutoSize = True
+        Me.rbtDivide.Location = New System.Drawing.Point(12, 112)
+        Me.rbtDivide.Name = "rbtDivide"
+        Me.rbtDivide.Size = New System.Drawing.Size(200, 17)
+        Me.rbtDivide.TabIndex = 9
+        Me.rbtDivide.Text = "Divide regions"
+        Me.rbtDivide.UseVisualStyleBackColor = True
         '
         'Label2
         '
@@ -154,14 +154,14 @@ Partial Class OverlapRegionsForm
         Me.Label2.TabIndex = 10
         Me.Label2.Text = "Division size:"
         '
-        '_txtDivisionSize2
+        'txtDivisionSize
         '
-        Me._txtDivisionSize2.Enabled = False
-        Me._txtDivisionSize2.Location = New System.Drawing.Point(110, 135)
-        Me._txtDivisionSize2.Name = "_txtDivisionSize2"
-        Me._txtDivisionSize2.Size = New System.Drawing.Size(80, 20)
-        Me._txtDivisionSize2.TabIndex = 11
-        Me._txtDivisionSize2.Text = "1000"
+        Me.txtDivisionSize.Enabled = False
+        Me.txtDivisionSize.Location = New System.Drawing.Point(110, 135)
+        Me.txtDivisionSize.Name = "txtDivisionSize"
+        Me.txtDivisionSize.Size = New System.Drawing.Size(80, 20)
+        Me.txtDivisionSize.TabIndex = 11
+        Me.txtDivisionSize.Text = "1000"
         '
         'Label3
         '
@@ -179,14 +179,14 @@ Partial Class OverlapRegionsForm
         Me.PictureBox1.Size = New System.Drawing.Size(40, 40)
         Me.PictureBox1.TabIndex = 13
         '
-        '_btnShowHint2
+        'btnShowHint
         '
-        Me._btnShowHint2.Location = New System.Drawing.Point(60, 255)
-        Me._btnShowHint2.Name = "_btnShowHint2"
-        Me._btnShowHint2.Size = New System.Drawing.Size(30, 25)
-        Me._btnShowHint2.TabIndex = 14
-        Me._btnShowHint2.Text = "?"
-        Me._btnShowHint2.UseVisualStyleBackColor = True
+        Me.btnShowHint.Location = New System.Drawing.Point(60, 255)
+        Me.btnShowHint.Name = "btnShowHint"
+        Me.btnShowHint.Size = New System.Drawing.Size(30, 25)
+        Me.btnShowHint.TabIndex = 14
+        Me.btnShowHint.Text = "?"
+        Me.btnShowHint.UseVisualStyleBackColor = True
         '
         'OKclick
         '
@@ -210,12 +210,12 @@ Partial Class OverlapRegionsForm
         '
         Me.ClientSize = New System.Drawing.Size(420, 330)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me._cmbSource2)
+        Me.Controls.Add(Me.cmbSource)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me._cmbTarget2)
+        Me.Controls.Add(Me.cmbTarget)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.PictureBox1)
-        Me.Controls.Add(Me._btnShowHint2)
+        Me.Controls.Add(Me.btnShowHint)
         Me.Controls.Add(Me.OKclick)
         Me.Controls.Add(Me.Cancelclick)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -231,20 +231,20 @@ Partial Class OverlapRegionsForm
     End Sub
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents _cmbSource2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbSource As System.Windows.Forms.ComboBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents _cmbTarget2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTarget As System.Windows.Forms.ComboBox
     Friend WithEvents Cancelclick As System.Windows.Forms.Button
     Friend WithEvents OKclick As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents _rbtExcludeOverlappingRegions2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _rbtFindOverlappingRegions2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _rbtFindOverlap2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _rbtMerge2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtExcludeOverlappingRegions As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtFindOverlappingRegions As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtFindOverlap As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtMerge As System.Windows.Forms.RadioButton
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents _txtDivisionSize2 As System.Windows.Forms.TextBox
-    Friend WithEvents _rbtDivide2 As System.Windows.Forms.RadioButton
+    Friend WithEvents txtDivisionSize As System.Windows.Forms.TextBox
+    Friend WithEvents rbtDivide As System.Windows.Forms.RadioButton
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents _btnShowHint2 As Button
+    Friend WithEvents btnShowHint As Button
 End Class

@@ -29,20 +29,20 @@ Friend Class OverlapRegionsForm
         AddHandler OKclick.Click, AddressOf OKclick_Click
         ' When these radio buttons share a container, each switch raises CheckedChanged on both
         ' the cleared and the newly checked button.
-        AddHandler _rbtExcludeOverlappingRegions2.CheckedChanged, AddressOf rbtExcludeOverlappingRegions_CheckedChanged
-        AddHandler _rbtFindOverlappingRegions2.CheckedChanged, AddressOf rbtFindOverlappingRegions_CheckedChanged
-        AddHandler _rbtFindOverlap2.CheckedChanged, AddressOf rbtFindOverlap_CheckedChanged
-        AddHandler _rbtMerge2.CheckedChanged, AddressOf rbtMerge_CheckedChanged
+        AddHandler rbtExcludeOverlappingRegions.CheckedChanged, AddressOf rbtExcludeOverlappingRegions_CheckedChanged
+        AddHandler rbtFindOverlappingRegions.CheckedChanged, AddressOf rbtFindOverlappingRegions_CheckedChanged
+        AddHandler rbtFindOverlap.CheckedChanged, AddressOf rbtFindOverlap_CheckedChanged
+        AddHandler rbtMerge.CheckedChanged, AddressOf rbtMerge_CheckedChanged
         ' TextChanged runs on every keystroke, so the handler sees partial input such as an empty
         ' box.
-        AddHandler _txtDivisionSize2.TextChanged, AddressOf txtDivisionSize_TextChanged
-        AddHandler _rbtDivide2.CheckedChanged, AddressOf rbtDivide_CheckedChanged
-        AddHandler _btnShowHint2.Click, AddressOf btnShowHint_Click
+        AddHandler txtDivisionSize.TextChanged, AddressOf txtDivisionSize_TextChanged
+        AddHandler rbtDivide.CheckedChanged, AddressOf rbtDivide_CheckedChanged
+        AddHandler btnShowHint.Click, AddressOf btnShowHint_Click
     End Sub
 
     Private Sub OverlapRegionsForm_Load(sender As Object, e As EventArgs)
-        RandomHelpers.ListFrom(ApplicationHost.MainForm.RsetView, _cmbSource2)
-        RandomHelpers.ListFrom(ApplicationHost.MainForm.RsetView, _cmbTarget2)
+        RandomHelpers.ListFrom(ApplicationHost.MainForm.RsetView, cmbSource)
+        RandomHelpers.ListFrom(ApplicationHost.MainForm.RsetView, cmbTarget)
     End Sub
 
     Private Sub Cancelclick_Click(sender As Object, e As EventArgs)
@@ -50,15 +50,15 @@ Friend Class OverlapRegionsForm
     End Sub
 
     Private Sub OKclick_Click(sender As Object, e As EventArgs)
-        If _cmbSource2.SelectedIndex < 0 Then Exit Sub
-        _sourceItem = AppState.RegionSets(CInt(RandomHelpers.MapIndex(_cmbSource2.SelectedIndex)))
-        If _cmbTarget2.Enabled Then _targetItem = AppState.RegionSets(CInt(RandomHelpers.MapIndex(_cmbTarget2.SelectedIndex)))
-        _divisionSize = CInt(_txtDivisionSize2.Text)
-        _isFindingRegions = _rbtFindOverlappingRegions2.Checked
-        _isExcluding = _rbtExcludeOverlappingRegions2.Checked
-        _isFindingOverlap = _rbtFindOverlap2.Checked
-        _isMerging = _rbtMerge2.Checked
-        _isDividing = _rbtDivide2.Checked
+        If cmbSource.SelectedIndex < 0 Then Exit Sub
+        _sourceItem = AppState.RegionSets(CInt(RandomHelpers.MapIndex(cmbSource.SelectedIndex)))
+        If cmbTarget.Enabled Then _targetItem = AppState.RegionSets(CInt(RandomHelpers.MapIndex(cmbTarget.SelectedIndex)))
+        _divisionSize = CInt(txtDivisionSize.Text)
+        _isFindingRegions = rbtFindOverlappingRegions.Checked
+        _isExcluding = rbtExcludeOverlappingRegions.Checked
+        _isFindingOverlap = rbtFindOverlap.Checked
+        _isMerging = rbtMerge.Checked
+        _isDividing = rbtDivide.Checked
         Me.Close()
     End Sub
 
@@ -66,28 +66,28 @@ Friend Class OverlapRegionsForm
     ''' Merging and dividing work on the source set alone; only dividing takes a size.
     ''' </summary>
     Private Sub ShowMode()
-        _cmbTarget2.Enabled = Not (_rbtMerge2.Checked Or _rbtDivide2.Checked)
-        _txtDivisionSize2.Enabled = _rbtDivide2.Checked
+        cmbTarget.Enabled = Not (rbtMerge.Checked Or rbtDivide.Checked)
+        txtDivisionSize.Enabled = rbtDivide.Checked
     End Sub
 
     Private Sub rbtExcludeOverlappingRegions_CheckedChanged(sender As Object, e As EventArgs)
-        If _rbtExcludeOverlappingRegions2.Checked Then ShowMode()
+        If rbtExcludeOverlappingRegions.Checked Then ShowMode()
     End Sub
 
     Private Sub rbtFindOverlappingRegions_CheckedChanged(sender As Object, e As EventArgs)
-        If _rbtFindOverlappingRegions2.Checked Then ShowMode()
+        If rbtFindOverlappingRegions.Checked Then ShowMode()
     End Sub
 
     Private Sub rbtFindOverlap_CheckedChanged(sender As Object, e As EventArgs)
-        If _rbtFindOverlap2.Checked Then ShowMode()
+        If rbtFindOverlap.Checked Then ShowMode()
     End Sub
 
     Private Sub rbtMerge_CheckedChanged(sender As Object, e As EventArgs)
-        If _rbtMerge2.Checked Then ShowMode()
+        If rbtMerge.Checked Then ShowMode()
     End Sub
 
     Private Sub rbtDivide_CheckedChanged(sender As Object, e As EventArgs)
-        If _rbtDivide2.Checked Then ShowMode()
+        If rbtDivide.Checked Then ShowMode()
     End Sub
 
     ''' <summary>
@@ -95,9 +95,9 @@ Friend Class OverlapRegionsForm
     ''' </summary>
     Private Sub txtDivisionSize_TextChanged(sender As Object, e As EventArgs)
         Dim size As Integer
-        Integer.TryParse(_txtDivisionSize2.Text, size)
+        Integer.TryParse(txtDivisionSize.Text, size)
         If size < 1 Then size = 1
-        _txtDivisionSize2.Text = CStr(size)
+        txtDivisionSize.Text = CStr(size)
     End Sub
 
     Private Sub btnShowHint_Click(sender As Object, e As EventArgs)

@@ -18,11 +18,11 @@ Public Class CorrelationTests
         Dim rows = TwoDatasets(other)
         Return RegionDialogTests.Open(Of AnalysisForm)(Desk.Main.btnGlobalCorr,
             Sub(f)
-                f._cmbDset.SelectedIndex = rows(0)
-                f._dsetListbox.ClearSelected()
-                f._dsetListbox.SetSelected(rows(0), True)
-                f._dsetListbox.SetSelected(rows(1), True)
-                f._txtWindowSize.Text = windows
+                f.cmbDset.SelectedIndex = rows(0)
+                f.dsetListbox.ClearSelected()
+                f.dsetListbox.SetSelected(rows(0), True)
+                f.dsetListbox.SetSelected(rows(1), True)
+                f.txtWindowSize.Text = windows
                 setup(f)
                 f.OKclick.PerformClick()
                 Desk.WaitFor(Function() f._isFinished)
@@ -63,10 +63,10 @@ Public Class CorrelationTests
         Dim plain = Correlate("2000", Sub(f)
                                          End Sub)
         Dim limited = Correlate("2000", Sub(f)
-                                           f._chkUseThreshold.Checked = True
-                                           f._txtThresholdValue.Text = "30"
-                                           f._chkReduceToUpperLimit.Checked = True
-                                           f._txtUpperlimit.Text = "40"
+                                           f.chkUseThreshold.Checked = True
+                                           f.txtThresholdValue.Text = "30"
+                                           f.chkReduceToUpperLimit.Checked = True
+                                           f.txtUpperlimit.Text = "40"
                                        End Sub)
         Dim total = Function(table As Long(,)) table.Cast(Of Long).Sum()
         Assert.True(total(limited._jobs(1)._countTable) < total(plain._jobs(1)._countTable))
@@ -89,9 +89,9 @@ Public Class CorrelationTests
         Dim rows = TwoDatasets()
         Dim run = RegionDialogTests.Open(Of AnalysisForm)(Desk.Main.btnGlobalCorr,
             Sub(f)
-                f._cmbDset.SelectedIndex = rows(0)
-                f._dsetListbox.SetSelected(rows(1), True)
-                f._txtWindowSize.Text = "10 20000 10"
+                f.cmbDset.SelectedIndex = rows(0)
+                f.dsetListbox.SetSelected(rows(1), True)
+                f.txtWindowSize.Text = "10 20000 10"
                 f.OKclick.PerformClick()
                 Desk.WaitFor(Function() f._runningCount > 0)
                 f.Cancelclick.PerformClick()

@@ -4,19 +4,19 @@ Public Class DatasetDialogTests
         OrganizerTests.TwoDatasets()
         Dim sample = RegionDialogTests.Open(Of DatasetSampleForm)(Desk.Main.btnTransformDataset,
             Sub(f)
-                Dim current = AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(f._cmbTarget2.SelectedIndex)))
+                Dim current = AppState.vspecs(CInt(RandomHelpers.SeriesIdAt(f.cmbTarget.SelectedIndex)))
                 Assert.Equal(current.Reads.ReadsTotal, f._originalSize)
                 For Each wrong In {"0", "99999", "x"}
-                    f._txtDatasetSize2.Text = wrong
-                    RegionDialogTests.Raise(f._txtDatasetSize2, "OnLeave", EventArgs.Empty)
-                    Assert.Equal(CStr(f._originalSize), f._txtDatasetSize2.Text)
+                    f.txtDatasetSize.Text = wrong
+                    RegionDialogTests.Raise(f.txtDatasetSize, "OnLeave", EventArgs.Empty)
+                    Assert.Equal(CStr(f._originalSize), f.txtDatasetSize.Text)
                 Next
-                f._rbtShift2.Checked = True
-                Assert.True(f._txtWShift2.Enabled)
-                Assert.False(f._txtDatasetSize2.Enabled)
-                f._rbtPool2.Checked = True
-                Assert.False(f._txtWShift2.Enabled)
-                f._dsetListbox2.SetSelected(0, True)
+                f.rbtShift.Checked = True
+                Assert.True(f.txtWShift.Enabled)
+                Assert.False(f.txtDatasetSize.Enabled)
+                f.rbtPool.Checked = True
+                Assert.False(f.txtWShift.Enabled)
+                f.dsetListbox.SetSelected(0, True)
                 f.OKclick.PerformClick()
             End Sub)
         Assert.True(sample._isValidated)

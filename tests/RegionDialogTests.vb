@@ -28,14 +28,14 @@ Public Class RegionDialogTests
         Dim current = Prepare()
         Dim overlap = Open(Of OverlapRegionsForm)(Desk.Main.btnTransforRegionset,
             Sub(f)
-                Assert.Equal(Desk.Main.RsetView.CurrentCellAddress.Y, f._cmbSource2.SelectedIndex)
-                Assert.False(f._txtDivisionSize2.Enabled)
-                f._rbtDivide2.Checked = True
-                Assert.True(f._txtDivisionSize2.Enabled)
-                Assert.False(f._cmbTarget2.Enabled)
-                f._txtDivisionSize2.Text = "abc"
-                Assert.Equal("1", f._txtDivisionSize2.Text)
-                f._txtDivisionSize2.Text = "500"
+                Assert.Equal(Desk.Main.RsetView.CurrentCellAddress.Y, f.cmbSource.SelectedIndex)
+                Assert.False(f.txtDivisionSize.Enabled)
+                f.rbtDivide.Checked = True
+                Assert.True(f.txtDivisionSize.Enabled)
+                Assert.False(f.cmbTarget.Enabled)
+                f.txtDivisionSize.Text = "abc"
+                Assert.Equal("1", f.txtDivisionSize.Text)
+                f.txtDivisionSize.Text = "500"
                 f.OKclick.PerformClick()
             End Sub)
         Assert.True(overlap._isDividing)
@@ -46,7 +46,7 @@ Public Class RegionDialogTests
 
         Dim cancelled = Open(Of OverlapRegionsForm)(Desk.Main.btnTransforRegionset,
             Sub(f)
-                f._rbtMerge2.Checked = True
+                f.rbtMerge.Checked = True
                 f.Cancelclick.PerformClick()
             End Sub)
         Assert.False(cancelled._isMerging)
