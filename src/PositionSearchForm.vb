@@ -1,24 +1,24 @@
 Friend Class PositionSearchForm
     Friend _chartViews() As ChartView
 
-    Friend _counter1 As Long
-    Friend _counter2 As Long
-    Friend _counter3 As Long
-    Friend _counter4 As Long
-    Friend _counter5 As Long
-    Friend _counter6 As Long
-    Friend _counter7 As Long
-    Friend _counter8 As Long
-    Friend _counter9 As Long
-    Friend _counter10 As Long
-    Friend _counter11 As Long
+    Friend _partAMin As Long
+    Friend _partAMax As Long
+    Friend _gapMin As Long
+    Friend _gapMax As Long
+    Friend _partBMin As Long
+    Friend _partBMax As Long
+    Friend _searchWindowMin As Long
+    Friend _searchWindowMax As Long
+    Friend _minimumDistance As Long
+    Friend _positionsCount As Long
+    Friend _upperLimit As Long
     Friend _counter12 As Long
 
-    Friend _flag1 As Boolean
-    Friend _flag2 As Boolean
-    Friend _flag3 As Boolean
-    Friend _flag4 As Boolean
-    Friend _flag5 As Boolean
+    Friend _composed As Boolean
+    Friend _logValues As Boolean
+    Friend _bothDirections As Boolean
+    Friend _useUpperLimit As Boolean
+    Friend _accepted As Boolean
     Friend _ratio As Double
 
     Public Sub New()
@@ -47,13 +47,6 @@ Friend Class PositionSearchForm
         AddHandler ShowHintButton.Click, AddressOf ShowHintButton_Click
     End Sub
 
-    ''' <summary>
-    ''' The value boxes and options fill: _counter1 and _counter2 part A min and max, _counter3 and
-    ''' _counter4 the gap, _counter5 and _counter6 part B, _counter7 and _counter8 the search
-    ''' window, _counter9 the minimum distance, _counter10 the positions to find, _counter11 the
-    ''' upper limit; _flag1 the composed pattern, _flag2 logarithmic values, _flag3 both
-    ''' directions, _flag4 the upper limit in use and _flag5 that OK was pressed.
-    ''' </summary>
     Private Sub PositionSearchForm_Load(sender As Object, e As EventArgs)
         Dim preview As New MainPanel With {.Engine = Me}
         preview.LoadHandler.Invoke(sender, e)
@@ -72,14 +65,14 @@ Friend Class PositionSearchForm
     Private Sub OkButton_Click(sender As Object, e As EventArgs)
         Dim boxes() As TextBox = {PartAMinBox, PartAMaxBox, GapMinBox, GapMaxBox, PartBMinBox, PartBMaxBox, SearchWindowMinBox, SearchWindowMaxBox, MinimumDistanceBox, PositionsCountBox, UpperLimitBox}
         Dim values() As Long = boxes.Select(Function(b) RandomHelpers.ReadNumber(b, 0)).ToArray
-        _counter1 = values(0) : _counter2 = values(1) : _counter3 = values(2) : _counter4 = values(3)
-        _counter5 = values(4) : _counter6 = values(5) : _counter7 = values(6) : _counter8 = values(7)
-        _counter9 = values(8) : _counter10 = values(9) : _counter11 = values(10)
-        _flag1 = ComposedRadio.Checked
-        _flag2 = LogCheckBox.Checked
-        _flag3 = BothDirectionsCheckBox.Checked
-        _flag4 = UpperLimitCheckBox.Checked
-        _flag5 = True
+        _partAMin = values(0) : _partAMax = values(1) : _gapMin = values(2) : _gapMax = values(3)
+        _partBMin = values(4) : _partBMax = values(5) : _searchWindowMin = values(6) : _searchWindowMax = values(7)
+        _minimumDistance = values(8) : _positionsCount = values(9) : _upperLimit = values(10)
+        _composed = ComposedRadio.Checked
+        _logValues = LogCheckBox.Checked
+        _bothDirections = BothDirectionsCheckBox.Checked
+        _useUpperLimit = UpperLimitCheckBox.Checked
+        _accepted = True
         Me.Close()
     End Sub
 

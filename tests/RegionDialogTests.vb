@@ -138,10 +138,10 @@ Public Class RegionDialogTests
                 f.UpperLimitBox.Text = "x"
                 f.OkButton.PerformClick()
             End Sub)
-        Assert.True(search._flag1 AndAlso search._flag4 AndAlso search._flag5)
-        Assert.Equal(1000L, search._counter8)
-        Assert.True(search._counter2 > search._counter1)
-        Assert.Equal(0L, search._counter11)
+        Assert.True(search._composed AndAlso search._useUpperLimit AndAlso search._accepted)
+        Assert.Equal(1000L, search._searchWindowMax)
+        Assert.True(search._partAMax > search._partAMin)
+        Assert.Equal(0L, search._upperLimit)
         Assert.Equal(2, search._chartViews.Length)
     End Sub
 
