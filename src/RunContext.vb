@@ -4,7 +4,7 @@
 ''' </summary>
 Friend Class RunContext
 
-    Friend _step As Integer
+    Friend _targetSet As Integer
     Friend _scanner As ah
     Friend _resultSet As RegionMappingForm
     Friend _findReplaceForm As FindReplaceForm
@@ -41,33 +41,33 @@ Friend Class RunContext
     Private Const ModeIdle As Long = 0
     Private Const ModeActive As Long = 1
     Private Const ModeDone As Long = 2
-    Friend _bestRank As Long, _worstRank As Long, _sampleCount As Long
-    Friend _hasChanges As Boolean, _isPaused As Boolean, _isStopped As Boolean
+    Friend _parameterIndex As Long, _sourceSet As Long, _minimumKbp As Long
+    Friend _useSum As Boolean, _useAverage As Boolean, _isStopped As Boolean
     Friend _weightedAverage As Boolean
 
     ''' <summary>
-    ''' Fills the new region set _step from the source set _worstRank, region by region: the
+    ''' Fills the new region set _targetSet from the source set _sourceSet, region by region: the
     ''' records before the last two copy the source's items; "-Not weight averaged-" gets the Sum
-    ''' (_hasChanges) or the mean of the numbers in parameter _bestRank, and "-Weight averaged-",
+    ''' (_useSum) or the mean of the numbers in parameter _parameterIndex, and "-Weight averaged-",
     ''' for _weightedAverage, their count-weighted mean sum(v*v)/sum(v). Regions shorter than
-    ''' _sampleCount kbp get empty results. Touches no control.
+    ''' _minimumKbp kbp get empty results. Touches no control.
     ''' </summary>
     Friend Sub Run()
-        Dim target As WorkerState2 = AppState.RegionSets(_step)
-        Dim source As WorkerState2 = AppState.RegionSets(CInt(_worstRank))
+        Dim target As WorkerState2 = AppState.RegionSets(_targetSet)
+        Dim source As WorkerState2 = AppState.RegionSets(CInt(_sourceSet))
         Dim culture As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
         For j As Integer = 0 To target._pageCount - 1
             For i As Integer = 0 To target._rowIndex - 3
                 target._records(i)._items(j) = source._records(i)._items(j)
             Next
-            If _sampleCount > 0 AndAlso Val(source._records(2)._items(j)) - Val(source._records(1)._items(j)) < _sampleCount * 1000 Then Continue For
+            If _minimumKbp > 0 AndAlso Val(source._records(2)._items(j)) - Val(source._records(1)._items(j)) < _minimumKbp * 1000 Then Continue For
             Dim values As New List(Of Double)
-            For Each part As String In CStr(source._records(CInt(_bestRank))._items(j) & "").Split(";"c, ","c)
+            For Each part As String In (source._records(CInt(_parameterIndex))._items(j) & "").Split(";"c, ","c)
                 Dim value As Double
                 If Double.TryParse(part, Globalization.NumberStyles.Float, culture, value) Then values.Add(value)
             Next
             If values.Count = 0 Then Continue For
-            target._records(target._rowIndex - 2)._items(j) = If(_hasChanges, values.Sum, values.Average).ToString(culture)
+            target._records(target._rowIndex - 2)._items(j) = If(_useSum, values.Sum, values.Average).ToString(culture)
             If _weightedAverage AndAlso values.Sum <> 0 Then target._records(target._rowIndex - 1)._items(j) = (values.Sum(Function(v) v * v) / values.Sum).ToString(culture)
         Next
     End Sub

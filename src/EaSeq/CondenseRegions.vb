@@ -107,18 +107,17 @@ Public Class CondenseRegions
                 rsetInfo._records(rsetInfo._rowIndex - 1)._title = "-Weight averaged-"
 
                 ' The runner reads its inputs from the fields below, so they must all be set
-                ' before Start: _step is the new set, _bestRank the parameter, _worstRank the
-                ' source set, and _hasChanges and _isPaused are the sum and average flags.
+                ' before Start.
                 Dim worker As New System.Threading.Thread(AddressOf runner.Run)
                 AppState.RegionSets(_newRegionIndex)._worker = worker
                 AppState.RegionSets(_newRegionIndex)._startedAt = Now
-                runner._step = _newRegionIndex
-                runner._bestRank = _selectedItemIndex
-                runner._worstRank = _selectedRegionIndex
-                runner._hasChanges = _useSum
-                runner._isPaused = _useAverage
+                runner._targetSet = _newRegionIndex
+                runner._parameterIndex = _selectedItemIndex
+                runner._sourceSet = _selectedRegionIndex
+                runner._useSum = _useSum
+                runner._useAverage = _useAverage
                 runner._weightedAverage = _useWeightedAverage
-                runner._sampleCount = _ignoreValue
+                runner._minimumKbp = _ignoreValue
                 worker.Priority = Threading.ThreadPriority.Lowest
                 worker.Start()
             End If
