@@ -721,7 +721,7 @@ Public Class DatasetOrganizer
                     If Not IsNothing(AppState.vreps(rID)) Then
                         ' Only replicates (vtype 2) carry a label. For other kinds the method
                         ' returns without redrawing.
-                        AppState.vreps(rID).Label = CStr(RandomHelpers.ShowInputBox("New label:", "Attach to series", AppState.vreps(rID).Label, -1, -1))
+                        AppState.vreps(rID).Label = RandomHelpers.ShowInputBox("New label:", "Attach to series", AppState.vreps(rID).Label, -1, -1)
                     End If
                 End If
             Else
@@ -760,19 +760,19 @@ Public Class DatasetOrganizer
             If selec.vtype = 0 Then
                 If Not IsNothing(AppState.vspecs) Then
                     If Not IsNothing(AppState.vspecs(rID)) Then
-                        AppState.vspecs(rID).Name = CStr(RandomHelpers.ShowInputBox("Rename virtual species:", "Rename virtual species", AppState.vspecs(rID).Name, -1, -1))
+                        AppState.vspecs(rID).Name = RandomHelpers.ShowInputBox("Rename virtual species:", "Rename virtual species", AppState.vspecs(rID).Name, -1, -1)
                     End If
                 End If
             ElseIf selec.vtype = 1 Then
                 If Not IsNothing(AppState.vsamps) Then
                     If Not IsNothing(AppState.vsamps(rID)) Then
-                        AppState.vsamps(rID).Title = CStr(RandomHelpers.ShowInputBox("Rename virtual sample:", "Rename virtual sample", AppState.vsamps(rID).Title, -1, -1))
+                        AppState.vsamps(rID).Title = RandomHelpers.ShowInputBox("Rename virtual sample:", "Rename virtual sample", AppState.vsamps(rID).Title, -1, -1)
                     End If
                 End If
             ElseIf selec.vtype = 2 Then
                 If Not IsNothing(AppState.vreps) Then
                     If Not IsNothing(AppState.vreps(rID)) Then
-                        AppState.vreps(rID).Title = CStr(RandomHelpers.ShowInputBox("Rename virtual replicate:", "Rename virtual replicate", AppState.vreps(rID).Title, -1, -1))
+                        AppState.vreps(rID).Title = RandomHelpers.ShowInputBox("Rename virtual replicate:", "Rename virtual replicate", AppState.vreps(rID).Title, -1, -1)
                     End If
                 End If
             End If
