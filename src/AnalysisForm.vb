@@ -18,7 +18,7 @@ Partial Friend Class AnalysisForm
     ''' Field initializers run in declaration order, so this must stay above the two arrays sized
     ''' from it. Otherwise they are sized from a zero count and come out empty.
     ''' </summary>
-    Friend _pageTotal As Integer = CInt(AppState.maxDatasets)
+    Friend _pageTotal As Integer = AppState.maxDatasets
     Friend _pageNames(_pageTotal - 1) As String
     Friend _passCount As Integer
     Friend _failCount As Integer

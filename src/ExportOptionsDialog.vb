@@ -1,7 +1,6 @@
 Imports System.Threading
 
 Partial Class ExportOptionsDialog
-    Inherits Form
 
     Friend _skipValue As Integer
     Friend _pageLimit As Integer

@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label

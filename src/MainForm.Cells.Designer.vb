@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Cell01 As System.Windows.Forms.Button
     Friend WithEvents Cell02 As System.Windows.Forms.Button

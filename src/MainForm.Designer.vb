@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents HoverLabel01 As System.Windows.Forms.Label
     Friend WithEvents HoverLabel02 As System.Windows.Forms.Label

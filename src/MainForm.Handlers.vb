@@ -2,8 +2,6 @@ Imports System.Management
 
 Partial Friend Class MainForm
 
-    Inherits System.Windows.Forms.Form
-
     Private _session As New ColorPalette
     Private FirstTimer As New System.Windows.Forms.Timer
     Private SecondTimer As New System.Windows.Forms.Timer

@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents LogoPicture As System.Windows.Forms.PictureBox
     Friend WithEvents EnableCheck As System.Windows.Forms.CheckBox

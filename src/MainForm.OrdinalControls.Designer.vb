@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents FirstLabel As System.Windows.Forms.Label
     Friend WithEvents SecondLabel As System.Windows.Forms.Label

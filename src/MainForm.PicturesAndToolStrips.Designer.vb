@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label01 As Label
     Friend WithEvents Label02 As Label

@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Because these fields are declared WithEvents, any Handles clause bound to one follows the
