@@ -197,7 +197,7 @@ Friend Class PlotSession
 
         'extra information on thread
         Canvas = extra
-        extra.bjf(Genomex)
+        extra.FitGenome(Genomex)
         If Canvas.ZoomLevel > 0 Then
             StepSize = Canvas.ZoomLevel
         End If
@@ -342,7 +342,7 @@ Friend Class PlotCanvas
     ''' <summary>
     ''' Keeps the genome and zooms so that it spans the display: ZoomLevel base pairs a pixel.
     ''' </summary>
-    Friend Sub bjf(ByVal genomeArray As Array)
+    Friend Sub FitGenome(ByVal genomeArray As Array)
         Genome = genomeArray
         Dim total As Double = genomeArray.Cast(Of Object).Sum(Function(length) CDbl(length))
         ZoomLevel = CInt(Math.Max(1, Math.Ceiling(total / Math.Max(1, Display.Width))))

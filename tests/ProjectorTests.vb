@@ -68,7 +68,7 @@ Public Class ProjectorTests
         Dim grey As New Bitmap(2, 2)
         grey.SetPixel(0, 0, Color.FromArgb(255, 200, 0, 0))
         Dim lookup As New ColorLookup
-        lookup.geq(200) = 255
+        lookup.Blue(200) = 255
         pages.ApplyColorLookup(grey, 160, 60, 20, 20, False, False, Color.Black, lookup)
 
         Dim image = pages.RasterImage

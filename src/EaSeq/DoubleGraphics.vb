@@ -285,9 +285,9 @@ Public Class DoubleGraphics
             'keep grey from sB if grey present
             If greyPresent Then sZ = sB
             'assign colors based on sI
-            iRed = cTable.geo(sI)
-            iGreen = cTable.gep(sI)
-            iBlue = cTable.geq(sI)
+            iRed = cTable.Red(sI)
+            iGreen = cTable.Green(sI)
+            iBlue = cTable.Blue(sI)
             'assign premultiplied grey if grey present
             If greyPresent Then
                 'calculate differences to assign colors proportionally to greyscale
