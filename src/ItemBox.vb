@@ -21,7 +21,7 @@ End Class
 Friend Class ContextMenuEntry
     Friend r As Rectangle, rectinner As Rectangle
     Friend colBg As Color, colFr As Color
-    Friend kap As String
+    Friend caption As String
     Friend ID As Long
     Friend vchRef As ItemBox
 
@@ -31,7 +31,7 @@ Friend Class ContextMenuEntry
         rectinner = New Rectangle(r.X + 1, r.Y + 1, r.Width - 2, r.Height - 2)
         Me.colBg = colBg
         Me.colFr = colFr
-        kap = caption
+        Me.caption = caption
         Me.ID = id
     End Sub
 End Class

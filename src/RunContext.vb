@@ -6,20 +6,20 @@ Friend Class RunContext
 
     Friend _targetSet As Integer
     Friend _scanner As ah
-    Friend _resultSet As RegionMappingForm
+    Friend _regionMappingForm As RegionMappingForm
     Friend _findReplaceForm As FindReplaceForm
-    Friend _sortKey As CalculatorForm
-    Friend _buffer As LevelSetupForm
-    Friend _pendingQueue As LevelSettingsForm
+    Friend _calculatorForm As CalculatorForm
+    Friend _levelSetupForm As LevelSetupForm
+    Friend _levelSettingsForm As LevelSettingsForm
     Friend _timer As cq
-    Friend _reader As PositionSearchForm
-    Friend _writer As DistributionFitForm
-    Friend _profile As AnalysisSettingsForm
-    Friend _history As ClusterParameterForm
-    Friend _cursor As RegressionOptionsForm
-    Friend _formatter As OverlapRegionsForm
+    Friend _positionSearchForm As PositionSearchForm
+    Friend _distributionFitForm As DistributionFitForm
+    Friend _analysisSettingsForm As AnalysisSettingsForm
+    Friend _clusterParameterForm As ClusterParameterForm
+    Friend _regressionOptionsForm As RegressionOptionsForm
+    Friend _overlapRegionsForm As OverlapRegionsForm
     Friend _randomizeForm As RandomizeOptionsForm
-    Friend _dialogHost As DeviationForm
+    Friend _deviationForm As DeviationForm
     Friend _rowCount As Long, _colCount As Long, _startPosition As Long, _endPosition As Long
     Friend _foundCount As Long, _replaceCount As Long, _position As Long, _lastPosition As Long
     Friend _wrapAround As Boolean

@@ -60,7 +60,7 @@ Public Class OrganizerTests
                         MenuEntry(organizer, "vreplicates", r, 90, 25, Type("2.5"))
                         MenuEntry(organizer, "vreplicates", r, 10, 60, Type("H3K4me3"))
                         MenuEntry(organizer, "vspecies", 0, 10, 27, Type("input"))
-                        Assert.Equal("Rename", DirectCast(GetType(EaSeq.DatasetOrganizer).GetField("repeateMenuItems", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(organizer), ContextMenuEntry())(1).kap)
+                        Assert.Equal("Rename", DirectCast(GetType(EaSeq.DatasetOrganizer).GetField("repeateMenuItems", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(organizer), ContextMenuEntry())(1).caption)
                         memberBoxes = Boxes(organizer, "vitems").Length
                         organizer.OkButton.PerformClick()
                     End Sub)

@@ -497,7 +497,7 @@ Public Class DatasetOrganizer
             End If
 
             g.FillRectangle(pdLft, selItem.rectinner)
-            g.DrawString(selItem.kap, fntItemNoBold, pdLft3, New Rectangle(selItem.r.X + 2, selItem.r.Y, selItem.r.Width, selItem.r.Height))
+            g.DrawString(selItem.caption, fntItemNoBold, pdLft3, New Rectangle(selItem.r.X + 2, selItem.r.Y, selItem.r.Width, selItem.r.Height))
 
             If pointedState Then g.FillRectangle(New SolidBrush(Color.FromArgb(64, Color.White)), selItem.rectinner)
         Catch
@@ -515,13 +515,13 @@ Public Class DatasetOrganizer
             For Each dsel In repeateMenuItems
                 If e.X >= dsel.r.X And e.X <= dsel.r.X + dsel.r.Width And e.Y >= dsel.r.Y And e.Y <= dsel.r.Y + dsel.r.Height Then
 
-                    If dsel.kap = "Hide selection" Then
+                    If dsel.caption = "Hide selection" Then
                         RemoveItem(dsel.vchRef)
-                    ElseIf dsel.kap = "Rename" Then
+                    ElseIf dsel.caption = "Rename" Then
                         RenameItem(dsel.vchRef)
-                    ElseIf dsel.kap = "Attach to series" Then
+                    ElseIf dsel.caption = "Attach to series" Then
                         EditReplicateLabel(dsel.vchRef)
-                    ElseIf dsel.kap = "" Then
+                    ElseIf dsel.caption = "" Then
                         ' Weight buttons have an empty caption and ID 1000 + weight index. For
                         ' example, ID 1002 edits Weights(2).
                         EditReplicateWeight(dsel.vchRef, dsel.ID - 1000)
