@@ -42,7 +42,7 @@ Friend Class ExportWorker
     Friend _currentProgress As Integer
     Friend _logWriter As IO.StreamWriter
     Friend _optionsForm As ExportOptionsDialog
-    Friend _pageWriter As DownloadProgressForm
+    Friend _progressForm As DownloadProgressForm
     Friend _conversionOptions As DatasetInfo
 
     Friend Event StatusChanged As StatusHandler

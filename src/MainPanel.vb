@@ -15,7 +15,7 @@ Partial Class MainPanel
     Friend ThumbnailBox As New Windows.Forms.PictureBox
     Friend pnlBarChart As New Windows.Forms.PictureBox
     Friend StartButton As New Windows.Forms.Button
-    Friend Engine As PositionSearchForm
+    Friend SearchForm As PositionSearchForm
     Private mndown As Long
     Private isMouseDown As Boolean
     Private isMouseDraged As Boolean
@@ -31,7 +31,7 @@ Partial Class MainPanel
     ''' </summary>
     Friend Sub OnPanelLoad(ByVal sender As Object, ByVal e As EventArgs)
         PreviewBox.Dock = Windows.Forms.DockStyle.Fill
-        Engine.MainPanel.Controls.Add(PreviewBox)
+        SearchForm.MainPanel.Controls.Add(PreviewBox)
         AddHandler PreviewBox.MouseDown, PreviewClickHandler
         AddHandler PreviewBox.MouseUp, PreviewMouseUpHandler
         AddHandler PreviewBox.MouseMove, PreviewMoveHandler
@@ -57,9 +57,9 @@ Partial Class MainPanel
     ''' </summary>
     Friend Sub OnPreviewMouseUp(ByVal sender As Object, ByVal e As Windows.Forms.MouseEventArgs)
         If isMouseDown AndAlso isMouseDraged Then
-            Dim bpPerPixel As Double = Val(Engine.SearchWindowMaxBox.Text) / PreviewBox.Width
-            Engine.PartAMinBox.Text = CStr(CLng(Math.Min(mndown, e.X) * bpPerPixel))
-            Engine.PartAMaxBox.Text = CStr(CLng(Math.Max(mndown, e.X) * bpPerPixel))
+            Dim bpPerPixel As Double = Val(SearchForm.SearchWindowMaxBox.Text) / PreviewBox.Width
+            SearchForm.PartAMinBox.Text = CStr(CLng(Math.Min(mndown, e.X) * bpPerPixel))
+            SearchForm.PartAMaxBox.Text = CStr(CLng(Math.Max(mndown, e.X) * bpPerPixel))
         End If
         isMouseDown = False
     End Sub

@@ -48,7 +48,7 @@ Friend Class PositionSearchForm
     End Sub
 
     Private Sub PositionSearchForm_Load(sender As Object, e As EventArgs)
-        Dim preview As New MainPanel With {.Engine = Me}
+        Dim preview As New MainPanel With {.SearchForm = Me}
         preview.LoadHandler.Invoke(sender, e)
     End Sub
 
