@@ -12,7 +12,7 @@ Partial Class SubmitForm
         AddHandler Me.Load, AddressOf SubmitForm_Load
     End Sub
 
-    Dim idontouse0 As Boolean
+    Dim idontouse As Boolean
     Dim UpdateCheckSkipped As Boolean
     Dim startedBefore As Boolean
     Dim validationPassed As Boolean

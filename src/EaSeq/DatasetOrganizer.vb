@@ -336,27 +336,27 @@ Public Class DatasetOrganizer
             If drawBusy Then Exit Sub
 
 
-            Dim somePointState0 As Boolean = False
+            Dim somePointState As Boolean = False
             Dim prevMr = lastDrag
 
             '--------------------Check sub-menu elements for point---------------------
-            Dim repeateMenuGraphicalsPointed0 As Boolean
+            Dim repeateMenuGraphicalsPointed As Boolean
             For Each ami In repeateMenuItems
                 ' Hit tests include the right and bottom edges.
                 If e.X >= ami.r.X And e.X <= ami.r.X + ami.r.Width And e.Y >= ami.r.Y And e.Y <= ami.r.Y + ami.r.Height Then
                     drawRepeatDropItem(ami, 255, True)
-                    repeateMenuGraphicalsPointed0 = True
+                    repeateMenuGraphicalsPointed = True
                 Else
                     drawRepeatDropItem(ami, 255)
                 End If
             Next
             '----------------------------------------------------------------------------
 
-            If Not repeateMenuGraphicalsPointed0 Then
+            If Not repeateMenuGraphicalsPointed Then
                 'Check for marifier touchups on main dataset containers
                 For i = 0 To UBound(vspecies)
                     If e.X >= vspecies(i).rect.X And e.X <= vspecies(i).rect.X + vspecies(i).rect.Width And e.Y >= vspecies(i).rect.Y And e.Y <= vspecies(i).rect.Y + vspecies(i).rect.Height Then
-                        somePointState0 = True
+                        somePointState = True
                         vspecies(i).pointedState = True
                         ' lastDrag ends up as the last box hit, so a replicate under the cursor
                         ' overrides a sample or species.
@@ -369,7 +369,7 @@ Public Class DatasetOrganizer
                     If e.X >= vsamples(i).rect.X And e.X <= vsamples(i).rect.X + vsamples(i).rect.Width And e.Y >= vsamples(i).rect.Y And e.Y <= vsamples(i).rect.Y + vsamples(i).rect.Height Then
                         vsamples(i).pointedState = True
                         lastDrag = vsamples(i)
-                        somePointState0 = True
+                        somePointState = True
                     Else
                         vsamples(i).pointedState = False
                     End If
@@ -378,7 +378,7 @@ Public Class DatasetOrganizer
                     If e.X >= vreplicates(i).rect.X And e.X <= vreplicates(i).rect.X + vreplicates(i).rect.Width And e.Y >= vreplicates(i).rect.Y And e.Y <= vreplicates(i).rect.Y + vreplicates(i).rect.Height Then
                         vreplicates(i).pointedState = True
                         lastDrag = vreplicates(i)
-                        somePointState0 = True
+                        somePointState = True
                     Else
                         vreplicates(i).pointedState = False
                     End If
@@ -386,7 +386,7 @@ Public Class DatasetOrganizer
                 'Check for touchups on dragged marifiers
                 For i = 0 To UBound(vspecies)
                     If vspecies(i).dragDrawn Then
-                        somePointState0 = True
+                        somePointState = True
                         ' While dragging, the canvas is redrawn from scratch and a
                         ' half-transparent copy (alpha 127) is painted at the cursor minus the
                         ' grab offset.
@@ -397,7 +397,7 @@ Public Class DatasetOrganizer
                 Next
                 For i = 0 To UBound(vsamples)
                     If vsamples(i).dragDrawn Then
-                        somePointState0 = True
+                        somePointState = True
                         drawCanvas(False)
                         drawMarifier(RandomHelpers.ShortenText(AppState.vsamps(vsamples(i).rrectID).Title, 33), New Rectangle(e.X - dragOffX, e.Y - dragOffY, vsamples(i).rect.Width, vsamples(i).rect.Height), Color.FromArgb(20, 80, 122), Color.Black, Color.White, Color.FromArgb(20, 80, 122), g, vsamples(i).vtype, 127)
                         PreviewBox.Refresh()
@@ -405,7 +405,7 @@ Public Class DatasetOrganizer
                 Next
                 For i = 0 To UBound(vreplicates)
                     If vreplicates(i).dragDrawn Then
-                        somePointState0 = True
+                        somePointState = True
                         drawCanvas(False)
                         drawMarifier(RandomHelpers.ShortenText(AppState.vreps(vreplicates(i).rrectID).Title, 33), New Rectangle(e.X - dragOffX, e.Y - dragOffY, vreplicates(i).rect.Width, vreplicates(i).rect.Height), Color.FromArgb(20, 80, 122), Color.Black, Color.White, Color.FromArgb(20, 80, 122), g, vreplicates(i).vtype, 127)
                         PreviewBox.Refresh()
@@ -413,7 +413,7 @@ Public Class DatasetOrganizer
                 Next
             End If
 
-            If somePointState0 Or repeateMenuGraphicalsPointed0 Then
+            If somePointState Or repeateMenuGraphicalsPointed Then
                 Cursor = Cursors.Hand
             Else
                 Cursor = Cursors.Default
